@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CI_133_ As System.Windows.Forms.Button
+    Friend WithEvents CI_132_ As System.Windows.Forms.Button
+    Friend WithEvents CI_131_ As System.Windows.Forms.Button
+    Friend WithEvents CI_130_ As System.Windows.Forms.Button
+    Friend WithEvents CI_129_ As System.Windows.Forms.Button
+    Friend WithEvents CI_128_ As System.Windows.Forms.Button
+    Friend WithEvents CI_127_ As System.Windows.Forms.Button
+    Friend WithEvents CI_126_ As System.Windows.Forms.Button
+    Friend WithEvents CI_125_ As System.Windows.Forms.Button
+    Friend WithEvents CI_124_ As System.Windows.Forms.Button
+    Friend WithEvents CI_123_ As System.Windows.Forms.Button
+    Friend WithEvents CI_122_ As System.Windows.Forms.Button
+    Friend WithEvents CI_121_ As System.Windows.Forms.Button
+    Friend WithEvents CI_120_ As System.Windows.Forms.Button
+    Friend WithEvents CI_119_ As System.Windows.Forms.Button
+    Friend WithEvents CI_118_ As System.Windows.Forms.Button
+    Friend WithEvents CI_117_ As System.Windows.Forms.Button
+    Friend WithEvents CI_116_ As System.Windows.Forms.Button
+    Friend WithEvents CI_115_ As System.Windows.Forms.Button
+    Friend WithEvents CI_114_ As System.Windows.Forms.Button
+    Friend WithEvents CI_113_ As System.Windows.Forms.Button
+    Friend WithEvents CI_112_ As System.Windows.Forms.Button
+    Friend WithEvents CI_111_ As System.Windows.Forms.Button
+    Friend WithEvents CI_110_ As System.Windows.Forms.Button
+    Friend WithEvents CI_109_ As System.Windows.Forms.Button
+    Friend WithEvents CI_108_ As System.Windows.Forms.Button
+    Friend WithEvents CI_107_ As System.Windows.Forms.Button
+    Friend WithEvents CI_106_ As System.Windows.Forms.Button
+    Friend WithEvents CI_105_ As System.Windows.Forms.Button
+    Friend WithEvents CI_104_ As System.Windows.Forms.Button
+    Friend WithEvents CI_103_ As System.Windows.Forms.Button
+    Friend WithEvents CI_102_ As System.Windows.Forms.Button
+    Friend WithEvents CI_101_ As System.Windows.Forms.Button
+    Friend WithEvents AddPanelForCC3 As System.Windows.Forms.Panel
+    Friend WithEvents CI_200_ As System.Windows.Forms.Button
+    Friend WithEvents CI_199_ As System.Windows.Forms.Button
+    Friend WithEvents CI_198_ As System.Windows.Forms.Button
+    Friend WithEvents CI_197_ As System.Windows.Forms.Button
+    Friend WithEvents CI_196_ As System.Windows.Forms.Button
+    Friend WithEvents CI_195_ As System.Windows.Forms.Button
+    Friend WithEvents CI_194_ As System.Windows.Forms.Button
+    Friend WithEvents CI_193_ As System.Windows.Forms.Button
+    Friend WithEvents CI_192_ As System.Windows.Forms.Button
+    Friend WithEvents CI_191_ As System.Windows.Forms.Button
+    Friend WithEvents CI_190_ As System.Windows.Forms.Button
+    Friend WithEvents CI_189_ As System.Windows.Forms.Button
+    Friend WithEvents CI_188_ As System.Windows.Forms.Button
+    Friend WithEvents CI_187_ As System.Windows.Forms.Button
+    Friend WithEvents CI_186_ As System.Windows.Forms.Button
+    Friend WithEvents CI_185_ As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CI_184_ As System.Windows.Forms.Button
+    Friend WithEvents CI_183_ As System.Windows.Forms.Button
+    Friend WithEvents CI_182_ As System.Windows.Forms.Button
+    Friend WithEvents CI_181_ As System.Windows.Forms.Button
+    Friend WithEvents CI_180_ As System.Windows.Forms.Button
+    Friend WithEvents CI_179_ As System.Windows.Forms.Button
+    Friend WithEvents CI_178_ As System.Windows.Forms.Button
+    Friend WithEvents CI_177_ As System.Windows.Forms.Button
+    Friend WithEvents CI_176_ As System.Windows.Forms.Button
+    Friend WithEvents CI_175_ As System.Windows.Forms.Button
+    Friend WithEvents CI_174_ As System.Windows.Forms.Button
+    Friend WithEvents CI_173_ As System.Windows.Forms.Button
+    Friend WithEvents CI_172_ As System.Windows.Forms.Button
+    Friend WithEvents CI_171_ As System.Windows.Forms.Button
+    Friend WithEvents CI_170_ As System.Windows.Forms.Button
+    Friend WithEvents CI_169_ As System.Windows.Forms.Button
+    Friend WithEvents CI_168_ As System.Windows.Forms.Button
+    Friend WithEvents CI_167_ As System.Windows.Forms.Button
+    Friend WithEvents CI_166_ As System.Windows.Forms.Button
+    Friend WithEvents CI_165_ As System.Windows.Forms.Button
+    Friend WithEvents CI_164_ As System.Windows.Forms.Button
+    Friend WithEvents CI_163_ As System.Windows.Forms.Button
+    Friend WithEvents CI_162_ As System.Windows.Forms.Button
+    Friend WithEvents CI_161_ As System.Windows.Forms.Button
+    Friend WithEvents CI_160_ As System.Windows.Forms.Button
+    Friend WithEvents CI_159_ As System.Windows.Forms.Button
+    Friend WithEvents CI_158_ As System.Windows.Forms.Button
+    Friend WithEvents CI_157_ As System.Windows.Forms.Button
+    Friend WithEvents CI_156_ As System.Windows.Forms.Button
+    Friend WithEvents CI_155_ As System.Windows.Forms.Button
+    Friend WithEvents CI_154_ As System.Windows.Forms.Button
+    Friend WithEvents CI_153_ As System.Windows.Forms.Button
+    Friend WithEvents CI_152_ As System.Windows.Forms.Button
+    Friend WithEvents CI_151_ As System.Windows.Forms.Button
+    Friend WithEvents AddPanelForCC1 As System.Windows.Forms.Panel
+    Friend WithEvents CI_100_ As System.Windows.Forms.Button
+    Friend WithEvents CI_99_ As System.Windows.Forms.Button
+    Friend WithEvents CI_98_ As System.Windows.Forms.Button
+    Friend WithEvents CI_97_ As System.Windows.Forms.Button
+    Friend WithEvents CI_96_ As System.Windows.Forms.Button
+    Friend WithEvents CI_95_ As System.Windows.Forms.Button
+    Friend WithEvents CI_94_ As System.Windows.Forms.Button
+    Friend WithEvents CI_93_ As System.Windows.Forms.Button
+    Friend WithEvents CI_92_ As System.Windows.Forms.Button
+    Friend WithEvents CI_91_ As System.Windows.Forms.Button
+    Friend WithEvents CI_90_ As System.Windows.Forms.Button
+    Friend WithEvents CI_89_ As System.Windows.Forms.Button
+    Friend WithEvents CI_88_ As System.Windows.Forms.Button
+    Friend WithEvents CI_87_ As System.Windows.Forms.Button
+    Friend WithEvents CI_86_ As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CI_85_ As System.Windows.Forms.Button
+    Friend WithEvents CI_84_ As System.Windows.Forms.Button
+    Friend WithEvents CI_83_ As System.Windows.Forms.Button
+    Friend WithEvents CI_82_ As System.Windows.Forms.Button
+    Friend WithEvents CI_81_ As System.Windows.Forms.Button
+    Friend WithEvents CI_80_ As System.Windows.Forms.Button
+    Friend WithEvents CI_79_ As System.Windows.Forms.Button
+    Friend WithEvents CI_78_ As System.Windows.Forms.Button
+    Friend WithEvents CI_77_ As System.Windows.Forms.Button
+    Friend WithEvents CI_76_ As System.Windows.Forms.Button
+    Friend WithEvents CI_75_ As System.Windows.Forms.Button
+    Friend WithEvents CI_74_ As System.Windows.Forms.Button
+    Friend WithEvents CI_73_ As System.Windows.Forms.Button
+    Friend WithEvents CI_72_ As System.Windows.Forms.Button
+    Friend WithEvents CI_71_ As System.Windows.Forms.Button
+    Friend WithEvents CI_70_ As System.Windows.Forms.Button
+    Friend WithEvents CI_69_ As System.Windows.Forms.Button
+    Friend WithEvents CI_68_ As System.Windows.Forms.Button
+    Friend WithEvents CI_67_ As System.Windows.Forms.Button
+    Friend WithEvents CI_66_ As System.Windows.Forms.Button
+    Friend WithEvents CI_65_ As System.Windows.Forms.Button
+    Friend WithEvents CI_64_ As System.Windows.Forms.Button
+    Friend WithEvents CI_63_ As System.Windows.Forms.Button
+    Friend WithEvents CI_62_ As System.Windows.Forms.Button
+    Friend WithEvents CI_61_ As System.Windows.Forms.Button
+    Friend WithEvents CI_60_ As System.Windows.Forms.Button
+    Friend WithEvents CI_59_ As System.Windows.Forms.Button
+    Friend WithEvents CI_58_ As System.Windows.Forms.Button
+    Friend WithEvents CI_57_ As System.Windows.Forms.Button
+    Friend WithEvents CI_56_ As System.Windows.Forms.Button
+    Friend WithEvents CI_55_ As System.Windows.Forms.Button
+    Friend WithEvents CI_54_ As System.Windows.Forms.Button
+    Friend WithEvents CI_53_ As System.Windows.Forms.Button
+    Friend WithEvents CI_52_ As System.Windows.Forms.Button
+    Friend WithEvents CI_51_ As System.Windows.Forms.Button
+    Friend WithEvents listboxFixedCC As System.Windows.Forms.ListBox
+    Friend WithEvents MainPanelForCC As System.Windows.Forms.Panel
+    Friend WithEvents CI_50_ As System.Windows.Forms.Button
+    Friend WithEvents CI_49_ As System.Windows.Forms.Button
+    Friend WithEvents CI_48_ As System.Windows.Forms.Button
+    Friend WithEvents CI_47_ As System.Windows.Forms.Button
+    Friend WithEvents CI_46_ As System.Windows.Forms.Button
+    Friend WithEvents CI_45_ As System.Windows.Forms.Button
+    Friend WithEvents CI_44_ As System.Windows.Forms.Button
+    Friend WithEvents CI_43_ As System.Windows.Forms.Button
+    Friend WithEvents CI_42_ As System.Windows.Forms.Button
+    Friend WithEvents CI_41_ As System.Windows.Forms.Button
+End Class

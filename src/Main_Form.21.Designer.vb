@@ -1,0 +1,49 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CI_22 As System.Windows.Forms.Button
+    Friend WithEvents CI_21 As System.Windows.Forms.Button
+    Friend WithEvents CI_20 As System.Windows.Forms.Button
+    Friend WithEvents CI_19 As System.Windows.Forms.Button
+    Friend WithEvents CI_18 As System.Windows.Forms.Button
+    Friend WithEvents CI_17 As System.Windows.Forms.Button
+    Friend WithEvents CI_16 As System.Windows.Forms.Button
+    Friend WithEvents CI_15 As System.Windows.Forms.Button
+    Friend WithEvents CI_14 As System.Windows.Forms.Button
+    Friend WithEvents CI_13 As System.Windows.Forms.Button
+    Friend WithEvents CI_12 As System.Windows.Forms.Button
+    Friend WithEvents CI_11 As System.Windows.Forms.Button
+    Friend WithEvents CI_10 As System.Windows.Forms.Button
+    Friend WithEvents CI_9 As System.Windows.Forms.Button
+    Friend WithEvents CI_8 As System.Windows.Forms.Button
+    Friend WithEvents CI_7 As System.Windows.Forms.Button
+    Friend WithEvents CI_6 As System.Windows.Forms.Button
+    Friend WithEvents CI_5 As System.Windows.Forms.Button
+    Friend WithEvents CI_4 As System.Windows.Forms.Button
+    Friend WithEvents CI_3 As System.Windows.Forms.Button
+    Friend WithEvents CI_2 As System.Windows.Forms.Button
+    Friend WithEvents CI_1 As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnLinkKeyGraf As System.Windows.Forms.Button
+    Friend WithEvents btnUnlinkKeyGraf As System.Windows.Forms.Button
+    Friend WithEvents lbCurDateTime As System.Windows.Forms.Label
+    Friend WithEvents lblbCurrentTime As System.Windows.Forms.Label
+    Friend WithEvents lbCurrentTime As System.Windows.Forms.Label
+    Friend WithEvents lbTimeDevice As System.Windows.Forms.Label
+    Friend WithEvents setTimeDevice As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuStripForChnIndKeyMy As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents showAllKeysChnInd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents listKeyOfChnInd As System.Windows.Forms.ListBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents delAllKeysChnInd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbDevices As System.Windows.Forms.Label
+    Friend WithEvents totalForDev As System.Windows.Forms.Label
+    Friend WithEvents labZonaVectorAR As System.Windows.Forms.Label
+    Friend WithEvents Button250 As System.Windows.Forms.Button
+    Friend WithEvents totalForChInd As System.Windows.Forms.Label
+    Friend WithEvents btnUnpinAllZones As System.Windows.Forms.Button
+    Friend WithEvents panelForNLineCryptWait As System.Windows.Forms.Panel
+    Friend WithEvents lbSetLineCryptWait As System.Windows.Forms.Label
+    Friend WithEvents btnWriteNLineCryptWait As System.Windows.Forms.Button
+    Friend WithEvents cbIsCrypt As System.Windows.Forms.CheckBox
+End Class

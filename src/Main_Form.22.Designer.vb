@@ -1,0 +1,54 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CI_113_ As System.Windows.Forms.Button
+    Friend WithEvents CI_112_ As System.Windows.Forms.Button
+    Friend WithEvents CI_111_ As System.Windows.Forms.Button
+    Friend WithEvents CI_110_ As System.Windows.Forms.Button
+    Friend WithEvents CI_109_ As System.Windows.Forms.Button
+    Friend WithEvents CI_108_ As System.Windows.Forms.Button
+    Friend WithEvents CI_107_ As System.Windows.Forms.Button
+    Friend WithEvents CI_106_ As System.Windows.Forms.Button
+    Friend WithEvents CI_105_ As System.Windows.Forms.Button
+    Friend WithEvents CI_104_ As System.Windows.Forms.Button
+    Friend WithEvents CI_103_ As System.Windows.Forms.Button
+    Friend WithEvents CI_102_ As System.Windows.Forms.Button
+    Friend WithEvents CI_101_ As System.Windows.Forms.Button
+    Friend WithEvents AddPanelForCC3 As System.Windows.Forms.Panel
+    Friend WithEvents CI_200_ As System.Windows.Forms.Button
+    Friend WithEvents CI_199_ As System.Windows.Forms.Button
+    Friend WithEvents CI_198_ As System.Windows.Forms.Button
+    Friend WithEvents CI_197_ As System.Windows.Forms.Button
+    Friend WithEvents CI_196_ As System.Windows.Forms.Button
+    Friend WithEvents CI_195_ As System.Windows.Forms.Button
+    Friend WithEvents CI_194_ As System.Windows.Forms.Button
+    Friend WithEvents CI_193_ As System.Windows.Forms.Button
+    Friend WithEvents CI_192_ As System.Windows.Forms.Button
+    Friend WithEvents CI_191_ As System.Windows.Forms.Button
+    Friend WithEvents CI_190_ As System.Windows.Forms.Button
+    Friend WithEvents CI_189_ As System.Windows.Forms.Button
+    Friend WithEvents CI_188_ As System.Windows.Forms.Button
+    Friend WithEvents CI_187_ As System.Windows.Forms.Button
+    Friend WithEvents CI_186_ As System.Windows.Forms.Button
+    Friend WithEvents CI_185_ As System.Windows.Forms.Button
+    Friend WithEvents CI_184_ As System.Windows.Forms.Button
+    Friend WithEvents CI_183_ As System.Windows.Forms.Button
+    Friend WithEvents CI_182_ As System.Windows.Forms.Button
+    Friend WithEvents CI_181_ As System.Windows.Forms.Button
+    Friend WithEvents CI_180_ As System.Windows.Forms.Button
+    Friend WithEvents CI_179_ As System.Windows.Forms.Button
+    Friend WithEvents CI_178_ As System.Windows.Forms.Button
+    Friend WithEvents CI_177_ As System.Windows.Forms.Button
+    Friend WithEvents CI_176_ As System.Windows.Forms.Button
+    Friend WithEvents CI_175_ As System.Windows.Forms.Button
+    Friend WithEvents CI_174_ As System.Windows.Forms.Button
+    Friend WithEvents CI_173_ As System.Windows.Forms.Button
+    Friend WithEvents CI_172_ As System.Windows.Forms.Button
+    Friend WithEvents CI_171_ As System.Windows.Forms.Button
+    Friend WithEvents CI_170_ As System.Windows.Forms.Button
+    Friend WithEvents CI_169_ As System.Windows.Forms.Button
+    Friend WithEvents CI_168_ As System.Windows.Forms.Button
+    Friend WithEvents CI_167_ As System.Windows.Forms.Button
+    Friend WithEvents CI_166_ As System.Windows.Forms.Button
+    Friend WithEvents CI_165_ As System.Windows.Forms.Button
+End Class

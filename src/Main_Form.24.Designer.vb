@@ -1,0 +1,51 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CI_65_ As System.Windows.Forms.Button
+    Friend WithEvents CI_64_ As System.Windows.Forms.Button
+    Friend WithEvents CI_63_ As System.Windows.Forms.Button
+    Friend WithEvents CI_62_ As System.Windows.Forms.Button
+    Friend WithEvents CI_61_ As System.Windows.Forms.Button
+    Friend WithEvents CI_60_ As System.Windows.Forms.Button
+    Friend WithEvents CI_59_ As System.Windows.Forms.Button
+    Friend WithEvents CI_58_ As System.Windows.Forms.Button
+    Friend WithEvents CI_57_ As System.Windows.Forms.Button
+    Friend WithEvents CI_56_ As System.Windows.Forms.Button
+    Friend WithEvents CI_55_ As System.Windows.Forms.Button
+    Friend WithEvents CI_54_ As System.Windows.Forms.Button
+    Friend WithEvents CI_53_ As System.Windows.Forms.Button
+    Friend WithEvents CI_52_ As System.Windows.Forms.Button
+    Friend WithEvents CI_51_ As System.Windows.Forms.Button
+    Friend WithEvents listboxFixedCC As System.Windows.Forms.ListBox
+    Friend WithEvents MainPanelForCC As System.Windows.Forms.Panel
+    Friend WithEvents CI_50_ As System.Windows.Forms.Button
+    Friend WithEvents CI_49_ As System.Windows.Forms.Button
+    Friend WithEvents CI_48_ As System.Windows.Forms.Button
+    Friend WithEvents CI_47_ As System.Windows.Forms.Button
+    Friend WithEvents CI_46_ As System.Windows.Forms.Button
+    Friend WithEvents CI_45_ As System.Windows.Forms.Button
+    Friend WithEvents CI_44_ As System.Windows.Forms.Button
+    Friend WithEvents CI_43_ As System.Windows.Forms.Button
+    Friend WithEvents CI_42_ As System.Windows.Forms.Button
+    Friend WithEvents CI_41_ As System.Windows.Forms.Button
+    Friend WithEvents CI_40_ As System.Windows.Forms.Button
+    Friend WithEvents CI_39_ As System.Windows.Forms.Button
+    Friend WithEvents CI_38_ As System.Windows.Forms.Button
+    Friend WithEvents CI_37_ As System.Windows.Forms.Button
+    Friend WithEvents CI_36_ As System.Windows.Forms.Button
+    Friend WithEvents CI_35_ As System.Windows.Forms.Button
+    Friend WithEvents CI_34_ As System.Windows.Forms.Button
+    Friend WithEvents CI_33_ As System.Windows.Forms.Button
+    Friend WithEvents CI_32_ As System.Windows.Forms.Button
+    Friend WithEvents CI_31_ As System.Windows.Forms.Button
+    Friend WithEvents CI_30_ As System.Windows.Forms.Button
+    Friend WithEvents CI_29_ As System.Windows.Forms.Button
+    Friend WithEvents CI_28_ As System.Windows.Forms.Button
+    Friend WithEvents CI_27_ As System.Windows.Forms.Button
+    Friend WithEvents CI_26_ As System.Windows.Forms.Button
+    Friend WithEvents CI_25_ As System.Windows.Forms.Button
+    Friend WithEvents CI_24_ As System.Windows.Forms.Button
+    Friend WithEvents CI_23_ As System.Windows.Forms.Button
+    Friend WithEvents CI_22_ As System.Windows.Forms.Button
+    Friend WithEvents CI_21_ As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,59 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox3 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox5 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox6 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox7 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox8 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox9 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox10 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox11 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox4 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox13 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox14 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox15 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox12 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox16 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox17 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox18 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox19 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox20 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox25 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox24 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox23 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox22 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox21 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents numZoneSelectLast As System.Windows.Forms.Label
+    Friend WithEvents Timer_IsLinkDevice As System.Windows.Forms.Timer
+    Friend WithEvents btnDelAllKeys As System.Windows.Forms.Button
+    Friend WithEvents chbConstWorkCC As System.Windows.Forms.CheckBox
+    Friend WithEvents grbWorkCC As System.Windows.Forms.GroupBox
+    Friend WithEvents ToolStripMenuInputNameDevice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ЗадатьНаименованиеToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents panelZones As System.Windows.Forms.Panel
+    Friend WithEvents zn28Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn24Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn27Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn23Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn26Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn22Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn29Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn25Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn21Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn20Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn19Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn18Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn16Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn12Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn8Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn4Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn15Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn11Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn7Vc2015_ As System.Windows.Forms.Button
+    Friend WithEvents zn3Vc2015_ As System.Windows.Forms.Button
+
+End Class
