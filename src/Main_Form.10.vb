@@ -505,7 +505,7 @@ Partial Public Class Main_Form
             indTmp = 0
             ToolStripMenuItemDel.Enabled = False
             btnUnpinAllZones.Enabled = False
-            Call ShowAllParmsConf(indTmp)
+            Call ShowAllParmsConf()
             If (listAdrTypDevMask.SelectedIndex >= 0) Then
                 curAdrDev.Text = listAdrTypDevMask.Items(0).ToString
                 curNumZone.Text = channelCurrent.numZone

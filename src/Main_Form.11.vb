@@ -78,7 +78,7 @@ Partial Public Class Main_Form
         For i = 0 To 51
             ' All zones are painted free first, and only the linked ones are repainted below. That
             ' is why this loop must run before the channel loop.
-            SetNewBackColorZoneNew(i, colorZoneFree, False)
+            SetNewBackColorZone(i, colorZoneFree, False)
         Next
         zoneStr = ""
         ' Channel records are indexed 0 to 199, so sectionChInd must hold at least 200 entries
@@ -107,7 +107,7 @@ Partial Public Class Main_Form
                             zoneInt = CInt(Mid(configDateDevice.sectionChInd(i).adrZone, 2))
                         End If
                         '*********************************************************************************************************************
-                        SetNewBackColorZoneNew(zoneInt, colorOn, False)
+                        SetNewBackColorZone(zoneInt, colorOn, False)
                         ' Channel numbers shown to the user are 1-based, so record 0 appears as
                         ' channel 1.
                         SetToolTipForZoneNew(zoneInt, i + 1)

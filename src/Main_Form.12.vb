@@ -23,7 +23,7 @@ Partial Public Class Main_Form
         If (cbCheckConf.Checked = True) Then
             CheckReadingConf()
             i1 = 0
-            ShowAllParmsConf(i1)
+            ShowAllParmsConf()
         End If
 
         WriteConfDevToFileAndDevice(exitIfDevNotConn, noConnectToDevice)

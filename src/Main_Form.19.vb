@@ -4,7 +4,6 @@ Imports System.Text
 Partial Public Class Main_Form
     Inherits System.Windows.Forms.Form
 
-    Private Const maxNumChanlIndc As Int32 = 200
 
 #Region "Декларации переменных"
     Structure typeAddrAndNumChInd

@@ -385,6 +385,8 @@ Partial Public Class Main_Form
     ''' </summary>
     Private Const maxRelayModule As Integer = 7
     Private Const maxRelayNumber As Integer = 4
+    Private Const maxCountRM_MJ As Integer = 7
+    Private Const maxNumDevice As Integer = 50
     ''' <summary>
     ''' The string is fifty '0' characters. That is the same count as maxNumTetrInMask, maxNumChanl
     ''' and maxDevice, which are all 50.
@@ -423,6 +425,7 @@ Partial Public Class Main_Form
     Private Const typeCommunicGSMOrEthernet As Integer = 12
     Private Const typeImitatorPPKP As Integer = 49
     Private Const typeDevice_50 As Integer = 50
+    Private Const typeVctAr2015 As Integer = 50
     Private Const typeVctr_116 As Integer = 54
     Private Const typeVctAlert_114 As Integer = 51
     Private Const typeBlockWireSignProtect As Integer = 52

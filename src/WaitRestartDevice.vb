@@ -29,7 +29,7 @@ Public Class WaitRestartDevice
 
     Private Sub WaitRestartDevice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         WriteLogFile(vbCrLf & "Sub WaitRestartDevice_Load Начало", fileNameLogG)
-        pathToFile = Main_Form.GetPathToDeviceVSPKGSM()
+        pathToFile = getPathToDeviceVSPKGSM()
         If pathToFile = "" Then
             MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его к компьютеру.", MsgBoxStyle.Critical, "Внимание!")
             Me.Close()

@@ -5,7 +5,7 @@ Imports System.Linq
 Imports System.Xml.Serialization
 Imports System.Drawing 'Для картинок на форме
 
-Partial Public Class Main
+Partial Public Class Main_Form
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
@@ -751,4 +751,250 @@ Partial Public Class Main
 
 #End Region
 
+    ''' <summary>
+    ''' Switches off channels CI1 to CI50 on the main panel. The order of the lines has no effect.
+    ''' </summary>
+    Public Sub DelShowLightChanlsMainPanel()
+        'Всю индикацию выключаем КИ
+        'рисуем индикаторы 1 - го этажа
+        CI1.BackColor = colorOff
+        CI2.BackColor = colorOff
+        CI3.BackColor = colorOff
+        CI4.BackColor = colorOff
+        CI5.BackColor = colorOff
+        CI6.BackColor = colorOff
+        CI7.BackColor = colorOff
+        CI8.BackColor = colorOff
+        CI9.BackColor = colorOff
+        CI10.BackColor = colorOff
+        CI20.BackColor = colorOff
+        CI19.BackColor = colorOff
+        CI18.BackColor = colorOff
+        CI17.BackColor = colorOff
+        CI16.BackColor = colorOff
+        CI15.BackColor = colorOff
+        CI30.BackColor = colorOff
+        CI29.BackColor = colorOff
+        CI28.BackColor = colorOff
+        CI27.BackColor = colorOff
+        CI26.BackColor = colorOff
+        CI25.BackColor = colorOff
+        CI24.BackColor = colorOff
+        CI23.BackColor = colorOff
+        CI22.BackColor = colorOff
+        CI21.BackColor = colorOff
+        CI40.BackColor = colorOff
+        CI39.BackColor = colorOff
+        CI38.BackColor = colorOff
+        CI37.BackColor = colorOff
+        CI36.BackColor = colorOff
+        CI35.BackColor = colorOff
+        CI34.BackColor = colorOff
+        CI33.BackColor = colorOff
+        CI32.BackColor = colorOff
+        CI31.BackColor = colorOff
+        CI14.BackColor = colorOff
+        CI13.BackColor = colorOff
+        CI12.BackColor = colorOff
+        CI11.BackColor = colorOff
+        CI50.BackColor = colorOff
+        CI49.BackColor = colorOff
+        CI48.BackColor = colorOff
+        CI47.BackColor = colorOff
+        CI46.BackColor = colorOff
+        CI45.BackColor = colorOff
+        CI44.BackColor = colorOff
+        CI43.BackColor = colorOff
+        CI42.BackColor = colorOff
+        CI41.BackColor = colorOff
+    End Sub
+
+    ''' <summary>
+    ''' Switches off channels CI51 to CI100 on the first added panel.
+    ''' </summary>
+    Public Sub DelShowLightChanlsAddPanel1()
+        'рисуем индикаторы 2 - го этажа
+        CI100.BackColor = colorOff
+        CI99.BackColor = colorOff
+        CI98.BackColor = colorOff
+        CI97.BackColor = colorOff
+        CI96.BackColor = colorOff
+        CI95.BackColor = colorOff
+        CI94.BackColor = colorOff
+        CI93.BackColor = colorOff
+        CI92.BackColor = colorOff
+        CI91.BackColor = colorOff
+        CI90.BackColor = colorOff
+        CI89.BackColor = colorOff
+        CI88.BackColor = colorOff
+        CI87.BackColor = colorOff
+        CI86.BackColor = colorOff
+        CI85.BackColor = colorOff
+        CI84.BackColor = colorOff
+        CI83.BackColor = colorOff
+        CI82.BackColor = colorOff
+        CI81.BackColor = colorOff
+        CI80.BackColor = colorOff
+        CI79.BackColor = colorOff
+        CI78.BackColor = colorOff
+        CI77.BackColor = colorOff
+        CI76.BackColor = colorOff
+        CI75.BackColor = colorOff
+        CI74.BackColor = colorOff
+        CI73.BackColor = colorOff
+        CI72.BackColor = colorOff
+        CI71.BackColor = colorOff
+        CI70.BackColor = colorOff
+        CI69.BackColor = colorOff
+        CI68.BackColor = colorOff
+        CI67.BackColor = colorOff
+        CI66.BackColor = colorOff
+        CI65.BackColor = colorOff
+        CI64.BackColor = colorOff
+        CI63.BackColor = colorOff
+        CI62.BackColor = colorOff
+        CI61.BackColor = colorOff
+        CI60.BackColor = colorOff
+        CI59.BackColor = colorOff
+        CI58.BackColor = colorOff
+        CI57.BackColor = colorOff
+        CI56.BackColor = colorOff
+        CI55.BackColor = colorOff
+        CI54.BackColor = colorOff
+        CI53.BackColor = colorOff
+        CI52.BackColor = colorOff
+        CI51.BackColor = colorOff
+    End Sub
+    ''' <summary>
+    ''' Switches off channels CI101 to CI150 on the second added panel.
+    ''' </summary>
+    Public Sub DelShowLightChanlsAddPanel2()
+        CI150.BackColor = colorOff
+        CI149.BackColor = colorOff
+        CI148.BackColor = colorOff
+        CI147.BackColor = colorOff
+        CI146.BackColor = colorOff
+        CI145.BackColor = colorOff
+        CI144.BackColor = colorOff
+        CI143.BackColor = colorOff
+        CI142.BackColor = colorOff
+        CI141.BackColor = colorOff
+        CI140.BackColor = colorOff
+        CI139.BackColor = colorOff
+        CI138.BackColor = colorOff
+        CI137.BackColor = colorOff
+        CI136.BackColor = colorOff
+        CI135.BackColor = colorOff
+        CI134.BackColor = colorOff
+        CI133.BackColor = colorOff
+        CI132.BackColor = colorOff
+        CI131.BackColor = colorOff
+        CI130.BackColor = colorOff
+        CI129.BackColor = colorOff
+        CI128.BackColor = colorOff
+        CI127.BackColor = colorOff
+        CI126.BackColor = colorOff
+        CI125.BackColor = colorOff
+        CI124.BackColor = colorOff
+        CI123.BackColor = colorOff
+        CI122.BackColor = colorOff
+        CI121.BackColor = colorOff
+        CI120.BackColor = colorOff
+        CI119.BackColor = colorOff
+        CI118.BackColor = colorOff
+        CI117.BackColor = colorOff
+        CI116.BackColor = colorOff
+        CI115.BackColor = colorOff
+        CI114.BackColor = colorOff
+        CI113.BackColor = colorOff
+        CI112.BackColor = colorOff
+        CI111.BackColor = colorOff
+        CI110.BackColor = colorOff
+        CI109.BackColor = colorOff
+        CI108.BackColor = colorOff
+        CI107.BackColor = colorOff
+        CI106.BackColor = colorOff
+        CI105.BackColor = colorOff
+        CI104.BackColor = colorOff
+        CI103.BackColor = colorOff
+        CI102.BackColor = colorOff
+        CI101.BackColor = colorOff
+    End Sub
+
+    ''' <summary>
+    ''' Switches off channels CI151 to CI200 on the third added panel.
+    ''' </summary>
+    Public Sub DelShowLightChanlsAddPanel3()
+        CI200.BackColor = colorOff
+        CI199.BackColor = colorOff
+        CI198.BackColor = colorOff
+        CI197.BackColor = colorOff
+        CI196.BackColor = colorOff
+        CI195.BackColor = colorOff
+        CI194.BackColor = colorOff
+        CI193.BackColor = colorOff
+        CI192.BackColor = colorOff
+        CI191.BackColor = colorOff
+        CI190.BackColor = colorOff
+        CI189.BackColor = colorOff
+        CI188.BackColor = colorOff
+        CI187.BackColor = colorOff
+        CI186.BackColor = colorOff
+        CI185.BackColor = colorOff
+        CI184.BackColor = colorOff
+        CI183.BackColor = colorOff
+        CI182.BackColor = colorOff
+        CI181.BackColor = colorOff
+        CI180.BackColor = colorOff
+        CI179.BackColor = colorOff
+        CI178.BackColor = colorOff
+        CI177.BackColor = colorOff
+        CI176.BackColor = colorOff
+        CI175.BackColor = colorOff
+        CI174.BackColor = colorOff
+        CI173.BackColor = colorOff
+        CI172.BackColor = colorOff
+        CI171.BackColor = colorOff
+        CI170.BackColor = colorOff
+        CI169.BackColor = colorOff
+        CI168.BackColor = colorOff
+        CI167.BackColor = colorOff
+        CI166.BackColor = colorOff
+        CI165.BackColor = colorOff
+        CI164.BackColor = colorOff
+        CI163.BackColor = colorOff
+        CI162.BackColor = colorOff
+        CI161.BackColor = colorOff
+        CI160.BackColor = colorOff
+        CI159.BackColor = colorOff
+        CI158.BackColor = colorOff
+        CI157.BackColor = colorOff
+        CI156.BackColor = colorOff
+        CI155.BackColor = colorOff
+        CI154.BackColor = colorOff
+        CI153.BackColor = colorOff
+        CI152.BackColor = colorOff
+        CI151.BackColor = colorOff
+    End Sub
+
+    ''' <summary>
+    ''' Marks zone indxZone as chosen on the zone map by swapping its base colour for the chosen
+    ''' one. Only Peru and Gray are swapped, so any other colour, including one already swapped,
+    ''' stays as it is and a repeated call changes nothing.
+    ''' </summary>
+    Private Sub SelectZone(ByVal indxZone As Integer)
+        ' The string indexer searches only direct children of tabCtrlConf and returns Nothing when
+        ' no control has that name, which makes the next late-bound call fail at run time.
+        curObject = Me.tabCtrlConf.Controls("panelZones")
+        ' Zone controls are found by name, so indxZone 7 looks for "zn7Vc2015_" among the children
+        ' of panelZones.
+        curObject = curObject.Controls("zn" & indxZone & "Vc2015_")
+        ' Color equality compares the colour's name and kind as well as its ARGB value, so a
+        ' colour built with FromArgb to the same values as Peru does not match here.
+        If CType(curObject.backColor, Drawing.Color) = Drawing.Color.Peru Then
+            curObject.backColor = Drawing.Color.SaddleBrown
+        ElseIf CType(curObject.backColor, Drawing.Color) = Drawing.Color.Gray Then
+            curObject.backColor = Drawing.Color.DarkGray
+        End If
+    End Sub
 End Class
