@@ -1,0 +1,28 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Общие средства тестов: вызов закрытых членов формы и путь к данным тестов.
+Module TestHelpers
+    Function CallForm(ByVal form As Object, ByVal name As String, ParamArray args() As Object) As Object
+        Dim m As MethodInfo = form.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Return m.Invoke(form, args)
+    End Function
+
+    Function FieldOf(ByVal form As Object, ByVal name As String) As Object
+        Return form.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(form)
+    End Function
+
+    Function DataFile(ByVal name As String) As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
+    End Function
+
+    ' Пишет configDateDevice так, как это делает программа (WriteConfigToStream), в файл path.
+    Sub WriteConfig(ByVal form As Object, ByVal path As String)
+        Using sw As New StreamWriter(path, False, System.Text.Encoding.GetEncoding(1251))
+            CallForm(form, "WriteConfigToStream", sw, conf_Mitavik_KP.configDateDevice)
+        End Using
+    End Sub
+End Module
