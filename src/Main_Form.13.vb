@@ -521,7 +521,7 @@ Partial Public Class Main_Form
         BtnLinkKeyGraf_Body()
     End Sub
 
-    Private Sub AboutPRO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutPRO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutPRO.Click
         Dim forma As New fAbout
         forma.ShowDialog()
     End Sub

@@ -122,7 +122,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub SetWindConf_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SetWindConf_Click(ByVal sender As Object, ByVal e As EventArgs) Handles setWindConf.Click
         childSetting.ShowDialog(Me)
 
         If childSetting.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -161,12 +161,12 @@ Partial Public Class Main_Form
             End If
         End If
     End Sub
-    Private Sub ToolStripMenuItemDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemDel.Click
         ' The menu item runs the same body as the delete button.
         Me.BtnDelObj_Body()
     End Sub
 
-    Private Sub ToolStripMenuItemFix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemFix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemFix.Click
         Dim arrBackupChComm(19) As typeChComm
         Dim i As Integer = 0
 
@@ -196,11 +196,11 @@ Partial Public Class Main_Form
         End While
     End Sub
 
-    Private Sub FixChanIndWithKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FixChanIndWithKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fixChanIndWithKeys.Click
         Me.BtnLinkKeyGraf_Body()
     End Sub
 
-    Private Sub UndockChanIndWithKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UndockChanIndWithKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles undockChanIndWithKeys.Click
         Me.BtnUnlinkKeyGraf_Body()
     End Sub
 
@@ -231,7 +231,7 @@ Partial Public Class Main_Form
         DeselectAllZone()
     End Sub
 
-    Private Sub ToolStripMenuItemUndock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemUndock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemUndock.Click
         Dim arrBackupChComm() As typeChComm
         Dim numDev As Integer = 0
         numDev = listAdrTypDevMask.SelectedIndex
@@ -375,7 +375,7 @@ Partial Public Class Main_Form
         'Пока обваливаем цвет, после условия - в зависимости от зоны
         channelCurrent.channelObj.BackColor = SetColorChInd(channelCurrent.channelObj, channelCurrent.channelNum)
     End Sub
-    Private Sub ContextMenuStripChanelIndic_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub ContextMenuStripChanelIndic_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStripChanelIndic.Opening
         Me.ToolStripMenuItemUndock.Enabled = True
         Me.ToolStripMenuItemFix.Enabled = True
         Me.ToolStripMenuItemUndockAllZones.Enabled = True
@@ -405,21 +405,21 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub ToolStripMenuItemUndockAllZones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemUndockAllZones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemUndockAllZones.Click
         ' This menu item and the one below share the same handler body.
         BtnUnpinAllZones_()
     End Sub
 
-    Private Sub ОткрепитьВсеЗоныПрибораToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ОткрепитьВсеЗоныПрибораToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОткрепитьВсеЗоныПрибораToolStripMenuItem.Click
         BtnUnpinAllZones_()
     End Sub
 
-    Private Sub ToolStripMenuItemDelKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemDelKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemDelKey.Click
         BtnDelKey_Body()
         ClearTabKeys() 'очищаем окошечки на странице при нажатии на кнопку
     End Sub
 
-    Private Sub ДобавитьКлючToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ДобавитьКлючToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ДобавитьКлючToolStripMenuItem.Click
         BtnAddKeyBody()
     End Sub
 #Region "Передача атрибутов тревожной группы в контейнер"
@@ -452,7 +452,7 @@ Partial Public Class Main_Form
     End Sub
 
 
-    Private Sub LboxGroupsAlerts0_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts0_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts0.MouseDown
         ' The source group is recorded before DoDragDrop because that call does not return until
         ' the drag ends. It is set even when nothing is selected and no drag starts.
         numGroupAlertsSource = 0
@@ -464,7 +464,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub LboxGroupsAlerts1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts1.MouseDown
         ' Same as group 0: set the source first, then drag the selected item as a copy.
         numGroupAlertsSource = 1
         If (Me.lboxGroupsAlerts1.SelectedItem IsNot Nothing) Then
@@ -474,7 +474,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub LboxGroupsAlerts2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts2.MouseDown
         numGroupAlertsSource = 2
         If (Me.lboxGroupsAlerts2.SelectedItem IsNot Nothing) Then
 
@@ -483,7 +483,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub LboxGroupsAlerts3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts3.MouseDown
         numGroupAlertsSource = 3
         If (Me.lboxGroupsAlerts3.SelectedItem IsNot Nothing) Then
 
@@ -492,7 +492,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub LboxGroupsAlerts4_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts4_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts4.MouseDown
         numGroupAlertsSource = 4
         If (Me.lboxGroupsAlerts4.SelectedItem IsNot Nothing) Then
 
@@ -501,7 +501,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub LboxGroupsAlerts5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts5.MouseDown
         numGroupAlertsSource = 5
         If (Me.lboxGroupsAlerts5.SelectedItem IsNot Nothing) Then
 
@@ -510,7 +510,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub LboxGroupsAlerts6_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts6_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts6.MouseDown
         numGroupAlertsSource = 6
         If (Me.lboxGroupsAlerts6.SelectedItem IsNot Nothing) Then
 
@@ -519,7 +519,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub LboxGroupsAlerts7_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LboxGroupsAlerts7_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lboxGroupsAlerts7.MouseDown
         numGroupAlertsSource = 7
         If (Me.lboxGroupsAlerts7.SelectedItem IsNot Nothing) Then
 
@@ -528,36 +528,36 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub lboxGroupsAlerts0_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts0_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts0.DragEnter
         ' Any dragged data is accepted as a copy. Its format is not checked on entry.
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub lboxGroupsAlerts1_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts1_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts1.DragEnter
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub lboxGroupsAlerts2_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts2_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts2.DragEnter
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub lboxGroupsAlerts3_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts3_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts3.DragEnter
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub lboxGroupsAlerts4_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts4_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts4.DragEnter
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub lboxGroupsAlerts5_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts5_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts5.DragEnter
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub lboxGroupsAlerts6_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts6_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts6.DragEnter
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub lboxGroupsAlerts7_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lboxGroupsAlerts7_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts7.DragEnter
         e.Effect = DragDropEffects.Copy
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class Main_Form
     ''' equal to the dragged string.
     ''' </summary>
     Private Sub lboxGroupsAlerts1_2_3_4_5_6_7_DragDrop(sender As Object, _
-                              e As System.Windows.Forms.DragEventArgs)
+                              e As System.Windows.Forms.DragEventArgs) Handles lboxGroupsAlerts0.DragDrop, lboxGroupsAlerts1.DragDrop, lboxGroupsAlerts2.DragDrop, lboxGroupsAlerts3.DragDrop, lboxGroupsAlerts4.DragDrop, lboxGroupsAlerts5.DragDrop, lboxGroupsAlerts6.DragDrop, lboxGroupsAlerts7.DragDrop
         'Удаление перепечтыемого элемента из начального ListBox.a
         Select Case numGroupAlertsSource
             Case 0
@@ -261,7 +261,7 @@ Partial Public Class Main_Form
         isSelectNewFixedChComm = False
     End Sub
 
-    Private Sub SetNewTypeFixedCC(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SetNewTypeFixedCC(ByVal sender As Object, ByVal e As EventArgs) Handles listboxTypeCC.SelectedIndexChanged
         ' While a channel is being loaded, only the control enabling below runs. The stored type
         ' is not changed.
         If isSelectNewFixedChComm = True Then GoTo met0

@@ -384,11 +384,11 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub fixChanCommWithRele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fixChanCommWithRele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fixChanCommWithRele.Click
         BtnConnect_ChanCommWithRele()
     End Sub
 
-    Private Sub undockChanCommWithRele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub undockChanCommWithRele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles undockChanCommWithRele.Click
         BtnUnlinkReleGraf_Body()
     End Sub
     ''' <summary>
@@ -412,7 +412,7 @@ Partial Public Class Main_Form
 
 #Region "Вкладка Журнал событий."
 
-    Private Sub btnSaveJrnEvnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveJrnEvnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveJrnEvnt.Click
         SaveFileDialog1.FileName = ("ЖурналОКП.rtf")
 
         SaveFileDialog1.Filter = "rtf-файлы (*.rtf)|*.rtf|Все файлы (*.*)|*.*"

@@ -461,7 +461,7 @@ Partial Public Class Main_Form
     '************************************************
     '*   Обработчики событий закладки "Клавиши состояния"
     '************************************************
-    Private Sub tabKey_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tabKey_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabKey.Enter
         Dim SelChan As PrjConstants.typeSelChannel
         Dim j, i1 As Integer
         For j = 1 To 50

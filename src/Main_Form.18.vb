@@ -9,7 +9,7 @@ Partial Public Class Main_Form
     Private Const maxKey As Integer = 256
 
     '***************************************************************************
-    Private Sub tabRele_Enter(sender As Object, e As EventArgs)
+    Private Sub tabRele_Enter(sender As Object, e As EventArgs) Handles tabRele.Enter
         Dim selChann As typeSelChannel
         '+++++++++++++++++++++++++
         Dim i As Integer
@@ -111,7 +111,7 @@ Partial Public Class Main_Form
         Return True
     End Function
     '********************************************************************
-    Private Sub listAddrDevLink_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub listAddrDevLink_SelectedValueChanged(sender As Object, e As EventArgs) Handles listAddrDevLink.SelectedValueChanged
         If listAddrDevLink.SelectedIndex >= 0 Then
             btnUnlinkPOO.Enabled = True
         Else
@@ -119,7 +119,7 @@ Partial Public Class Main_Form
         End If
     End Sub
     '*****************************************************************************************************
-    Private Sub listAddrDevUnlink_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub listAddrDevUnlink_SelectedValueChanged(sender As Object, e As EventArgs) Handles listAddrDevUnlink.SelectedValueChanged
         If listAddrDevUnlink.SelectedIndex >= 0 Then
             btnLinkPOO.Enabled = True
         Else

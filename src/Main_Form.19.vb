@@ -143,7 +143,7 @@ Partial Public Class Main_Form
         isChIndEnabled = False
     End Sub
 
-    Private Sub ContextMenuStripForChsComms_Opened(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ContextMenuStripForChsComms_Opened(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenuStripForChsComms.Opened
         ' Both commands need at least one channel in the selection colour and at least one entry
         ' in the fixed list. Or evaluates both sides, so the 200-channel scan always runs.
         If isAllChnCommFree() = True Or listboxFixedCC.Items.Count < 1 Then

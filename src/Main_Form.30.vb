@@ -13,7 +13,12 @@ Partial Public Class Main_Form
     ''' records the new zone, and shows that zone's indicator channel link for the device whose
     ''' address is in labAddrDevice.
     ''' </summary>
-    Private Sub LabZonaVector2015_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LabZonaVector2015_Click(ByVal sender As Object, ByVal e As EventArgs) Handles zn0Vc2015_.Click, zn1Vc2015_.Click, zn2Vc2015_.Click, zn3Vc2015_.Click, zn4Vc2015_.Click, zn5Vc2015_.Click, zn6Vc2015_.Click, zn7Vc2015_.Click, zn8Vc2015_.Click, zn9Vc2015_.Click, _
+            zn10Vc2015_.Click, zn11Vc2015_.Click, zn12Vc2015_.Click, zn13Vc2015_.Click, zn14Vc2015_.Click, zn15Vc2015_.Click, zn16Vc2015_.Click, zn17Vc2015_.Click, zn18Vc2015_.Click, zn19Vc2015_.Click, _
+            zn20Vc2015_.Click, zn21Vc2015_.Click, zn22Vc2015_.Click, zn23Vc2015_.Click, zn24Vc2015_.Click, zn25Vc2015_.Click, zn26Vc2015_.Click, zn27Vc2015_.Click, zn28Vc2015_.Click, zn29Vc2015_.Click, _
+            zn30Vc2015_.Click, zn31Vc2015_.Click, zn32Vc2015_.Click, zn33Vc2015_.Click, zn34Vc2015_.Click, zn35Vc2015_.Click, zn36Vc2015_.Click, zn37Vc2015_.Click, zn38Vc2015_.Click, zn39Vc2015_.Click, _
+            zn40Vc2015_.Click, zn41Vc2015_.Click, zn42Vc2015_.Click, zn43Vc2015_.Click, zn44Vc2015_.Click, zn45Vc2015_.Click, zn46Vc2015_.Click, zn47Vc2015_.Click, zn48Vc2015_.Click, zn49Vc2015_.Click, _
+            zn50Vc2015_.Click, zn51Vc2015_.Click
         Dim OldColor, curClr As Color
         Dim numMaskDev As String
         Dim numChanInd, iDev As Integer
@@ -106,7 +111,7 @@ Partial Public Class Main_Form
                            TypeDeviceOfNumDevc(adrDev_) + "  Зона " + strZona
     End Sub
 
-    Private Sub TsBtnReadConf_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TsBtnReadConf_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsBtnReadConf.Click, btnReading.Click
         Dim ipos As Integer
         Dim pathN As String = ""
 
@@ -157,6 +162,8 @@ Partial Public Class Main_Form
         If tempOpened = True Then
             ClearAllTabsProgram()
             tempOpened = ReadFileConf(pathRead, False, isUsertConfFile)                          'ф-я чтения 1 - го конфигурационного файла №1 при ее старте
+            'конфигурация прочитана - открываем закладки, панель каналов и запись
+            If tempOpened Then tabCtrl_.Enabled = True : mainAddPanel.Enabled = True : tsBtnWriteConf.Enabled = True
         End If
 
         If tempOpened = False Then  'чтение не удалось.  

@@ -336,4 +336,81 @@ Partial Public Class Main_Form
         If listboxFixedCC.Items.Count > 0 Then listboxFixedCC.SelectedIndex = 0
     End Sub
 
+#Region "Обработчики элементов управления"
+    'Канал индикации CI1..CI200: выбираем его текущим и показываем его прибор и зону
+    Private Sub CI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _
+            CI1.Click, CI2.Click, CI3.Click, CI4.Click, CI5.Click, CI6.Click, CI7.Click, CI8.Click, CI9.Click, CI10.Click, _
+            CI11.Click, CI12.Click, CI13.Click, CI14.Click, CI15.Click, CI16.Click, CI17.Click, CI18.Click, CI19.Click, CI20.Click, _
+            CI21.Click, CI22.Click, CI23.Click, CI24.Click, CI25.Click, CI26.Click, CI27.Click, CI28.Click, CI29.Click, CI30.Click, _
+            CI31.Click, CI32.Click, CI33.Click, CI34.Click, CI35.Click, CI36.Click, CI37.Click, CI38.Click, CI39.Click, CI40.Click, _
+            CI41.Click, CI42.Click, CI43.Click, CI44.Click, CI45.Click, CI46.Click, CI47.Click, CI48.Click, CI49.Click, CI50.Click, _
+            CI51.Click, CI52.Click, CI53.Click, CI54.Click, CI55.Click, CI56.Click, CI57.Click, CI58.Click, CI59.Click, CI60.Click, _
+            CI61.Click, CI62.Click, CI63.Click, CI64.Click, CI65.Click, CI66.Click, CI67.Click, CI68.Click, CI69.Click, CI70.Click, _
+            CI71.Click, CI72.Click, CI73.Click, CI74.Click, CI75.Click, CI76.Click, CI77.Click, CI78.Click, CI79.Click, CI80.Click, _
+            CI81.Click, CI82.Click, CI83.Click, CI84.Click, CI85.Click, CI86.Click, CI87.Click, CI88.Click, CI89.Click, CI90.Click, _
+            CI91.Click, CI92.Click, CI93.Click, CI94.Click, CI95.Click, CI96.Click, CI97.Click, CI98.Click, CI99.Click, CI100.Click, _
+            CI101.Click, CI102.Click, CI103.Click, CI104.Click, CI105.Click, CI106.Click, CI107.Click, CI108.Click, CI109.Click, CI110.Click, _
+            CI111.Click, CI112.Click, CI113.Click, CI114.Click, CI115.Click, CI116.Click, CI117.Click, CI118.Click, CI119.Click, CI120.Click, _
+            CI121.Click, CI122.Click, CI123.Click, CI124.Click, CI125.Click, CI126.Click, CI127.Click, CI128.Click, CI129.Click, CI130.Click, _
+            CI131.Click, CI132.Click, CI133.Click, CI134.Click, CI135.Click, CI136.Click, CI137.Click, CI138.Click, CI139.Click, CI140.Click, _
+            CI141.Click, CI142.Click, CI143.Click, CI144.Click, CI145.Click, CI146.Click, CI147.Click, CI148.Click, CI149.Click, CI150.Click, _
+            CI151.Click, CI152.Click, CI153.Click, CI154.Click, CI155.Click, CI156.Click, CI157.Click, CI158.Click, CI159.Click, CI160.Click, _
+            CI161.Click, CI162.Click, CI163.Click, CI164.Click, CI165.Click, CI166.Click, CI167.Click, CI168.Click, CI169.Click, CI170.Click, _
+            CI171.Click, CI172.Click, CI173.Click, CI174.Click, CI175.Click, CI176.Click, CI177.Click, CI178.Click, CI179.Click, CI180.Click, _
+            CI181.Click, CI182.Click, CI183.Click, CI184.Click, CI185.Click, CI186.Click, CI187.Click, CI188.Click, CI189.Click, CI190.Click, _
+            CI191.Click, CI192.Click, CI193.Click, CI194.Click, CI195.Click, CI196.Click, CI197.Click, CI198.Click, CI199.Click, CI200.Click
+        ShowNewSelChanIndic(CInt(Mid(CType(sender, Button).Name, 3)))
+        PressChanIndic_BodyProc()
+    End Sub
+
+    Private Sub ListAdrTypDevMask_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles listAdrTypDevMask.SelectedIndexChanged
+        ShowChangeListDevices_SelectedIndexChanged_Body()
+    End Sub
+
+    'Запись конфигурации в прибор: изменения каналов коммутации сперва переносим в конфигурацию
+    Private Sub TsBtnWriteConf_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsBtnWriteConf.Click, btnRecording.Click
+        TransfFromTempArrToConfigDateDevice()
+        WriteConfNewDev(False)
+    End Sub
+
+    'Смена закладки: после закладки каналов коммутации её изменения переносим в конфигурацию
+    Private Sub TabCtrl_Selecting(ByVal sender As Object, ByVal e As TabControlCancelEventArgs) Handles tabCtrl_.Selecting
+        If e.TabPage Is tabRele Then
+            tabRele.Tag = False
+        ElseIf tabRele.Tag = False Then
+            TransfFromTempArrToConfigDateDevice()
+        End If
+    End Sub
+
+    'Установка времени прибора: служебный файл SET-TIME.TXT с текущим временем в корне прибора
+    Private Sub SetTimeDevice_Click(ByVal sender As Object, ByVal e As EventArgs) Handles setTimeDevice.Click
+        Dim root As String = ""
+        Dim timeDevice As String = Format(Now, "dd.MM.yyyy HH:mm:ss")
+        If WriteNewFile(root, "SET-TIME.TXT", "", False) <> 0 Then Exit Sub
+        File.WriteAllText(root & "SET-TIME.TXT", timeDevice, System.Text.Encoding.GetEncoding(1251))
+        lbTimeDevice.Text = timeDevice
+    End Sub
+
+    'Выбор ПОО: показываем привязанные и не привязанные к нему приборы
+    Private Sub ListAddrPOOFLink_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles listAddrPOOFLink.SelectedIndexChanged
+        If listAddrPOOFLink.SelectedIndex < 0 Then Exit Sub
+        ShowDevsLinckNotLinkPOO(GetMaskaPOO_OfIndex(listAddrPOOFLink.SelectedIndex))
+    End Sub
+
+    'Привязать / Отвязать: ставим / снимаем бит выбранного прибора в маске выбранного ПОО
+    Private Sub BtnLinkPOO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLinkPOO.Click, btnUnlinkPOO.Click
+        Dim isLink As Boolean = sender Is btnLinkPOO
+        Dim listDev As ListBox = If(isLink, listAddrDevUnlink, listAddrDevLink)
+        Dim indxPOO As Integer = listAddrPOOFLink.SelectedIndex
+        If indxPOO < 0 Or listDev.SelectedIndex < 0 Then Exit Sub
+        Dim strPOO As String = listAddrPOOFLink.Items(indxPOO).ToString
+        Dim numPOO As Integer = CInt(Mid(Trim(strPOO), 1, 2))
+        With configDateDevice.sectionConctDevice(numPOO - 1)
+            .maskForPOO = ChangeMaskKey(CInt(Mid(Trim(listDev.SelectedItem.ToString), 1, 2)), .maskForPOO.PadLeft(lenMaskConnectDevs, "0"c), isLink)
+            listAddrPOOFLink.Items(indxPOO) = Mid(strPOO, 1, InStrRev(strPOO, ",")) & " " & .maskForPOO
+            ShowDevsLinckNotLinkPOO(.maskForPOO)
+        End With
+    End Sub
+#End Region
+
 End Class

@@ -171,7 +171,7 @@ Partial Public Class Main_Form
         Next j
     End Sub
 
-    Private Sub ShowLinkChIndWithDevZone_Click(sender As Object, e As EventArgs)
+    Private Sub ShowLinkChIndWithDevZone_Click(sender As Object, e As EventArgs) Handles showLinkChIndWithDevZone.Click
         'Вправо ->
         '"Нажали кнопку показа связи канала индикации с блоком и выводим номер зоны прибора , соответствующий выбранному каналу индикации.
         '---------------
@@ -298,7 +298,7 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub ShowLinkDevZoneWithChInd_Click(sender As Object, e As EventArgs)
+    Private Sub ShowLinkDevZoneWithChInd_Click(sender As Object, e As EventArgs) Handles showLinkDevZoneWithChInd.Click
         'влево
         ShowLinkDevZoneWithChInd_Body()
     End Sub
@@ -376,7 +376,7 @@ Partial Public Class Main_Form
         End If
     End Sub
 
-    Private Sub ListKey_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ListKey_SelectedIndexChanged(sender As Object, e As EventArgs) Handles listKey.SelectedIndexChanged
         'Оформляет панель каналов индикации при выборе ключа
         Dim strSelKey As String                 'строка выбранного ключа из списка ключей
 
@@ -497,12 +497,12 @@ Partial Public Class Main_Form
         listKey.SelectedItem = listKey.Items(listKey.Items.Count - 1) 'установим последний ключ
 
     End Sub
-    Private Sub BtnCodePortal_Click(sender As Object, e As EventArgs)
+    Private Sub BtnCodePortal_Click(sender As Object, e As EventArgs) Handles btnCodePortal.Click, btnAddKeys.Click
         'Считать код портала и записать в ключ
         BtnAddKeyBody()
     End Sub
 
-    Private Sub BtnReadKey_Click(sender As Object, e As EventArgs)
+    Private Sub BtnReadKey_Click(sender As Object, e As EventArgs) Handles Button250.Click
         'временный тестовый процесс для замены считывания ключа
         btnCodePortal.Enabled = False
 
@@ -511,10 +511,10 @@ Partial Public Class Main_Form
         Return
     End Sub
 
-    Private Sub BtnCancelInputKey_Click(sender As Object, e As EventArgs)
+    Private Sub BtnCancelInputKey_Click(sender As Object, e As EventArgs) Handles Button256.Click
         btnCodePortal.Enabled = True            'выкл.процесса ввода кода ключа
     End Sub
-    Private Sub ExitPRO_Click(sender As Object, e As EventArgs)
+    Private Sub ExitPRO_Click(sender As Object, e As EventArgs) Handles exitPRO.Click
         End
 
     End Sub
@@ -580,7 +580,7 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub BtnDelKey_Click(sender As Object, e As EventArgs)
+    Private Sub BtnDelKey_Click(sender As Object, e As EventArgs) Handles btnDelKey.Click
         BtnDelKey_Body()
     End Sub
 
