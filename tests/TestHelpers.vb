@@ -19,6 +19,24 @@ Module TestHelpers
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
     End Function
 
+    ' Форма с прочитанной конфигурацией, как её показывает Main_Load (без его диалогов).
+    Function LoadedForm() As conf_Mitavik_KP.Main_Form
+        Dim form As New conf_Mitavik_KP.Main_Form()
+        form.CreateControl()
+        form.tabCtrl_.Enabled = True
+        form.tabRele.Tag = True
+        Dim handle = form.tabCtrl_.Handle
+        CallForm(form, "ReadFileConf", DataFile("SAVE.TXT"), False, False)
+        form.TransGeneralZonToNumZon()
+        form.ShowAllParmsConf()
+        Return form
+    End Function
+
+    ' Событие, как его поднимает сам элемент управления (OnClick, OnMouseDown ...).
+    Sub Raise(ByVal ctrl As Object, ByVal onEvent As String, ByVal e As EventArgs)
+        ctrl.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, New Object() {e})
+    End Sub
+
     ' Пишет configDateDevice так, как это делает программа (WriteConfigToStream), в файл path.
     Sub WriteConfig(ByVal form As Object, ByVal path As String)
         Using sw As New StreamWriter(path, False, System.Text.Encoding.GetEncoding(1251))

@@ -1,0 +1,81 @@
+Imports Xunit
+Imports conf_Mitavik_KP
+
+' Работы формы, запущенные через их элементы управления.
+Public Class HandlerTests
+    Private Shared Function SelectDevice(ByVal form As Main_Form, ByVal adr As String) As Integer
+        For i As Integer = 0 To form.listAdrTypDevMask.Items.Count - 1
+            If form.listAdrTypDevMask.Items(i).ToString.StartsWith(adr) Then form.listAdrTypDevMask.SelectedIndex = i
+        Next
+        Return form.listAdrTypDevMask.SelectedIndex
+    End Function
+
+    <Fact>
+    Public Sub DeviceChosen_ShowsItsZonesAndTheirChannels()
+        Using form = LoadedForm()
+            SelectDevice(form, "20")
+            Assert.StartsWith("20, ", form.labAddrDevice.Text)
+            Assert.True(form.ToolStripMenuItemDel.Enabled)
+            Dim zoneLink As Integer() = FieldOf(form, "zoneLinkChnInd")
+            Assert.Equal(3, zoneLink(1))
+            Assert.Equal(4, zoneLink(2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChannelClicked_BecomesCurrentAndShowsItsDeviceAndZone()
+        Using form = LoadedForm()
+            Raise(form.CI2, "OnClick", EventArgs.Empty)
+            Assert.Equal(2, channelCurrent.channelNum)
+            Assert.StartsWith("12, ", form.listAdrTypDevMask.SelectedItem.ToString)
+            Assert.Equal("4", form.curNumZone.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZoneClicked_ShowsItsChannel()
+        Using form = LoadedForm()
+            SelectDevice(form, "20")
+            Raise(form.zn2Vc2015_, "OnClick", EventArgs.Empty)
+            Assert.Equal("2", form.curNumZone.Text)
+            Assert.True(form.showLinkDevZoneWithChInd.Enabled)
+            Assert.EndsWith("Канал инд. 4", form.totalForDev.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KeyChosen_MarksItsChannels()
+        Using form = LoadedForm()
+            form.listKey.SelectedIndex = 0
+            Dim linked As Boolean() = FieldOf(form, "ISChnIndLinkKeys")
+            Assert.True(linked(3))
+            Assert.False(linked(4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OutputUnit_LinkAndUnlinkDevice()
+        Using form = LoadedForm()
+            form.listAddrPOOFLink.SelectedIndex = 0
+            Assert.Contains("01, Основная панель", form.listAddrDevLink.Items.Cast(Of Object).Select(Function(x) x.ToString))
+            form.listAddrDevUnlink.SelectedIndex = form.listAddrDevUnlink.FindString("07")
+            Raise(form.btnLinkPOO, "OnClick", EventArgs.Empty)
+            Assert.Equal("000000005F", configDateDevice.sectionConctDevice(4).maskForPOO)
+            Assert.NotEqual(-1, form.listAddrDevLink.FindString("07"))
+            form.listAddrDevLink.SelectedIndex = form.listAddrDevLink.FindString("01")
+            Raise(form.btnUnlinkPOO, "OnClick", EventArgs.Empty)
+            Assert.Equal("000000005E", configDateDevice.sectionConctDevice(4).maskForPOO)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RelayEdits_ReachTheConfigurationWhenTheTabIsLeft()
+        Using form = LoadedForm()
+            form.tabCtrl_.SelectedTab = form.tabRele
+            form.listboxFixedCC.SelectedIndex = form.listboxFixedCC.FindStringExact("7,1")
+            form.npdDelayOperationCC.Value = 7
+            form.tabCtrl_.SelectedTab = form.tabCtrlConf
+            Assert.Equal(7, configDateDevice.sectionChCommut(0).delayTripCC)
+        End Using
+    End Sub
+End Class
