@@ -108,12 +108,12 @@ Module PrjConstants
         Public keyID As String
     End Structure
     Public typeEditKey_ As typeEditKey
-    Public fileTMCode As Object = "TM-code.txt"
+    Public fileTMCode As Object = "TM-CODE.TXT"
     ''' <summary>
-    ''' This is the volume label getPathToDeviceVSPKGSM searches for. Renaming the panel's volume
-    ''' stops the automatic search from finding it.
+    ''' This is the volume label getPathToDeviceVSPKGSM searches for, from the setting seekingLabel
+    ''' ("PANEL" by default). Renaming the panel's volume stops the automatic search from finding it.
     ''' </summary>
-    Public seekingLabel As String = "PANEL" 'METKA_GLOBAL_ALGH
+    Public seekingLabel As String = My.Settings.seekingLabel 'METKA_GLOBAL_ALGH
 
     Public configDateDevice As configDataType
 
@@ -170,7 +170,8 @@ Module PrjConstants
             ' IsReady is checked first with AndAlso because reading VolumeLabel of a drive that is
             ' not ready throws. The label comparison is exact and case-sensitive.
             If oneDisk.IsReady AndAlso oneDisk.VolumeLabel = seekingLabel Then
-                driveSeek = disks(i)
+                ' Под Mono корень диска - путь монтирования без разделителя в конце: добавляем его.
+                driveSeek = disks(i).TrimEnd(System.IO.Path.DirectorySeparatorChar) & System.IO.Path.DirectorySeparatorChar
                 Return driveSeek
             End If
         Next

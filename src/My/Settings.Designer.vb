@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        '''<summary>Метка (под Mono - путь монтирования) диска прибора, которую ищет getPathToDeviceVSPKGSM.</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("PANEL")> _
+        Public ReadOnly Property seekingLabel() As String
+            Get
+                Return CType(Me("seekingLabel"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

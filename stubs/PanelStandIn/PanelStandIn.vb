@@ -1,4 +1,4 @@
-' PanelStandIn: a stand-in for the alarm panel's removable drive (VETTA-2020), for running and
+' PanelStandIn: a stand-in for the alarm panel's removable drive, for running and
 ' testing the configurator without the device. It watches the panel's root folder by polling and
 ' answers the request files the way the panel does:
 '   GET-INF.TXT  -> publishes the stored configuration as CFG\SAVE.TXT, removes GET-INF.TXT
@@ -119,10 +119,10 @@ Module Program
         StoredConfig = data
         Say("SET-INF: configuration accepted (" & data.Length & " bytes), restarting")
         If File.Exists(SavePath) Then File.Delete(SavePath)
+        File.Delete(setInf)
         Thread.Sleep(2000)
         File.WriteAllBytes(SavePath, StoredConfig)
-        File.Delete(setInf)
-        Say("SET-INF: restarted, CFG/SAVE.TXT written, SET-INF.TXT removed")
+        Say("SET-INF: restarted, SET-INF.TXT removed, CFG/SAVE.TXT written")
     End Sub
 
     Function IsConfiguration(text As String) As Boolean
