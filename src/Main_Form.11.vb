@@ -101,7 +101,7 @@ Partial Public Class Main_Form
                         If zoneStr = "z*" Or zoneStr = zoneTotalStr Then
                             ' A collective zone has no number of its own. It is derived from the
                             ' connected device's type, subtype and the channel index.
-                            zoneInt = GetNumGeneralizedZone(configDateDevice.sectionConctDevice(indexDevice).typeDev, configDateDevice.sectionConctDevice(indexDevice).subTypeDev, i)
+                            zoneInt = GetNumGeneralizedZone(configDateDevice.sectionConctDevice(indexDevice - 1).typeDev, configDateDevice.sectionConctDevice(indexDevice - 1).subTypeDev, i)
                         Else
                             ' For a zone such as "Z12" the number is 12.
                             zoneInt = CInt(Mid(configDateDevice.sectionChInd(i).adrZone, 2))

@@ -113,9 +113,9 @@ Partial Public Class Main_Form
             configDateDevice.sectionHighwayRS485.encryption = 0
         End If
 
-        ' maxLenTrans is 1 when the 50 ms wait is chosen and 0 otherwise. These values are written
-        ' only into configDateDevice.sectionHighwayRS485.
-        If (rbWait50ms.Checked = True) Then
+        ' maxLenTrans is 1 when the 200 ms wait is chosen and 0 for 50 ms, as FeelNLineCryptWait
+        ' reads it. These values are written only into configDateDevice.sectionHighwayRS485.
+        If (rbWait200ms.Checked = True) Then
             configDateDevice.sectionHighwayRS485.maxLenTrans = 1
         Else
             configDateDevice.sectionHighwayRS485.maxLenTrans = 0
@@ -144,7 +144,7 @@ Partial Public Class Main_Form
             CI111.MouseDown, CI112.MouseDown, CI113.MouseDown, CI114.MouseDown, CI115.MouseDown, CI116.MouseDown, CI117.MouseDown, CI118.MouseDown, CI119.MouseDown, CI120.MouseDown, _
             CI121.MouseDown, CI122.MouseDown, CI123.MouseDown, CI124.MouseDown, CI125.MouseDown, CI126.MouseDown, CI127.MouseDown, CI128.MouseDown, CI129.MouseDown, CI130.MouseDown, _
             CI131.MouseDown, CI132.MouseDown, CI133.MouseDown, CI134.MouseDown, CI135.MouseDown, CI136.MouseDown, CI137.MouseDown, CI138.MouseDown, CI139.MouseDown, CI140.MouseDown, _
-            CI141.MouseDown, CI142.MouseDown, CI151.MouseDown, CI152.MouseDown, CI153.MouseDown, CI154.MouseDown, CI155.MouseDown, CI156.MouseDown, CI157.MouseDown, CI158.MouseDown, _
+            CI141.MouseDown, CI142.MouseDown, CI143.MouseDown, CI144.MouseDown, CI145.MouseDown, CI146.MouseDown, CI147.MouseDown, CI148.MouseDown, CI149.MouseDown, CI150.MouseDown, CI151.MouseDown, CI152.MouseDown, CI153.MouseDown, CI154.MouseDown, CI155.MouseDown, CI156.MouseDown, CI157.MouseDown, CI158.MouseDown, _
             CI159.MouseDown, CI160.MouseDown, CI161.MouseDown, CI162.MouseDown, CI163.MouseDown, CI164.MouseDown, CI165.MouseDown, CI166.MouseDown, CI167.MouseDown, CI168.MouseDown, _
             CI169.MouseDown, CI170.MouseDown, CI171.MouseDown, CI172.MouseDown, CI173.MouseDown, CI174.MouseDown, CI175.MouseDown, CI176.MouseDown, CI177.MouseDown, CI178.MouseDown, _
             CI179.MouseDown, CI180.MouseDown, CI181.MouseDown, CI182.MouseDown, CI183.MouseDown, CI184.MouseDown, CI185.MouseDown, CI186.MouseDown, CI187.MouseDown, CI188.MouseDown, _
@@ -328,10 +328,10 @@ Partial Public Class Main_Form
 
         ' A generalized zone ("Z*" or "z*") has no number of its own. It is resolved from the
         ' device type, the subtype and the zero-based channel index, so channel 5 passes 4.
-        ' numRemoteService is used directly as the index into sectionConctDevice.
+        ' Device number N lives at index N-1 of sectionConctDevice.
         If infZone = "z*" Or infZone = zoneTotalStr Then
-            infZone = "Z" & GetNumGeneralizedZone(configDateDevice.sectionConctDevice(numRemoteService).typeDev, _
-                                                  configDateDevice.sectionConctDevice(numRemoteService).subTypeDev, _
+            infZone = "Z" & GetNumGeneralizedZone(configDateDevice.sectionConctDevice(numRemoteService - 1).typeDev, _
+                                                  configDateDevice.sectionConctDevice(numRemoteService - 1).subTypeDev, _
                                                   channelCurrent.channelNum - 1)
         End If
 

@@ -248,7 +248,12 @@ Partial Public Class Main_Form
       CI_93_.Click, CI_94_.Click, CI_95_.Click, CI_96_.Click, CI_97_.Click, CI_98_.Click, CI_99_.Click, _
      CI_100_.Click, _
       CI_101_.Click, CI_102_.Click, CI_103_.Click, CI_104_.Click, CI_105_.Click, CI_106_.Click, CI_107_.Click, _
-      CI_108_.Click, CI_109_.Click, CI_110_.Click, CI_111_.Click, CI_112_.Click, CI_113_.Click, _
+      CI_108_.Click, CI_109_.Click, CI_110_.Click, CI_111_.Click, CI_112_.Click, CI_113_.Click, CI_114_.Click, CI_115_.Click, CI_116_.Click, CI_117_.Click, _
+      CI_118_.Click, CI_119_.Click, CI_120_.Click, CI_121_.Click, CI_122_.Click, CI_123_.Click, CI_124_.Click, _
+      CI_125_.Click, CI_126_.Click, CI_127_.Click, CI_128_.Click, CI_129_.Click, CI_130_.Click, CI_131_.Click, _
+      CI_132_.Click, CI_133_.Click, CI_134_.Click, CI_135_.Click, CI_136_.Click, CI_137_.Click, CI_138_.Click, _
+      CI_139_.Click, CI_140_.Click, CI_141_.Click, CI_142_.Click, CI_143_.Click, CI_144_.Click, CI_145_.Click, _
+      CI_146_.Click, CI_147_.Click, CI_148_.Click, CI_149_.Click, CI_150_.Click, _
       CI_151_.Click, CI_152_.Click, CI_153_.Click, CI_154_.Click, CI_155_.Click, CI_156_.Click, _
       CI_157_.Click, CI_158_.Click, CI_159_.Click, CI_160_.Click, CI_161_.Click, CI_162_.Click, CI_163_.Click, _
       CI_164_.Click, CI_165_.Click, CI_166_.Click, CI_167_.Click, CI_168_.Click, CI_169_.Click, CI_170_.Click, _

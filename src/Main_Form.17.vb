@@ -122,7 +122,7 @@ Partial Public Class Main_Form
 
                 maskTM = ""
                 For ii3 = 0 To 9
-                    maskTM = CStr(ToInt32(CStr(configDateDevice.sectionConctDevice(i3).maskForPOO(9 - ii3)), 16) And ToInt32(CStr(number2(ii3)), 16)) & maskTM
+                    maskTM = Hex(ToInt32(CStr(configDateDevice.sectionConctDevice(i3).maskForPOO(9 - ii3)), 16) And ToInt32(CStr(number2(ii3)), 16)) & maskTM
                 Next
                 configDateDevice.sectionConctDevice(i3).maskForPOO = maskTM
             End If
