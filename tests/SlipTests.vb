@@ -1,15 +1,10 @@
 Imports System.Drawing
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 Imports conf_Mitavik_KP
 
 ' Тесты описок в Main_Form (issue 5): по одному на описку.
 Public Class SlipTests
-    Private Shared Sub Raise(ByVal ctl As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
-    End Sub
-
     <Fact>
     Public Sub CheckReadingConf_PooMask_StaysHex()
         Using form As New Main_Form()
