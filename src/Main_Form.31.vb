@@ -312,7 +312,6 @@ Partial Public Class Main_Form
     ''' </summary>
     Private Sub ShowChanelsComm()
         listboxFixedCC.Items.Clear()
-        listboxFreeCC.Items.Clear()
         For nR As Integer = 0 To maxCountRM_MJ - 1
             For i As Integer = 0 To maxRelayNumber - 1
                 If arrRelayModul_SwitchChans(nR, i).numRelayModul = -1 Then Continue For
