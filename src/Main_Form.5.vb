@@ -611,6 +611,7 @@ Partial Public Class Main_Form
         '
         'tabCtrl_
         '
+        Me.tabCtrl_.Size = New System.Drawing.Size(1266, 623)
         Me.tabCtrl_.Controls.Add(Me.tabCtrlConf)
         Me.tabCtrl_.Controls.Add(Me.tabKey)
         Me.tabCtrl_.Controls.Add(Me.tabGroupsAlerts)
@@ -624,7 +625,6 @@ Partial Public Class Main_Form
         Me.tabCtrl_.Location = New System.Drawing.Point(3, 57)
         Me.tabCtrl_.Name = "tabCtrl_"
         Me.tabCtrl_.SelectedIndex = 0
-        Me.tabCtrl_.Size = New System.Drawing.Size(1266, 623)
         Me.tabCtrl_.TabIndex = 119
         '
         'tabGroupsAlerts

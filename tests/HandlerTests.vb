@@ -78,4 +78,14 @@ Public Class HandlerTests
             Assert.Equal(7, configDateDevice.sectionChCommut(0).delayTripCC)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub KeysAndOutputUnitControls_LieInsideTheirTabPages()
+        Using form As New Main_Form()
+            form.CreateControl()
+            For Each ctrl As System.Windows.Forms.Control In New System.Windows.Forms.Control() {form.btnAddKeys, form.listAddrDevUnlink}
+                Assert.True(ctrl.Parent.ClientRectangle.Contains(ctrl.Bounds), ctrl.Name & " " & ctrl.Bounds.ToString)
+            Next
+        End Using
+    End Sub
 End Class
