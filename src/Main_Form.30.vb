@@ -369,30 +369,12 @@ Partial Public Class Main_Form
     End Function
 
     ''' <summary>
-    ''' Hides all 18 zone buttons first, then shows the first N of them. Only N of 1, 3, 4, 9, 16
-    ''' and 18 show anything. 0 and any other value leave every button hidden.
+    ''' Hides all 52 zone buttons first, then shows the first N of them. Only N of 1, 3, 4, 9, 16,
+    ''' 18 and maxNumZone show anything. 0 and any other value leave every button hidden.
     ''' </summary>
     Public Sub EndableZonDevNew(numZonDev As Integer)
 
-        'Вектор-16
-        zn0Vc2015_.Visible = False
-        zn1Vc2015_.Visible = False
-        zn2Vc2015_.Visible = False
-        zn3Vc2015_.Visible = False
-        zn4Vc2015_.Visible = False
-        zn5Vc2015_.Visible = False
-        zn6Vc2015_.Visible = False
-        zn7Vc2015_.Visible = False
-        zn8Vc2015_.Visible = False
-        zn9Vc2015_.Visible = False
-        zn10Vc2015_.Visible = False
-        zn11Vc2015_.Visible = False
-        zn12Vc2015_.Visible = False
-        zn13Vc2015_.Visible = False
-        zn14Vc2015_.Visible = False
-        zn15Vc2015_.Visible = False
-        zn16Vc2015_.Visible = False
-        zn17Vc2015_.Visible = False
+        ClearZones()
 
         Select Case numZonDev
 
@@ -460,6 +442,9 @@ Partial Public Class Main_Form
                 zn15Vc2015_.Visible = True
                 zn16Vc2015_.Visible = True
                 zn17Vc2015_.Visible = True
+
+            Case maxNumZone    ' - ВС-ПК 2015, ВЕКТОР-116 (52 зоны)
+                For j As Integer = 0 To maxNumZone - 1 : panelZones.Controls("zn" & j & "Vc2015_").Visible = True : Next
         End Select
 
     End Sub

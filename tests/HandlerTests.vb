@@ -19,6 +19,10 @@ Public Class HandlerTests
             Dim zoneLink As Integer() = FieldOf(form, "zoneLinkChnInd")
             Assert.Equal(3, zoneLink(1))
             Assert.Equal(4, zoneLink(2))
+            Assert.True(form.zn0Vc2015_.Visible AndAlso form.zn51Vc2015_.Visible)
+            SelectDevice(form, "12")
+            Assert.True(form.zn3Vc2015_.Visible)
+            Assert.False(form.zn4Vc2015_.Visible OrElse form.zn51Vc2015_.Visible)
         End Using
     End Sub
 
@@ -81,8 +85,8 @@ Public Class HandlerTests
 
     <Fact>
     Public Sub KeysAndOutputUnitControls_LieInsideTheirTabPages()
-        Using form As New Main_Form()
-            form.CreateControl()
+        Using form As New FormWithoutLoad()
+            form.Show()
             For Each ctrl As System.Windows.Forms.Control In New System.Windows.Forms.Control() {form.btnAddKeys, form.listAddrDevUnlink}
                 Assert.True(ctrl.Parent.ClientRectangle.Contains(ctrl.Bounds), ctrl.Name & " " & ctrl.Bounds.ToString)
             Next

@@ -7,12 +7,16 @@ Imports Xunit
 ' Общие средства тестов: вызов закрытых членов формы и путь к данным тестов.
 Module TestHelpers
     Function CallForm(ByVal form As Object, ByVal name As String, ParamArray args() As Object) As Object
-        Dim m As MethodInfo = form.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Dim m As MethodInfo = FormType(form).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
         Return m.Invoke(form, args)
     End Function
 
     Function FieldOf(ByVal form As Object, ByVal name As String) As Object
-        Return form.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(form)
+        Return FormType(form).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(form)
+    End Function
+
+    Private Function FormType(ByVal form As Object) As Type
+        Return If(TypeOf form Is conf_Mitavik_KP.Main_Form, GetType(conf_Mitavik_KP.Main_Form), form.GetType())
     End Function
 
     Function DataFile(ByVal name As String) As String
@@ -21,8 +25,8 @@ Module TestHelpers
 
     ' Форма с прочитанной конфигурацией, как её показывает Main_Load (без его диалогов).
     Function LoadedForm() As conf_Mitavik_KP.Main_Form
-        Dim form As New conf_Mitavik_KP.Main_Form()
-        form.CreateControl()
+        Dim form As New FormWithoutLoad()
+        form.Show()
         form.tabCtrl_.Enabled = True
         form.tabRele.Tag = True
         Dim handle = form.tabCtrl_.Handle
@@ -44,3 +48,10 @@ Module TestHelpers
         End Using
     End Sub
 End Module
+
+' Main_Form, показанная без события Load: Main_Load с его диалогами не вызывается.
+Public Class FormWithoutLoad
+    Inherits conf_Mitavik_KP.Main_Form
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+    End Sub
+End Class
