@@ -100,6 +100,10 @@ Partial Public Class Main_Form
     Private Sub listboxFixedCC_MouseDown(ByVal sender As Object, _
                                     ByVal e As System.Windows.Forms.MouseEventArgs) Handles listboxFixedCC.MouseDown
 
+        ' Mono selects the item on mouse-down but raises SelectedIndexChanged on mouse-up, which the
+        ' drag swallows: the item under the mouse is selected anew, so its parameters are shown.
+        Dim indexUnderMouse As Integer = listboxFixedCC.IndexFromPoint(e.Location)
+        If indexUnderMouse <> ListBox.NoMatches Then listboxFixedCC.ClearSelected() : listboxFixedCC.SelectedIndex = indexUnderMouse
         Dim tempNumSelectIndx As Integer = listboxFixedCC.SelectedIndex
         numAttribtChanComm = 2
         If listboxFixedCC.SelectedItem Is Nothing = False Then
@@ -174,7 +178,7 @@ Partial Public Class Main_Form
                 listboxFixedCC.Items.Add(e.Data.GetData("System.String"))
                 ' Selecting the new entry raises SelectedIndexChanged, which loads its parameters
                 ' into the controls.
-                listboxFixedCC.SetSelected(listboxFixedCC.Items.Count - 1, True)
+                listboxFixedCC.SetSelected(listboxFixedCC.Items.IndexOf(tempStr), True)
                 listboxTypeCC.Enabled = True
         End Select
         'Поиск/установка нового значения параметров реле-ключей

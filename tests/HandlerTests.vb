@@ -92,4 +92,20 @@ Public Class HandlerTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RelayDroppedIntoFixedList_IsSelectedAndTakesTheType()
+        Using form = LoadedForm()
+            form.tabCtrl_.SelectedTab = form.tabRele
+            GetType(Main_Form).GetField("numAttribtChanComm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(form, 1)
+            Raise(form.listboxFixedCC, "OnDragDrop", New System.Windows.Forms.DragEventArgs(New System.Windows.Forms.DataObject("7,3"), 0, 0, 0,
+                  System.Windows.Forms.DragDropEffects.Copy, System.Windows.Forms.DragDropEffects.Copy))
+            Assert.Equal("7,3", form.listboxFixedCC.SelectedItem)
+            form.listboxTypeCC.SelectedIndex = 4
+            form.tabCtrl_.SelectedTab = form.tabCtrlConf
+            Dim relays = configDateDevice.sectionChCommut.Where(Function(c) c.numRelayModul > 0).ToDictionary(Function(c) c.numRelayModul & "," & c.numRelayInRelayModul, Function(c) c.codeTypeCC)
+            Assert.Equal(4, relays("7,3"))
+            Assert.Equal(6, relays("8,2"))
+        End Using
+    End Sub
 End Class
