@@ -163,7 +163,7 @@ Public Class Keys
         okEditKey.Enabled = True
         cancelEditKey.Enabled = True
 
-        ' The new row is appended last, which isKeyUse relies on when it leaves out the last row.
+        ' The new row is appended last and made current; isKeyUse leaves the current row out.
         ' The twelve zeros are a placeholder of the required length, and BeginEdit(True) selects
         ' it so typing replaces it.
         keysZone.Rows.Add()
@@ -494,12 +494,12 @@ Public Class Keys
     Private Function isKeyUse(inputIDKey As String) As Boolean
         Dim NumKey As Integer = 0
         Dim icL As Integer
-        ' The last row is skipped because new keys are appended there and would match themselves;
+        ' The current row, whose code is being checked, is skipped so it does not match itself;
         ' with fewer than two rows nothing is compared.
         If keysZone.RowCount >= 2 Then
             NumKey = 0
-            For icL = 0 To keysZone.RowCount - 1 - 1
-                If inputIDKey = keysZone.Item(5, icL).Value Then
+            For icL = 0 To keysZone.RowCount - 1
+                If icL <> keysZone.CurrentRow.Index AndAlso inputIDKey = keysZone.Item(5, icL).Value Then
                     NumKey = 1
                     Return True
                 End If
@@ -635,6 +635,8 @@ Public Class Keys
                 idKeyCodePortal.Text = vKeyPortal
             End If
         End If
+        ' The key is accepted: an earlier refusal's mark (Tag -1) no longer applies.
+        Me.Tag = Nothing
         ' Устанавливаем новое состояние кнопок
         setNewStateBtns()
         ' Buttons are already reset at this point, so the exit for an empty device batch below

@@ -106,6 +106,26 @@ Public Class PanelTests
     End Sub
 
     <Fact>
+    Public Sub KeysReadAtTheReader_AfterATypedKey_AreAccepted()
+        Using form = LoadedForm(), keys As New Keys()
+            keys.Show()
+            AddTypedKey(keys, "C1C2C3C4C5C6")
+            Raise(keys.newKey, "OnClick", EventArgs.Empty)
+            Dim toRead As New Queue(Of String)({"0000000000C1", "0000000000C2"})
+            ' Ключ подносится к считывателю, когда окно ожидания открыто и прежний ключ уже в таблице.
+            Messages(Sub() Raise(keys.inputViaDevice, "OnClick", EventArgs.Empty),
+                     Sub()
+                         Dim wait = System.Windows.Forms.Application.OpenForms.OfType(Of WaitReadKeyOfDeviceCycle)().FirstOrDefault()
+                         If wait Is Nothing OrElse keys.keysZone.RowCount <> 3 - toRead.Count Then Return
+                         If toRead.Count > 0 Then panel.StandIn.StandardInput.WriteLine(toRead.Dequeue()) Else wait.btnCancelReadKeyCycle.PerformClick()
+                     End Sub)
+            Assert.Equal("0000000000C2", keys.keysZone.Item(5, 2).Value)
+            Assert.Empty(Messages(Sub() Raise(keys.okEditKey, "OnMouseDown", New System.Windows.Forms.MouseEventArgs(System.Windows.Forms.MouseButtons.Left, 1, 0, 0, 0))))
+            Assert.False(keys.okEditKey.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NoPanel_NoRequestFile()
         seekingLabel = "PANEL"
         Using form As New Main_Form()

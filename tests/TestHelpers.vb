@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Windows.Forms
 Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -39,6 +40,32 @@ Module TestHelpers
     ' Событие, как его поднимает сам элемент управления (OnClick, OnMouseDown ...).
     Sub Raise(ByVal ctrl As Object, ByVal onEvent As String, ByVal e As EventArgs)
         ctrl.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, New Object() {e})
+    End Sub
+
+    ' Пока идёт action, таймер закрывает окна сообщений (MsgBox) кнопкой OK, чтобы они не ждали
+    ' человека, и вызывает onTick; возвращает заголовки показанных сообщений.
+    Function Messages(ByVal action As Action, Optional ByVal onTick As Action = Nothing) As List(Of String)
+        Dim shown As New List(Of String)
+        Using timer As New Timer With {.Interval = 300}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If f.GetType().Name = "MessageBoxForm" Then shown.Add(f.Text) : f.DialogResult = DialogResult.OK
+                                       Next
+                                       If onTick IsNot Nothing Then onTick()
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
+    ' Диалог ключей: "Новый" -> "Ввести код вручную" -> код в ячейке -> "Применить".
+    Sub AddTypedKey(ByVal keys As conf_Mitavik_KP.Keys, ByVal code As String)
+        Raise(keys.newKey, "OnClick", EventArgs.Empty)
+        Raise(keys.inputValueKey, "OnClick", EventArgs.Empty)
+        keys.keysZone.EditingControl.Text = code
+        keys.keysZone.EndEdit()
+        Raise(keys.okEditKey, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
     ' Пишет configDateDevice так, как это делает программа (WriteConfigToStream), в файл path.
