@@ -396,7 +396,7 @@ Partial Public Class Main_Form
         ShowDevsLinckNotLinkPOO(GetMaskaPOO_OfIndex(listAddrPOOFLink.SelectedIndex))
     End Sub
 
-    'Привязать / Отвязать: ставим / снимаем бит выбранного прибора в маске выбранного ПОО
+    'Привязать / Отвязать: ставим / снимаем биты выбранных приборов в маске выбранного ПОО
     Private Sub BtnLinkPOO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLinkPOO.Click, btnUnlinkPOO.Click
         Dim isLink As Boolean = sender Is btnLinkPOO
         Dim listDev As ListBox = If(isLink, listAddrDevUnlink, listAddrDevLink)
@@ -405,7 +405,9 @@ Partial Public Class Main_Form
         Dim strPOO As String = listAddrPOOFLink.Items(indxPOO).ToString
         Dim numPOO As Integer = CInt(Mid(Trim(strPOO), 1, 2))
         With configDateDevice.sectionConctDevice(numPOO - 1)
-            .maskForPOO = ChangeMaskKey(CInt(Mid(Trim(listDev.SelectedItem.ToString), 1, 2)), .maskForPOO.PadLeft(lenMaskConnectDevs, "0"c), isLink)
+            For Each dev As Object In listDev.SelectedItems
+                .maskForPOO = ChangeMaskKey(CInt(Mid(Trim(dev.ToString), 1, 2)), .maskForPOO.PadLeft(lenMaskConnectDevs, "0"c), isLink)
+            Next
             listAddrPOOFLink.Items(indxPOO) = Mid(strPOO, 1, InStrRev(strPOO, ",")) & " " & .maskForPOO
             ShowDevsLinckNotLinkPOO(.maskForPOO)
         End With

@@ -62,13 +62,15 @@ Public Class HandlerTests
         Using form = LoadedForm()
             form.listAddrPOOFLink.SelectedIndex = 0
             Assert.Contains("01, Основная панель", form.listAddrDevLink.Items.Cast(Of Object).Select(Function(x) x.ToString))
-            form.listAddrDevUnlink.SelectedIndex = form.listAddrDevUnlink.FindString("07")
+            form.listAddrDevUnlink.SetSelected(form.listAddrDevUnlink.FindString("07"), True)
+            form.listAddrDevUnlink.SetSelected(form.listAddrDevUnlink.FindString("08"), True)
             Raise(form.btnLinkPOO, "OnClick", EventArgs.Empty)
-            Assert.Equal("000000005F", configDateDevice.sectionConctDevice(4).maskForPOO)
-            Assert.NotEqual(-1, form.listAddrDevLink.FindString("07"))
-            form.listAddrDevLink.SelectedIndex = form.listAddrDevLink.FindString("01")
+            Assert.Equal("00000000DF", configDateDevice.sectionConctDevice(4).maskForPOO)
+            Assert.NotEqual(-1, form.listAddrDevLink.FindString("08"))
+            form.listAddrDevLink.SetSelected(form.listAddrDevLink.FindString("01"), True)
+            form.listAddrDevLink.SetSelected(form.listAddrDevLink.FindString("07"), True)
             Raise(form.btnUnlinkPOO, "OnClick", EventArgs.Empty)
-            Assert.Equal("000000005E", configDateDevice.sectionConctDevice(4).maskForPOO)
+            Assert.Equal("000000009E", configDateDevice.sectionConctDevice(4).maskForPOO)
         End Using
     End Sub
 
@@ -118,6 +120,14 @@ Public Class HandlerTests
             Assert.Empty(Messages(Sub() AddTypedKey(keys, "B1B2B3B4B5B6")))
             Assert.Equal("B1B2B3B4B5B6", keys.keysZone.Item(5, keys.keysZone.RowCount - 1).Value)
             Assert.Null(keys.Tag)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutBox_ShowsTheVersion()
+        Using about As New fAbout()
+            about.Show()
+            Assert.Matches("^Версия \d+\.\d\d$", about.lbVersion.Text)
         End Using
     End Sub
 End Class
