@@ -116,7 +116,7 @@ Public Class HandlerTests
         Using form = LoadedForm(), keys As New Keys()
             keys.Show()
             Assert.Contains("Внимание! Ключ уже используется!", Messages(Sub() AddTypedKey(keys, "0123456789AB")))
-            Raise(keys.cancelEditKey, "OnMouseDown", New System.Windows.Forms.MouseEventArgs(System.Windows.Forms.MouseButtons.Left, 1, 0, 0, 0))
+            PressMouse(keys.cancelEditKey)
             Assert.Empty(Messages(Sub() AddTypedKey(keys, "B1B2B3B4B5B6")))
             Assert.Equal("B1B2B3B4B5B6", keys.keysZone.Item(5, keys.keysZone.RowCount - 1).Value)
             Assert.Null(keys.Tag)

@@ -120,7 +120,7 @@ Public Class PanelTests
                          If toRead.Count > 0 Then panel.StandIn.StandardInput.WriteLine(toRead.Dequeue()) Else wait.btnCancelReadKeyCycle.PerformClick()
                      End Sub)
             Assert.Equal("0000000000C2", keys.keysZone.Item(5, 2).Value)
-            Assert.Empty(Messages(Sub() Raise(keys.okEditKey, "OnMouseDown", New System.Windows.Forms.MouseEventArgs(System.Windows.Forms.MouseButtons.Left, 1, 0, 0, 0))))
+            Assert.Empty(Messages(Sub() PressMouse(keys.okEditKey)))
             Assert.False(keys.okEditKey.Enabled)
         End Using
     End Sub

@@ -30,7 +30,6 @@ Module TestHelpers
         form.Show()
         form.tabCtrl_.Enabled = True
         form.tabRele.Tag = True
-        Dim handle = form.tabCtrl_.Handle
         CallForm(form, "ReadFileConf", DataFile("SAVE.TXT"), False, False)
         form.TransGeneralZonToNumZon()
         form.ShowAllParmsConf()
@@ -40,6 +39,11 @@ Module TestHelpers
     ' Событие, как его поднимает сам элемент управления (OnClick, OnMouseDown ...).
     Sub Raise(ByVal ctrl As Object, ByVal onEvent As String, ByVal e As EventArgs)
         ctrl.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, New Object() {e})
+    End Sub
+
+    ' Нажатие левой кнопки мыши на элементе (обработчики на MouseDown).
+    Sub PressMouse(ByVal ctrl As Control)
+        Raise(ctrl, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
     ' Пока идёт action, таймер закрывает окна сообщений (MsgBox) кнопкой OK, чтобы они не ждали
@@ -65,7 +69,7 @@ Module TestHelpers
         Raise(keys.inputValueKey, "OnClick", EventArgs.Empty)
         keys.keysZone.EditingControl.Text = code
         keys.keysZone.EndEdit()
-        Raise(keys.okEditKey, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        PressMouse(keys.okEditKey)
     End Sub
 
     ' Пишет configDateDevice так, как это делает программа (WriteConfigToStream), в файл path.
