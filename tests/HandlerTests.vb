@@ -130,4 +130,35 @@ Public Class HandlerTests
             Assert.Matches("^Версия \d+\.\d\d$", about.lbVersion.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SettingsDialog_TwoPowerSourcesApplied_AreWritten()
+        Using form = LoadedForm(), dlg As New setting()
+            dlg.Show()
+            dlg.cbWorkPanel2SourcePower.Checked = True
+            Raise(dlg.btnOkSetting, "OnClick", EventArgs.Empty)
+            Assert.Contains("U0=1,1,1", WrittenLines(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AlertGroups_DeviceDroppedOnAnotherGroup_MovesAndIsWritten()
+        Using form = LoadedForm()
+            Dim item As String = form.lboxGroupsAlerts3.Items(form.lboxGroupsAlerts3.FindString("12, "))
+            form.lboxGroupsAlerts3.ClearSelected()
+            PressMouse(form.lboxGroupsAlerts3)
+            Raise(form.lboxGroupsAlerts7, "OnDragDrop", New System.Windows.Forms.DragEventArgs(New System.Windows.Forms.DataObject(item), 0, 0, 0,
+                  System.Windows.Forms.DragDropEffects.Copy, System.Windows.Forms.DragDropEffects.Copy))
+            Assert.DoesNotContain(item, form.lboxGroupsAlerts3.Items.Cast(Of String))
+            Assert.Contains(item, form.lboxGroupsAlerts7.Items.Cast(Of String))
+            Assert.Contains("D12=51/0,7", WrittenLines(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpTab_HoldsTheHelpText()
+        Using form As New FormWithoutLoad()
+            Assert.StartsWith("Программа «Конфигуратор» готовит конфигурацию пульта", form.help.Text)
+        End Using
+    End Sub
 End Class

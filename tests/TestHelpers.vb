@@ -78,6 +78,13 @@ Module TestHelpers
             CallForm(form, "WriteConfigToStream", sw, conf_Mitavik_KP.configDateDevice)
         End Using
     End Sub
+
+    ' Строки конфигурации, которую программа записала бы сейчас.
+    Function WrittenLines(ByVal form As Object) As String()
+        Dim written As String = Path.GetTempFileName()
+        WriteConfig(form, written)
+        Return File.ReadAllLines(written, System.Text.Encoding.GetEncoding(1251))
+    End Function
 End Module
 
 ' Main_Form, показанная без события Load: Main_Load с его диалогами не вызывается.
