@@ -561,6 +561,7 @@ Partial Public Class Main
                             AddPanel2.Enabled = True
                             AddPanelForKeys2.Enabled = True
                         Case addPanl3, addPanl3_2
+                            AddPanel3.Enabled = True
                             AddPanelForKeys3.Enabled = True
                         Case Else
                             type_Dev = type_Dev & ", адрес Дополнительная панель не корретный! "
