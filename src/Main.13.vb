@@ -308,7 +308,7 @@ Partial Public Class Main
                     ' In VB, comparing Nothing with vbNullString gives True. So both the end of
                     ' file and the first empty line stop reading and leave the function here.
                     If (curLine = vbNullString) Then 'защита от неверного формата конфиг. файла
-                        Exit Function
+                        Return True
                     End If
                     nLines = nLines + 1
 
