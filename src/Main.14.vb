@@ -76,6 +76,7 @@ Partial Public Class Main
 
                     Loop
                 End Using
+                ReadNamesDevices = True
             Catch fnf As System.IO.FileNotFoundException
                 MsgBox(" Внимание! Файл конфигурации (SAVE.TXT) не найден, поврежден и/или не может быть открыт.", MsgBoxStyle.Critical, "")
                 ReadNamesDevices = False
@@ -250,6 +251,7 @@ Partial Public Class Main
                     SaveReadPar_NameDevice(firstSimb, signNewLine)
                 Loop
             End Using
+            ReadAllInfoDevicesFileDev = True
         Catch fnf As System.IO.FileNotFoundException
             MsgBox(" Внимание! Файл, содержащий дополнительные данные о подключенных устройствах (приборах) и хранящийся в приборе TELDETOR-КП, не найден, поврежден и/или не может быть открыт.", MsgBoxStyle.Critical, "")
             ReadAllInfoDevicesFileDev = False
