@@ -232,6 +232,7 @@ Partial Public Class Main
             strTxt = "Прибор " & labAddrDevice.Text & "  Зона " & strZona
         Else
             strTxt = "Прибор отсутствуют в системе. "
+            Me.totalForDev.Text = strTxt
             Exit Sub
         End If
 
@@ -374,7 +375,7 @@ Partial Public Class Main
             End If
         Next
         ' Selecting the last row raises SelectedIndexChanged, which shows the new key's channels.
-        Me.listKey.SelectedItem = listKey.Items(listKey.Items.Count - 1)
+        If Me.listKey.Items.Count > 0 Then Me.listKey.SelectedItem = listKey.Items(listKey.Items.Count - 1)
 
     End Sub
 
@@ -424,6 +425,7 @@ Partial Public Class Main
         If listKey.Items.Count > 0 Then
             ' This takes the three-digit key number from the start of the row, e.g. "007". It is
             ' compared with the integer numKey, so "007" matches 7.
+            If Me.listKey.SelectedIndex < 0 Then Exit Sub
             numKey = Mid(Trim(CType(listKey.SelectedItem, String)), 1, 3)
             If MsgBox(" Удалить ключ " & numKey & " ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
 
