@@ -83,11 +83,11 @@ Partial Public Class Main
             listAdrTypDevMask.Items.RemoveAt(indxSelect) 'Удаляем устройство(прибор) из списка приборов
             isBlockChangIndxAdrDev = False
             ' Сдвигаем маски адресов ППКОП
-            If listAdrTypDevMask.Items.Count > 1 Then
+            If listAdrTypDevMask.Items.Count >= 1 Then
                 ' Count has already dropped by one here. Example: 3 items, index 0 removed, so
-                ' Count is 2. F runs 1 to 1, arrPOOMasks(0) takes arrPOOMasks(1), and the line
-                ' below clears arrPOOMasks(1).
-                For F As Integer = indxSelect + 1 To listAdrTypDevMask.Items.Count - 1
+                ' Count is 2. F runs 1 to 2, arrPOOMasks(0) takes arrPOOMasks(1), arrPOOMasks(1)
+                ' takes arrPOOMasks(2), and the line below clears arrPOOMasks(2).
+                For F As Integer = indxSelect + 1 To listAdrTypDevMask.Items.Count
                     arrPOOMasks(F - 1) = arrPOOMasks(F)
                 Next
             Else
@@ -95,7 +95,7 @@ Partial Public Class Main
             End If
 
             If listAdrTypDevMask.Items.Count >= 1 Then
-                arrPOOMasks(listAdrTypDevMask.Items.Count - 1) = ""
+                arrPOOMasks(listAdrTypDevMask.Items.Count) = ""
             End If
             totalForDev.Text = "" 'Очищаем счётчик приборов
 
@@ -253,7 +253,7 @@ Partial Public Class Main
                     SetNewBackColorZone(CInt(Mid(Trim(numZoneChInd), 2)), colorZoneFree, False)
                     If numZoneNew = -1 Then
                     Else
-                        arrChannelIndication(numZoneNew) = False
+                        arrChannelIndication(numZoneNew - 1) = False
                         Dim sel As typeSelChannel
                         sel.channelObj = tabCtrlConf.Controls("mainAddPanel")
                         Select Case numZoneNew
