@@ -91,6 +91,7 @@ Partial Public Class Main_Form
                 totalForDev.Text = shToatl
             Else
                 shToatl = "Прибор отсутствуют в системе. "
+                totalForDev.Text = shToatl
                 Exit Sub
             End If
 
@@ -574,6 +575,7 @@ Partial Public Class Main_Form
                                 AddPanel2.Enabled = True
                                 AddPanelForKeys2.Enabled = True
                             Case addPanl3, addPanl3_2
+                                AddPanel3.Enabled = True
                                 AddPanelForKeys3.Enabled = True
                             Case Else
                                 st_Name = st_Name & ", адрес Дополнительная панель не корретный! "
