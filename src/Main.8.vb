@@ -15,9 +15,10 @@ Partial Public Class Main
             ShowAllParmsConf()
         End If
         Dim noConnectToDevice As Boolean
-        ' Only noConnectToDevice is used from this call. The name files below are written even
-        ' when it returned False.
-        WriteConfDevToFileAndDevice(exitIfDevNotConn, noConnectToDevice)
+        ' When no device is attached and this call returns False, nothing further is written.
+        If Not WriteConfDevToFileAndDevice(exitIfDevNotConn, noConnectToDevice) And noConnectToDevice Then
+            Return False
+        End If
         If Not noConnectToDevice Then
             result = WriteNewFile(pathToDeviceVSPKGSM, "SET-INF.TXT", "           УКАЖИТЕ ПУТЬ ДО ФАЙЛА. ", False)
 
@@ -69,10 +70,11 @@ Partial Public Class Main
                 System.IO.File.Create(path_ & SaveFileDialog1.FileName).Dispose()
             End If
 
+            Dim dos As System.IO.StreamWriter = Nothing
             Try
                 ' Code page 1251 is used for every file here, so Cyrillic names are stored one
                 ' byte per character.
-                Dim dos As System.IO.StreamWriter = New System.IO.StreamWriter(path_ & SaveFileDialog1.FileName, False, System.Text.Encoding.GetEncoding(1251))
+                dos = New System.IO.StreamWriter(path_ & SaveFileDialog1.FileName, False, System.Text.Encoding.GetEncoding(1251))
 
                 dos.WriteLine("***TMX(номер ключа)=ФИО(20 символов)***")
                 Dim type_index As String = ""
@@ -102,6 +104,10 @@ Partial Public Class Main
             Catch exp As System.IO.IOException
                 MsgBox(exp.ToString)
                 Return False
+            Finally
+                If dos IsNot Nothing Then
+                    dos.Dispose()
+                End If
             End Try
         Else
             If System.IO.File.Exists(path_ & SaveFileDialog1.FileName) Then
@@ -280,6 +286,8 @@ Partial Public Class Main
                 MsgBox(" Внимание! Не удалось записать данные в файл. Проверьте соединения прибора с компьютером!")
                 Return (False)
             End Try
+            MsgBox(" Внимание! Не удалось записать данные в файл. Проверьте соединения прибора с компьютером!")
+            Return (False)
 
         End If
 
