@@ -97,13 +97,13 @@ Partial Public Class Main_Form
             isBlockChangIndxAdrDev = False
 
 
-            If (listAdrTypDevMask.Items.Count > 1) Then
-                For i = tmpIndx + 1 To (listAdrTypDevMask.Items.Count - 1) : arrPOOMasks(i - 1) = arrPOOMasks(i) : Next
+            If (listAdrTypDevMask.Items.Count > 0) Then
+                For i = tmpIndx + 1 To listAdrTypDevMask.Items.Count : arrPOOMasks(i - 1) = arrPOOMasks(i) : Next
             Else
                 arrPOOMasks(0) = ""
             End If
 
-            If (listAdrTypDevMask.Items.Count >= 1) Then arrPOOMasks(listAdrTypDevMask.Items.Count - 1) = ""
+            If (listAdrTypDevMask.Items.Count >= 1) Then arrPOOMasks(listAdrTypDevMask.Items.Count) = ""
             totalForDev.Text = ""
 
             If (listAdrTypDevMask.Items.Count > 0) Then
@@ -274,7 +274,7 @@ Partial Public Class Main_Form
 
                     '********************************************************************
                     If (indxtmpCh <> -1) Then
-                        arrChannelIndication(indxtmpCh) = False
+                        arrChannelIndication(indxtmpCh - 1) = False
                         channelObj.channelObj = tabCtrlConf.Controls("mainAddPanel")
                         Select Case indxtmpCh
                             Case 1 To 50
