@@ -183,6 +183,7 @@ Partial Public Class Main_Form
                 If i = maxNpdOperatingTimeCC Then
                     MsgBox(" Не обнаружили файл CFG\SAVE.TXT!", MsgBoxStyle.Critical)
                     Me.Close()
+                    Return False
                 End If
                 '*********************************************************************************
             Else
@@ -192,6 +193,7 @@ Partial Public Class Main_Form
                 Dim waitDlg As New WaitRestartDevice
                 waitDlg.WaitRestartDeviceLabel2.Text = "        Выполняется чтение параметров из прибора."
                 waitDlg.ShowDialog()
+                waitDlg.Dispose()
             End If
             ' If SAVE.TXT is still missing, GET-INF.TXT is deleted and then recreated empty.
             If File.Exists(pathToFile_ & "CFG\" & "SAVE.TXT") = False Then
