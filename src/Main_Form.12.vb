@@ -8,8 +8,8 @@ Partial Public Class Main_Form
     ''' <summary>
     ''' Writes LOAD.TXT through WriteConfDevToFileAndDevice. With a device present it then writes
     ''' SET-INF.TXT and waits for the device to confirm. Finally it rewrites Name_TM.txt and
-    ''' Name_PRIBOR.txt from configDateDevice. It returns False only when writing a name list fails
-    ''' inside its Try.
+    ''' Name_PRIBOR.txt from configDateDevice. It returns False when no device is found and
+    ''' WriteConfDevToFileAndDevice returns False, or when writing a name list fails inside its Try.
     ''' </summary>
     Private Function WriteConfNewDev(ByVal exitIfDevNotConn As Boolean) As Boolean
         Dim noConnectToDevice As Boolean
@@ -26,7 +26,9 @@ Partial Public Class Main_Form
             ShowAllParmsConf()
         End If
 
-        WriteConfDevToFileAndDevice(exitIfDevNotConn, noConnectToDevice)
+        If Not WriteConfDevToFileAndDevice(exitIfDevNotConn, noConnectToDevice) And noConnectToDevice Then
+            Return False
+        End If
 
         If noConnectToDevice = False Then
 
@@ -37,6 +39,7 @@ Partial Public Class Main_Form
 
             waitReadDev.ShowDialog()
             Res = waitReadDev.resWork
+            waitReadDev.Dispose()
 
             ' Success needs both a resWork of 0 and SET-INF.TXT gone from the device after the
             ' wait. If the file is still there, the device is taken never to have read the new
@@ -95,7 +98,7 @@ Partial Public Class Main_Form
         Next i
 
         'обрабатываем данные по ключам прибора
-        Dim SW As StreamWriter
+        Dim SW As StreamWriter = Nothing
         If (WriteTM = True) Then 'если есть что записывать по ключам, создаем файл
             If (Not File.Exists(fullpath & SaveFileDialog1.FileName)) Then
                 ' Dispose closes the handle that File.Create opens, so the StreamWriter below can
@@ -150,6 +153,7 @@ Partial Public Class Main_Form
                 Return WriteConfNewDev
             Catch ex As IOException
                 MsgBox(ex.ToString())
+                CloseWriterQuietly(SW)
                 WriteConfNewDev = False
                 Return WriteConfNewDev
             End Try
@@ -181,8 +185,8 @@ Partial Public Class Main_Form
                 File.Create(fullpath & SaveFileDialog1.FileName).Dispose()
             End If
             'cегда мы исходный файл перезаписываем данными читаемыми из КП, записываем дополнительные сведения
+            Dim SW2 As StreamWriter = Nothing
             Try
-                Dim SW2 As StreamWriter
                 SW2 = New StreamWriter(fullpath & SaveFileDialog1.FileName, False, System.Text.Encoding.GetEncoding(1251))
                 SW2.WriteLine("**** Dxx (номер прибора)=Наименование подключенного блока(20 символов)****")
                 outtstringm = ""
@@ -219,6 +223,7 @@ Partial Public Class Main_Form
                 Return WriteConfNewDev
             Catch ex As IOException
                 MsgBox(ex.ToString())
+                CloseWriterQuietly(SW2)
                 WriteConfNewDev = False
                 Return WriteConfNewDev
             End Try
@@ -231,6 +236,14 @@ Partial Public Class Main_Form
         WriteConfNewDev = True
 
     End Function
+
+    Private Sub CloseWriterQuietly(ByVal wr As StreamWriter)
+        If wr Is Nothing Then Return
+        Try
+            wr.Close()
+        Catch ex As IOException
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Writes the configuration to CFG\LOAD.TXT on the device, or to a file picked in the save
