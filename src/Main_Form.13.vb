@@ -522,8 +522,9 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub AboutPRO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutPRO.Click
-        Dim forma As New fAbout
-        forma.ShowDialog()
+        Using forma As New fAbout
+            forma.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
