@@ -351,8 +351,6 @@ Partial Public Class Main_Form
 
             'Сброс состояния канала индикации
             arrChannelIndication(channelCurrent.channelNum - 1) = False
-            ' The entry at the current zone is reset even when that zone differs from the
-            ' channel's stored one.
             zoneLinkChnInd(channelCurrent.numZone) = -1
 
             Me.SetToolTipZoneFree(CType(Mid(Trim(infZone), 2), Integer))
@@ -370,7 +368,7 @@ Partial Public Class Main_Form
 
             'Сброс состояния канала индикации
             arrChannelIndication(channelCurrent.channelNum - 1) = False
-            zoneLinkChnInd(channelCurrent.numZone) = -1
+            If "D" & nameHW = infPanel Then zoneLinkChnInd(CType(Mid(Trim(infZone), 2), Integer)) = -1
         End If
         'Пока обваливаем цвет, после условия - в зависимости от зоны
         channelCurrent.channelObj.BackColor = SetColorChInd(channelCurrent.channelObj, channelCurrent.channelNum)
