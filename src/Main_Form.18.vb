@@ -234,7 +234,7 @@ Partial Public Class Main_Form
             Return False
             '----------------------------------------------------------------------
         End Try
-        Return Nothing
+        Return readRet
     End Function '(ReadAllLinesFileDev)
     '********************************************************************
     Private Function SaveReadPar_FIOAndKey(ByVal nameParam As String, ByVal valueParam1 As String) As Integer
@@ -404,7 +404,7 @@ Partial Public Class Main_Form
             MsgBox(eIO.ToString)
             Return False
         End Try
-        Return Nothing
+        Return True
     End Function
 
 
