@@ -99,6 +99,7 @@ Partial Public Class Main_Form
                     ' VB's = treats Nothing and "" as equal, so a blank line stops reading just as
                     ' end of file does. Devices listed after a blank line are not loaded.
                     If curStr = vbNullString Then
+                        ReadAllInfoDevicesFileDev = True
                         Exit Function
                     End If
                     numStr += 1
