@@ -214,6 +214,7 @@ Partial Public Class Main_Form
             ' An out-of-range number only shows a message.
             Case Else
                 MsgBox("ВНИМАНИЕ!  Ошибка! Задан не верный номер панели.", 16, "")
+                Exit Sub
         End Select
         ' Child panels are named "CI<n>", where n is the overall channel number 1..200, not a
         ' position within the sub-panel.
@@ -357,7 +358,7 @@ Partial Public Class Main_Form
 
     ''' <summary>
     ''' "-" for nChnInd means no channel is known. When listAdrTypDevMask is empty, totalForDev
-    ''' keeps its previous text.
+    ''' says that there are no devices.
     ''' </summary>
     Private Sub ShowDevNZonChInd(ByVal strZona As String, ByVal nChnInd As String)
         'сохраним инф. по установленному адрессу прибора и зоне
@@ -367,6 +368,7 @@ Partial Public Class Main_Form
             strNumDev = "Прибор " & labAddrDevice.Text & "  Зона " & strZona
         Else
             strNumDev = "Прибор отсутствуют в системе. " 'текущий прибор
+            totalForDev.Text = strNumDev
             Exit Sub
         End If
         If Trim(nChnInd) = "-" Then
@@ -494,7 +496,7 @@ Partial Public Class Main_Form
             End If
         Next
         ' Leaves the most recently added key selected.
-        listKey.SelectedItem = listKey.Items(listKey.Items.Count - 1) 'установим последний ключ
+        If listKey.Items.Count > 0 Then listKey.SelectedItem = listKey.Items(listKey.Items.Count - 1) 'установим последний ключ
 
     End Sub
     Private Sub BtnCodePortal_Click(sender As Object, e As EventArgs) Handles btnCodePortal.Click, btnAddKeys.Click
@@ -525,6 +527,7 @@ Partial Public Class Main_Form
         Dim indDelKeySel As Integer             'индекс текущего удаляемого ключа в списке
         indDelKeySel = 0
         If listKey.Items.Count > 0 Then                   'если есть ключ на удаление, то
+            If listKey.SelectedIndex < 0 Then Exit Sub
             numKey = Mid(Trim(listKey.SelectedItem), 1, 3)
             ' Style 4 asks Yes/No, and a result of 7 is No.
             If MsgBox(" Удалить ключ " & numKey & " ?", 4, "") = 7 Then Exit Sub 'при отказе- выход
