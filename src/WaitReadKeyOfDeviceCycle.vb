@@ -20,6 +20,7 @@ Public Class WaitReadKeyOfDeviceCycle
             calcTick = calcTick + 1
             ' The timer interval is 1000 ms, so 30 ticks give about thirty seconds.
             If calcTick = maxTick Then
+                Me.Timer3.Enabled = False
 
                 MsgBox("Внимание! Время ввода очередного ключа истекло. На чтение ключа отводится 30 секунд.", , "")
                 Me.Tag = 4444
