@@ -21,6 +21,7 @@ Public Class WaitRestartDevice
             resWork = 222
             calcTick = calcTick + 1
             If calcTick = maxTick Then
+                Timer1.Enabled = False
                 Me.Close()
             End If
         End If
