@@ -52,6 +52,7 @@ Partial Public Class Main
                     Else
                         ' A code outside 0 to 9 leaves the method here, before the delay, time and
                         ' mask are shown.
+                        isSelectNewFixedChComm = False
                         Exit Sub
                     End If
 
