@@ -100,10 +100,20 @@ Public Class setting
         End If
 
         ' Периодичность форматирования команды «Пауза на магистрали RS485» (от 0 до 2550 мс, кратно 10)
-        freqFormatCommPausOnRS485.Value = (configDateDevice.sectionHighwayRS485.teamFormatPeriod \ 10) * 10
+        If ((configDateDevice.sectionHighwayRS485.teamFormatPeriod < 0) Or (configDateDevice.sectionHighwayRS485.teamFormatPeriod > 2550)) Then
+            ' если подгружаемое значение не попадает в интервал допустимых: присваиваем минимум 
+            freqFormatCommPausOnRS485.Value = 0
+        Else
+            freqFormatCommPausOnRS485.Value = (configDateDevice.sectionHighwayRS485.teamFormatPeriod \ 10) * 10
+        End If
 
         ' Величина паузы (0 – 1000 мс)
-        durationPausOnRS485.Value = configDateDevice.sectionHighwayRS485.valueOfPause
+        If ((configDateDevice.sectionHighwayRS485.valueOfPause < 0) Or (configDateDevice.sectionHighwayRS485.valueOfPause > 1000)) Then
+            ' если подгружаемое значение не попадает в интервал допустимых: присваиваем минимум 
+            durationPausOnRS485.Value = 0
+        Else
+            durationPausOnRS485.Value = configDateDevice.sectionHighwayRS485.valueOfPause
+        End If
 
         ' Параметры питания на обе панели с двумя источниками
         If (configDateDevice.sectionInpPwr IsNot Nothing) Then
