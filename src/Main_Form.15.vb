@@ -233,7 +233,7 @@ Partial Public Class Main_Form
                    arrRelayModul_SwitchChans(m, n).isFree = False Then
                     'Нахожден элем.arrRelayModul_SwitchChans, соотв. выбранной в списке реле-ключю
                     If arrRelayModul_SwitchChans(m, n).codeTypeCC <= -1 Or _
-                        arrRelayModul_SwitchChans(m, n).codeTypeCC > 9 Then Exit Sub
+                        arrRelayModul_SwitchChans(m, n).codeTypeCC > 9 Then isSelectNewFixedChComm = False : Exit Sub
                     ' List index and stored code differ above 4: indices 0-4 hold codes 0-4, and
                     ' indices 5, 6 and 7 hold codes 6, 8 and 9. Codes 5 and 7 have no list entry.
                     ' SetNewTypeFixedCC and TransfFromTempArrToConfigDateDevice apply the reverse
