@@ -421,6 +421,7 @@ Partial Public Class Main_Form
                             AddPanel2.Enabled = True
                             AddPanelForKeys2.Enabled = True
                         Case addPanl3, addPanl3_2
+                            AddPanel3.Enabled = True
                             AddPanelForKeys3.Enabled = True
 
                         Case Else
