@@ -112,6 +112,16 @@ Public Class HandlerTests
     End Sub
 
     <Fact>
+    Public Sub KeyDelete_WithNoKeyChosen_KeepsTheKeys()
+        Using form = LoadedForm()
+            Dim count As Integer = form.listKey.Items.Count
+            form.listKey.ClearSelected()
+            Messages(Sub() Raise(form.btnDelKey, "OnClick", EventArgs.Empty))
+            Assert.Equal(count, form.listKey.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KeysDialog_KeyAcceptedAfterARefusedOne_IsKept()
         Using form = LoadedForm(), keys As New Keys()
             keys.Show()
@@ -134,10 +144,14 @@ Public Class HandlerTests
     <Fact>
     Public Sub SettingsDialog_TwoPowerSourcesApplied_AreWritten()
         Using form = LoadedForm(), dlg As New setting()
+            configDateDevice.sectionHighwayRS485.teamFormatPeriod = 3000
+            configDateDevice.sectionHighwayRS485.valueOfPause = 1500
             dlg.Show()
             dlg.cbWorkPanel2SourcePower.Checked = True
             Raise(dlg.btnOkSetting, "OnClick", EventArgs.Empty)
-            Assert.Contains("U0=1,1,1", WrittenLines(form))
+            Dim written As String() = WrittenLines(form)
+            Assert.Contains("U0=1,1,1", written)
+            Assert.Contains("PAUSE=0,0", written)
         End Using
     End Sub
 
