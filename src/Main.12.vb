@@ -89,10 +89,10 @@ Partial Public Class Main
 
     ''' <summary>
     ''' True only when device number numBlockRele (1-based) has typeDev 9 and lies within indexes
-    ''' 0..typeImitatorPPKP.
+    ''' 0..49.
     ''' </summary>
     Private Function CheckAllRelesIsLinkChCommWChIndIsNotBlock(ByVal numBlockRele As Integer)
-        For il = 0 To typeImitatorPPKP
+        For il = 0 To 49
             If PrjConstants.configDateDevice.sectionConctDevice(il).typeDev = 9 And numBlockRele = il + 1 Then
                 Return True
             End If
@@ -148,7 +148,7 @@ Partial Public Class Main
         For i = 0 To 199
             j = i
             Select Case j
-                Case 0 To typeImitatorPPKP
+                Case 0 To 49
                     MainPanelForCC.Controls("CI_" & CStr(i + 1) & "_").BackColor = colorOff
                     SetColorChInd(MainPanelForCC.Controls("CI_" & CStr(i + 1) & "_"), i + 1)
                 Case 50 To 99
@@ -202,7 +202,7 @@ Partial Public Class Main
         For i = 0 To 199
             j = i
             Select Case j
-                Case 0 To typeImitatorPPKP
+                Case 0 To 49
                     mainAddPanel.Controls("CI" & CStr(i + 1)).BackColor = colorOff
                     SetColorChInd(mainAddPanel.Controls("CI" & CStr(i + 1)), i + 1)
                 Case 50 To 99
@@ -257,7 +257,7 @@ Partial Public Class Main
         ' built after the unbinding above so that only indicators still bound to a device are
         ' counted.
         Dim maskFFFF(49) As Char
-        For j = 0 To typeImitatorPPKP
+        For j = 0 To 49
             maskFFFF(j) = CChar("0")
         Next
         For j = 0 To 199
@@ -286,7 +286,7 @@ Partial Public Class Main
         For j = 0 To 255
             If PrjConstants.configDateDevice.sectionTM(j).maskZon200bit.Length > 0 Then
                 str_revers = ""
-                For m = 0 To typeImitatorPPKP
+                For m = 0 To 49
                     str_revers = Hex(Convert.ToInt32(PrjConstants.configDateDevice.sectionTM(j).maskZon200bit(50 - m - 1), 16) And Convert.ToInt32(maskFFFF(m), 16)) & str_revers
                 Next
                 PrjConstants.configDateDevice.sectionTM(j).maskZon200bit = str_revers
@@ -310,7 +310,7 @@ Partial Public Class Main
         For j = 0 To 19
             If PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit <> emptyMaska And PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit IsNot Nothing Then
                 str_revers = ""
-                For m = 0 To typeImitatorPPKP
+                For m = 0 To 49
                     str_revers = Hex(Convert.ToInt32(PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit(50 - m - 1), 16) And Convert.ToInt32(maskFFFF(m), 16)) & str_revers
                 Next
                 PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit = str_revers
@@ -353,7 +353,7 @@ Partial Public Class Main
             End If
         Next
         Dim maskFFFF(49) As Char
-        For j = 0 To typeImitatorPPKP
+        For j = 0 To 49
             maskFFFF(j) = CChar("0")
         Next
         For j = 0 To 199
@@ -376,7 +376,7 @@ Partial Public Class Main
         For j = 0 To 255
             If PrjConstants.configDateDevice.sectionTM(j).maskZon200bit.Length > 0 Then
                 str_revers = ""
-                For m = 0 To typeImitatorPPKP
+                For m = 0 To 49
                     str_revers = Hex(Convert.ToInt32(PrjConstants.configDateDevice.sectionTM(j).maskZon200bit(50 - m - 1), 16) And Convert.ToInt32(maskFFFF(m), 16)) & str_revers
                 Next
                 PrjConstants.configDateDevice.sectionTM(j).maskZon200bit = str_revers
@@ -399,7 +399,7 @@ Partial Public Class Main
         For j = 0 To 19
             If PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit <> emptyMaska And PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit IsNot Nothing Then
                 str_revers = ""
-                For m = 0 To typeImitatorPPKP
+                For m = 0 To 49
                     str_revers = Hex(Convert.ToInt32(PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit(50 - m - 1), 16) And Convert.ToInt32(maskFFFF(m), 16)) & str_revers
                 Next
                 PrjConstants.configDateDevice.sectionChCommut(j).maskZon200bit = str_revers

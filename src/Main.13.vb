@@ -36,7 +36,7 @@ Partial Public Class Main
         ' AddPanel1 to AddPanel3 are on the configuration tab. A range here is refreshed only
         ' while its panel there is enabled, and a skipped range keeps its previous Enabled state.
         If AddPanel1.Enabled Then
-            For i = typeVctAlert_114 To 100
+            For i = 51 To 100
                 channel.channelName = "CI_" & i.ToString
                 channel.channelNum = i
                 channel.channelObj = tabKey.Controls("AddPanelForKeys1")
@@ -106,7 +106,7 @@ Partial Public Class Main
         Next i
 
         If AddPanel1.Enabled Then
-            For i = typeVctAlert_114 To 100
+            For i = 51 To 100
                 channel.channelName = "CI_" & i.ToString & "_"
                 channel.channelNum = i
                 channel.channelObj = tabRele.Controls("AddPanelForCC1")
@@ -166,7 +166,7 @@ Partial Public Class Main
             Select Case i
                 Case 1 To 50
                     channel.channelObj = tabCtrlConf.Controls("mainAddPanel")
-                Case typeVctAlert_114 To 100
+                Case 51 To 100
                     channel.channelObj = tabCtrlConf.Controls("AddPanel1")
                 ' Channel 100 also fits the case above. Select Case takes the first match, so 100
                 ' goes to AddPanel1 and only 101 to 150 reach AddPanel2.

@@ -28,9 +28,9 @@ Partial Public Class Main
         CI15.BackColor = SetColorChInd(CI15, 15)
         CI16.BackColor = SetColorChInd(CI16, 16)
         CI17.BackColor = SetColorChInd(CI17, 17)
-        CI18.BackColor = SetColorChInd(CI18, maxNumZone)
+        CI18.BackColor = SetColorChInd(CI18, 18)
         CI19.BackColor = SetColorChInd(CI19, 19)
-        CI20.BackColor = SetColorChInd(CI20, maxNumChComm)
+        CI20.BackColor = SetColorChInd(CI20, 20)
         CI21.BackColor = SetColorChInd(CI21, 21)
         CI22.BackColor = SetColorChInd(CI22, 22)
         CI23.BackColor = SetColorChInd(CI23, 23)
@@ -59,12 +59,12 @@ Partial Public Class Main
         CI46.BackColor = SetColorChInd(CI46, 46)
         CI47.BackColor = SetColorChInd(CI47, 47)
         CI48.BackColor = SetColorChInd(CI48, 48)
-        CI49.BackColor = SetColorChInd(CI49, typeImitatorPPKP)
+        CI49.BackColor = SetColorChInd(CI49, 49)
         CI50.BackColor = SetColorChInd(CI50, 50)
-        CI51.BackColor = SetColorChInd(CI51, typeVctAlert_114)
-        CI52.BackColor = SetColorChInd(CI52, typeBlockWireSignProtect)
-        CI53.BackColor = SetColorChInd(CI53, excludingNumTypeDevice)
-        CI54.BackColor = SetColorChInd(CI54, typeVctr_116)
+        CI51.BackColor = SetColorChInd(CI51, 51)
+        CI52.BackColor = SetColorChInd(CI52, 52)
+        CI53.BackColor = SetColorChInd(CI53, 53)
+        CI54.BackColor = SetColorChInd(CI54, 54)
         CI55.BackColor = SetColorChInd(CI55, 55)
         CI56.BackColor = SetColorChInd(CI56, 56)
         CI57.BackColor = SetColorChInd(CI57, 57)
@@ -210,7 +210,7 @@ Partial Public Class Main
         CI197.BackColor = SetColorChInd(CI197, 197)
         CI198.BackColor = SetColorChInd(CI198, 198)
         CI199.BackColor = SetColorChInd(CI199, 199)
-        CI200.BackColor = SetColorChInd(CI200, maxNumChanlIndc)
+        CI200.BackColor = SetColorChInd(CI200, 200)
     End Sub
 
     ''' <summary>
@@ -220,10 +220,10 @@ Partial Public Class Main
     Public Sub ShowActualInfPanelsAdd1()
         Dim cd As Color = Color.Beige
         'Set color border select Devices/Channels(Zones)
-        CI51.BackColor = SetColorChInd(CI51, typeVctAlert_114)
-        CI52.BackColor = SetColorChInd(CI52, typeBlockWireSignProtect)
-        CI53.BackColor = SetColorChInd(CI53, excludingNumTypeDevice)
-        CI54.BackColor = SetColorChInd(CI54, typeVctr_116)
+        CI51.BackColor = SetColorChInd(CI51, 51)
+        CI52.BackColor = SetColorChInd(CI52, 52)
+        CI53.BackColor = SetColorChInd(CI53, 53)
+        CI54.BackColor = SetColorChInd(CI54, 54)
         CI55.BackColor = SetColorChInd(CI55, 55)
         CI56.BackColor = SetColorChInd(CI56, 56)
         CI57.BackColor = SetColorChInd(CI57, 57)
@@ -387,7 +387,7 @@ Partial Public Class Main
         CI197.BackColor = SetColorChInd(CI197, 197)
         CI198.BackColor = SetColorChInd(CI198, 198)
         CI199.BackColor = SetColorChInd(CI199, 199)
-        CI200.BackColor = SetColorChInd(CI200, maxNumChanlIndc)
+        CI200.BackColor = SetColorChInd(CI200, 200)
     End Sub
 
     ''' <summary>

@@ -44,7 +44,7 @@ Partial Public Class Main
                     configDateDevice.sectionChInd(cT).adrZone = ""  'и номер зоны
                     ' Each case picks the panel that holds control CI(cT + 1).
                     Select Case cT
-                        Case 0 To typeImitatorPPKP
+                        Case 0 To 49
                             'Если нужно поменять цвет блока на чёрный (так как он не задействован)
                             mainAddPanel.Controls("CI" & (cT + 1)).BackColor = colorOff
                             ' This runs after the address and zone are cleared, so the channel's
@@ -257,7 +257,7 @@ Partial Public Class Main
                         Dim sel As typeSelChannel
                         sel.channelObj = tabCtrlConf.Controls("mainAddPanel")
                         Select Case numZoneNew
-                            Case typeVctAlert_114 To 100
+                            Case 51 To 100
                                 sel.channelObj = tabCtrlConf.Controls("AddPanel1")
                             Case 100 To 150
                                 sel.channelObj = tabCtrlConf.Controls("AddPanel2")

@@ -118,7 +118,7 @@ Partial Public Class Main
         FileName = "Name_PRIBOR.txt"
         QuestionOnOfWriteConfFile = False
 
-        For Addr As Integer = 0 To typeImitatorPPKP
+        For Addr As Integer = 0 To 49
             If Trim(configDateDevice.sectionConctDevice(Addr).name) <> "" Then
                 QuestionOnOfWriteConfFile = True
             End If
@@ -139,7 +139,7 @@ Partial Public Class Main
 
                 dos.WriteLine("**** Dxx (номер прибора)=Наименование подключенного блока(20 символов)****")
                 Dim type_index As String = ""
-                For Addr As Integer = 0 To typeImitatorPPKP
+                For Addr As Integer = 0 To 49
                     ' Same three-digit padding as the key names, D001 to D050. The configuration
                     ' file itself numbers the same units with two digits, D01 to D50.
                     If Addr < 9 Then
@@ -330,10 +330,10 @@ Partial Public Class Main
         StreamWrt.WriteLine("* MOD_ID=0x" & configDateDevice.head_.mod_id)
 
         StreamWrt.WriteLine("**** Подключенные блоки ****")
-        For i = 0 To typeImitatorPPKP
+        For i = 0 To 49
 
             If configDateDevice.sectionConctDevice(i).typeDev <> -1 Then
-                ' Two-digit unit numbers, D01 to D50, for slots 0 to typeImitatorPPKP. Slots whose
+                ' Two-digit unit numbers, D01 to D50, for slots 0 to 49. Slots whose
                 ' type is -1 are left out.
                 If i < 9 Then
                     typeIndex = "D0"

@@ -25,10 +25,10 @@ Partial Public Class Main
       BtnChnIndBoxes(15) = CI16
       BtnChnIndBoxes(16) = CI17
       BtnChnIndBoxes(17) = CI18
-      BtnChnIndBoxes(maxNumZone) = CI19
+      BtnChnIndBoxes(18) = CI19
       BtnChnIndBoxes(19) = CI20
 
-      BtnChnIndBoxes(maxNumChComm) = CI21
+      BtnChnIndBoxes(20) = CI21
       BtnChnIndBoxes(21) = CI22
       BtnChnIndBoxes(22) = CI23
       BtnChnIndBoxes(23) = CI24
@@ -59,13 +59,13 @@ Partial Public Class Main
       BtnChnIndBoxes(46) = CI47
       BtnChnIndBoxes(47) = CI48
       BtnChnIndBoxes(48) = CI49
-      BtnChnIndBoxes(typeImitatorPPKP) = CI50
+      BtnChnIndBoxes(49) = CI50
 
       BtnChnIndBoxes(50) = CI51
-      BtnChnIndBoxes(typeVctAlert_114) = CI52
-      BtnChnIndBoxes(typeBlockWireSignProtect) = CI53
-      BtnChnIndBoxes(excludingNumTypeDevice) = CI54
-      BtnChnIndBoxes(typeVctr_116) = CI55
+      BtnChnIndBoxes(51) = CI52
+      BtnChnIndBoxes(52) = CI53
+      BtnChnIndBoxes(53) = CI54
+      BtnChnIndBoxes(54) = CI55
       BtnChnIndBoxes(55) = CI56
       BtnChnIndBoxes(56) = CI57
       BtnChnIndBoxes(57) = CI58
@@ -142,10 +142,10 @@ Partial Public Class Main
       CI_16.BackColor = ColorChnIndLinkKeys(15)
       CI_17.BackColor = ColorChnIndLinkKeys(16)
       CI_18.BackColor = ColorChnIndLinkKeys(17)
-      CI_19.BackColor = ColorChnIndLinkKeys(maxNumZone)
+      CI_19.BackColor = ColorChnIndLinkKeys(18)
       CI_20.BackColor = ColorChnIndLinkKeys(19)
 
-      CI_21.BackColor = ColorChnIndLinkKeys(maxNumChComm)
+      CI_21.BackColor = ColorChnIndLinkKeys(20)
       CI_22.BackColor = ColorChnIndLinkKeys(21)
       CI_23.BackColor = ColorChnIndLinkKeys(22)
       CI_24.BackColor = ColorChnIndLinkKeys(23)
@@ -176,13 +176,13 @@ Partial Public Class Main
       CI_47.BackColor = ColorChnIndLinkKeys(46)
       CI_48.BackColor = ColorChnIndLinkKeys(47)
       CI_49.BackColor = ColorChnIndLinkKeys(48)
-      CI_50.BackColor = ColorChnIndLinkKeys(typeImitatorPPKP)
+      CI_50.BackColor = ColorChnIndLinkKeys(49)
 
       CI_51.BackColor = ColorChnIndLinkKeys(50)
-      CI_52.BackColor = ColorChnIndLinkKeys(typeVctAlert_114)
-      CI_53.BackColor = ColorChnIndLinkKeys(typeBlockWireSignProtect)
-      CI_54.BackColor = ColorChnIndLinkKeys(excludingNumTypeDevice)
-      CI_55.BackColor = ColorChnIndLinkKeys(typeVctr_116)
+      CI_52.BackColor = ColorChnIndLinkKeys(51)
+      CI_53.BackColor = ColorChnIndLinkKeys(52)
+      CI_54.BackColor = ColorChnIndLinkKeys(53)
+      CI_55.BackColor = ColorChnIndLinkKeys(54)
       CI_56.BackColor = ColorChnIndLinkKeys(55)
       CI_57.BackColor = ColorChnIndLinkKeys(56)
       CI_58.BackColor = ColorChnIndLinkKeys(57)

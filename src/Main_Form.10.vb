@@ -63,7 +63,7 @@ Partial Public Class Main_Form
                     Select Case i
                         ' Channel buttons are named CI plus the one-based number. Channels 51-100,
                         ' 101-150 and 151-200 sit on AddPanel1, AddPanel2 and AddPanel3.
-                        Case 0 To typeImitatorPPKP
+                        Case 0 To 49
                             mainAddPanel.Controls("CI" & (i + 1)).BackColor = colorOff
                             SetColorChInd(mainAddPanel.Controls("CI" & (i + 1)), i + 1)
                         Case 50 To 99

@@ -175,12 +175,11 @@ Partial Public Class Main_Form
                     MsgBox("Внимание! Скорее всего пропала связь с прибором!!!    Перед началом работы с прибором, подключите его к компьютеру.", MsgBoxStyle.Critical, "Внимание!")
                     Me.Close()
                 End If
-                ' The loop polls until SAVE.TXT appears on the device or the count reaches
-                ' maxNpdOperatingTimeCC.
+                ' The loop polls until SAVE.TXT appears on the device or the count reaches 60000.
                 Do
                     i = i + 1
-                Loop Until ((File.Exists(pathToFile_ & "CFG\" & "SAVE.TXT")) Or (i = maxNpdOperatingTimeCC))
-                If i = maxNpdOperatingTimeCC Then
+                Loop Until ((File.Exists(pathToFile_ & "CFG\" & "SAVE.TXT")) Or (i = 60000))
+                If i = 60000 Then
                     MsgBox(" Не обнаружили файл CFG\SAVE.TXT!", MsgBoxStyle.Critical)
                     Me.Close()
                     Return False

@@ -59,10 +59,9 @@ Partial Public Class Main_Form
             End If
         Next
         'в строке number1 находится битная маска наличия зоны в 200-битном виде в 16-тиричной системе
-        Dim number1() As Char = New Char(typeImitatorPPKP) {}
+        Dim number1() As Char = New Char(49) {}
         Dim i1 As Integer
-        ' number1 has 50 hex digits (the upper bound typeImitatorPPKP is 49), 4 bits each, one bit
-        ' for each of the 200 indication channels.
+        ' number1 has 50 hex digits, 4 bits each, one bit for each of the 200 indication channels.
         For i1 = 0 To 49
             number1(i1) = "0"
         Next
@@ -185,7 +184,7 @@ Partial Public Class Main_Form
             End If
         Next
         'в строке number1 находится битная маска наличия зоны в 200-битном виде в 16-тиричной системе
-        Dim number1() As Char = New Char(typeImitatorPPKP) {}
+        Dim number1() As Char = New Char(49) {}
         Dim i1 As Integer
         For i1 = 0 To 49
             number1(i1) = "0"
@@ -337,8 +336,7 @@ Partial Public Class Main_Form
             Dim j As Integer = InStr(numK, ",")
             If j > 0 Then
                 ' Takes up to 12 characters starting two places after the comma, which skips ", ".
-                ' typeCommunicGSMOrEthernet (12) serves here only as that length.
-                addstr = Mid(listKey.Items(indConn), j + 2, typeCommunicGSMOrEthernet)
+                addstr = Mid(listKey.Items(indConn), j + 2, 12)
                 ' arrKeysMask is indexed by position in listKey, so both must stay in the same
                 ' order.
                 mask = arrKeysMask(indConn)

@@ -12,7 +12,7 @@ Partial Public Class Main_Form
         'zn11Vc2015_
         '
         Me.zn11Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn11Vc2015_.Location = New System.Drawing.Point(52, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn11Vc2015_.Location = New System.Drawing.Point(52, 39)
         Me.zn11Vc2015_.Name = "zn11Vc2015_"
         Me.zn11Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn11Vc2015_.TabIndex = 135
@@ -45,7 +45,7 @@ Partial Public Class Main_Form
         'zn14Vc2015_
         '
         Me.zn14Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn14Vc2015_.Location = New System.Drawing.Point(193, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn14Vc2015_.Location = New System.Drawing.Point(193, 39)
         Me.zn14Vc2015_.Name = "zn14Vc2015_"
         Me.zn14Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn14Vc2015_.TabIndex = 129
@@ -56,7 +56,7 @@ Partial Public Class Main_Form
         'zn10Vc2015_
         '
         Me.zn10Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn10Vc2015_.Location = New System.Drawing.Point(4, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn10Vc2015_.Location = New System.Drawing.Point(4, 39)
         Me.zn10Vc2015_.Name = "zn10Vc2015_"
         Me.zn10Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn10Vc2015_.TabIndex = 128
@@ -89,7 +89,7 @@ Partial Public Class Main_Form
         'zn17Vc2015_
         '
         Me.zn17Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn17Vc2015_.Location = New System.Drawing.Point(335, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn17Vc2015_.Location = New System.Drawing.Point(335, 39)
         Me.zn17Vc2015_.Name = "zn17Vc2015_"
         Me.zn17Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn17Vc2015_.TabIndex = 120
@@ -100,7 +100,7 @@ Partial Public Class Main_Form
         'zn13Vc2015_
         '
         Me.zn13Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn13Vc2015_.Location = New System.Drawing.Point(146, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn13Vc2015_.Location = New System.Drawing.Point(146, 39)
         Me.zn13Vc2015_.Name = "zn13Vc2015_"
         Me.zn13Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn13Vc2015_.TabIndex = 119
@@ -184,7 +184,7 @@ Partial Public Class Main_Form
         Me.RadioButton1.AutoSize = True
         Me.RadioButton1.Location = New System.Drawing.Point(4, 8)
         Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Size = New System.Drawing.Size(typeVctr_120_typ55, 24)
+        Me.RadioButton1.Size = New System.Drawing.Size(55, 24)
         Me.RadioButton1.TabIndex = 180
         Me.RadioButton1.TabStop = True
         Me.RadioButton1.Text = "Все"
@@ -252,7 +252,7 @@ Partial Public Class Main_Form
         Me.totalForChInd.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.totalForChInd.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.totalForChInd.ForeColor = System.Drawing.Color.Black
-        Me.totalForChInd.Location = New System.Drawing.Point(179, typeTextInfDisplay)
+        Me.totalForChInd.Location = New System.Drawing.Point(179, 11)
         Me.totalForChInd.MinimumSize = New System.Drawing.Size(470, 24)
         Me.totalForChInd.Name = "totalForChInd"
         Me.totalForChInd.Size = New System.Drawing.Size(470, 24)
@@ -266,7 +266,7 @@ Partial Public Class Main_Form
         Me.labZonaVectorAR.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.labZonaVectorAR.Location = New System.Drawing.Point(1114, 15)
         Me.labZonaVectorAR.Name = "labZonaVectorAR"
-        Me.labZonaVectorAR.Size = New System.Drawing.Size(numGeneralZoneVector120, 20)
+        Me.labZonaVectorAR.Size = New System.Drawing.Size(22, 20)
         Me.labZonaVectorAR.TabIndex = 177
         Me.labZonaVectorAR.Text = " 1"
         Me.labZonaVectorAR.Visible = False
@@ -354,19 +354,19 @@ Partial Public Class Main_Form
         'ToolStripMenuItemUndock
         '
         Me.ToolStripMenuItemUndock.Name = "ToolStripMenuItemUndock"
-        Me.ToolStripMenuItemUndock.Size = New System.Drawing.Size(225, numGeneralZoneVector120)
+        Me.ToolStripMenuItemUndock.Size = New System.Drawing.Size(225, 22)
         Me.ToolStripMenuItemUndock.Text = "Отвязать"
         '
         'ToolStripMenuItemFix
         '
         Me.ToolStripMenuItemFix.Name = "ToolStripMenuItemFix"
-        Me.ToolStripMenuItemFix.Size = New System.Drawing.Size(225, numGeneralZoneVector120)
+        Me.ToolStripMenuItemFix.Size = New System.Drawing.Size(225, 22)
         Me.ToolStripMenuItemFix.Text = "Привязать"
         '
         'ToolStripMenuItemUndockAllZones
         '
         Me.ToolStripMenuItemUndockAllZones.Name = "ToolStripMenuItemUndockAllZones"
-        Me.ToolStripMenuItemUndockAllZones.Size = New System.Drawing.Size(225, numGeneralZoneVector120)
+        Me.ToolStripMenuItemUndockAllZones.Size = New System.Drawing.Size(225, 22)
         Me.ToolStripMenuItemUndockAllZones.Text = "Отвязать все зоны прибора"
         Me.ToolStripMenuItemUndockAllZones.Visible = False
         '

@@ -1088,19 +1088,19 @@ Partial Class Main_Form
         'ToolStripMenuItemDel
         '
         Me.ToolStripMenuItemDel.Name = "ToolStripMenuItemDel"
-        Me.ToolStripMenuItemDel.Size = New System.Drawing.Size(225, numGeneralZoneVector120)
+        Me.ToolStripMenuItemDel.Size = New System.Drawing.Size(225, 22)
         Me.ToolStripMenuItemDel.Text = "Удалить прибор"
         '
         'ОткрепитьВсеЗоныПрибораToolStripMenuItem
         '
         Me.ОткрепитьВсеЗоныПрибораToolStripMenuItem.Name = "ОткрепитьВсеЗоныПрибораToolStripMenuItem"
-        Me.ОткрепитьВсеЗоныПрибораToolStripMenuItem.Size = New System.Drawing.Size(225, numGeneralZoneVector120)
+        Me.ОткрепитьВсеЗоныПрибораToolStripMenuItem.Size = New System.Drawing.Size(225, 22)
         Me.ОткрепитьВсеЗоныПрибораToolStripMenuItem.Text = "Отвязать все зоны прибора"
         '
         'ToolStripMenuInputNameDevice
         '
         Me.ToolStripMenuInputNameDevice.Name = "ToolStripMenuInputNameDevice"
-        Me.ToolStripMenuInputNameDevice.Size = New System.Drawing.Size(225, numGeneralZoneVector120)
+        Me.ToolStripMenuInputNameDevice.Size = New System.Drawing.Size(225, 22)
         Me.ToolStripMenuInputNameDevice.Text = "Задать наименование"
         '
         'mainAddPanel

@@ -30,7 +30,7 @@ Partial Public Class Main_Form
         Me.lbKey.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.lbKey.Location = New System.Drawing.Point(8, 324)
         Me.lbKey.Name = "lbKey"
-        Me.lbKey.Size = New System.Drawing.Size(typeVctr_116, 18)
+        Me.lbKey.Size = New System.Drawing.Size(54, 18)
         Me.lbKey.TabIndex = 153
         Me.lbKey.Text = "Ключи"
         '
@@ -58,19 +58,19 @@ Partial Public Class Main_Form
         'ToolStripMenuItemDelKey
         '
         Me.ToolStripMenuItemDelKey.Name = "ToolStripMenuItemDelKey"
-        Me.ToolStripMenuItemDelKey.Size = New System.Drawing.Size(189, numGeneralZoneVector120)
+        Me.ToolStripMenuItemDelKey.Size = New System.Drawing.Size(189, 22)
         Me.ToolStripMenuItemDelKey.Text = "Удалить ключ"
         '
         'ДобавитьКлючToolStripMenuItem
         '
         Me.ДобавитьКлючToolStripMenuItem.Name = "ДобавитьКлючToolStripMenuItem"
-        Me.ДобавитьКлючToolStripMenuItem.Size = New System.Drawing.Size(189, numGeneralZoneVector120)
+        Me.ДобавитьКлючToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.ДобавитьКлючToolStripMenuItem.Text = "Добавить ключ"
         '
         'ЗадатьНаименованиеToolStripMenuItem
         '
         Me.ЗадатьНаименованиеToolStripMenuItem.Name = "ЗадатьНаименованиеToolStripMenuItem"
-        Me.ЗадатьНаименованиеToolStripMenuItem.Size = New System.Drawing.Size(189, numGeneralZoneVector120)
+        Me.ЗадатьНаименованиеToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.ЗадатьНаименованиеToolStripMenuItem.Text = "Задать собственника"
         '
         'tabLinkPOO_Device
@@ -160,7 +160,7 @@ Partial Public Class Main_Form
         Me.listAddrDevLink.FormattingEnabled = True
         Me.listAddrDevLink.HorizontalScrollbar = True
         Me.listAddrDevLink.ItemHeight = 16
-        Me.listAddrDevLink.Location = New System.Drawing.Point(397, typeVctr_120_typ55)
+        Me.listAddrDevLink.Location = New System.Drawing.Point(397, 55)
         Me.listAddrDevLink.Name = "listAddrDevLink"
         Me.listAddrDevLink.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
         Me.listAddrDevLink.Size = New System.Drawing.Size(343, 194)
@@ -246,7 +246,7 @@ Partial Public Class Main_Form
         Me.cbCheckConf.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.cbCheckConf.Location = New System.Drawing.Point(222, 114)
         Me.cbCheckConf.Name = "cbCheckConf"
-        Me.cbCheckConf.Size = New System.Drawing.Size(373, numGeneralZoneAP220)
+        Me.cbCheckConf.Size = New System.Drawing.Size(373, 21)
         Me.cbCheckConf.TabIndex = 25
         Me.cbCheckConf.Text = "Проверить конфигурацию перед записью в панель"
         Me.cbCheckConf.UseVisualStyleBackColor = True
@@ -261,7 +261,7 @@ Partial Public Class Main_Form
         Me.panelForNLineCryptWait.Controls.Add(Me.cbIsCrypt)
         Me.panelForNLineCryptWait.Controls.Add(Me.lbSetLineCryptWait)
         Me.panelForNLineCryptWait.Controls.Add(Me.btnWriteNLineCryptWait)
-        Me.panelForNLineCryptWait.Location = New System.Drawing.Point(863, numGeneralZoneVector120)
+        Me.panelForNLineCryptWait.Location = New System.Drawing.Point(863, 22)
         Me.panelForNLineCryptWait.Name = "panelForNLineCryptWait"
         Me.panelForNLineCryptWait.Size = New System.Drawing.Size(368, 198)
         Me.panelForNLineCryptWait.TabIndex = 24
@@ -273,7 +273,7 @@ Partial Public Class Main_Form
         Me.panelWait.Controls.Add(Me.rbWait200ms)
         Me.panelWait.Controls.Add(Me.rbWait50ms)
         Me.panelWait.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.panelWait.Location = New System.Drawing.Point(247, typeVctr_116)
+        Me.panelWait.Location = New System.Drawing.Point(247, 54)
         Me.panelWait.Name = "panelWait"
         Me.panelWait.Size = New System.Drawing.Size(111, 40)
         Me.panelWait.TabIndex = 18
@@ -306,7 +306,7 @@ Partial Public Class Main_Form
         Me.panelSelNLine.Controls.Add(Me.rbNlineIs2)
         Me.panelSelNLine.Controls.Add(Me.rbNlineIs1)
         Me.panelSelNLine.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.panelSelNLine.Location = New System.Drawing.Point(typeCommunicGSMOrEthernet, typeVctr_116)
+        Me.panelSelNLine.Location = New System.Drawing.Point(12, 54)
         Me.panelSelNLine.Name = "panelSelNLine"
         Me.panelSelNLine.Size = New System.Drawing.Size(96, 40)
         Me.panelSelNLine.TabIndex = 17
@@ -943,7 +943,7 @@ Partial Public Class Main_Form
         'zn19Vc2015_
         '
         Me.zn19Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn19Vc2015_.Location = New System.Drawing.Point(426, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn19Vc2015_.Location = New System.Drawing.Point(426, 39)
         Me.zn19Vc2015_.Name = "zn19Vc2015_"
         Me.zn19Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn19Vc2015_.TabIndex = 147
@@ -954,7 +954,7 @@ Partial Public Class Main_Form
         'zn18Vc2015_
         '
         Me.zn18Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn18Vc2015_.Location = New System.Drawing.Point(380, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn18Vc2015_.Location = New System.Drawing.Point(380, 39)
         Me.zn18Vc2015_.Name = "zn18Vc2015_"
         Me.zn18Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn18Vc2015_.TabIndex = 146
@@ -965,7 +965,7 @@ Partial Public Class Main_Form
         'zn16Vc2015_
         '
         Me.zn16Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn16Vc2015_.Location = New System.Drawing.Point(287, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn16Vc2015_.Location = New System.Drawing.Point(287, 39)
         Me.zn16Vc2015_.Name = "zn16Vc2015_"
         Me.zn16Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn16Vc2015_.TabIndex = 145
@@ -976,7 +976,7 @@ Partial Public Class Main_Form
         'zn12Vc2015_
         '
         Me.zn12Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn12Vc2015_.Location = New System.Drawing.Point(98, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn12Vc2015_.Location = New System.Drawing.Point(98, 39)
         Me.zn12Vc2015_.Name = "zn12Vc2015_"
         Me.zn12Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn12Vc2015_.TabIndex = 144
@@ -1009,7 +1009,7 @@ Partial Public Class Main_Form
         'zn15Vc2015_
         '
         Me.zn15Vc2015_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.zn15Vc2015_.Location = New System.Drawing.Point(239, subTypeVctr_120_typ55MaxSubTyp2)
+        Me.zn15Vc2015_.Location = New System.Drawing.Point(239, 39)
         Me.zn15Vc2015_.Name = "zn15Vc2015_"
         Me.zn15Vc2015_.Size = New System.Drawing.Size(42, 26)
         Me.zn15Vc2015_.TabIndex = 136

@@ -7,7 +7,7 @@ Partial Class Main_Form
         Me.npdOperatingTimeCC.Maximum = New Decimal(New Integer() {maxNpdOperatingTimeCC, 0, 0, 0})
         Me.npdOperatingTimeCC.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.npdOperatingTimeCC.Name = "npdOperatingTimeCC"
-        Me.npdOperatingTimeCC.Size = New System.Drawing.Size(103, numGeneralZoneAP220)
+        Me.npdOperatingTimeCC.Size = New System.Drawing.Size(103, 21)
         Me.npdOperatingTimeCC.TabIndex = 213
         Me.npdOperatingTimeCC.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
@@ -195,13 +195,13 @@ Partial Class Main_Form
         'fixChanCommWithRele
         '
         Me.fixChanCommWithRele.Name = "fixChanCommWithRele"
-        Me.fixChanCommWithRele.Size = New System.Drawing.Size(131, numGeneralZoneVector120)
+        Me.fixChanCommWithRele.Size = New System.Drawing.Size(131, 22)
         Me.fixChanCommWithRele.Text = "Привязать"
         '
         'undockChanCommWithRele
         '
         Me.undockChanCommWithRele.Name = "undockChanCommWithRele"
-        Me.undockChanCommWithRele.Size = New System.Drawing.Size(131, numGeneralZoneVector120)
+        Me.undockChanCommWithRele.Size = New System.Drawing.Size(131, 22)
         Me.undockChanCommWithRele.Text = "Отвязать"
         '
         'CI_150_
@@ -296,7 +296,7 @@ Partial Class Main_Form
         '
         Me.CI_142_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_142_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_142_.Location = New System.Drawing.Point(226, subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_142_.Location = New System.Drawing.Point(226, 29)
         Me.CI_142_.Name = "CI_142_"
         Me.CI_142_.Size = New System.Drawing.Size(42, 26)
         Me.CI_142_.TabIndex = 189
@@ -406,7 +406,7 @@ Partial Class Main_Form
         '
         Me.CI_132_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_132_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_132_.Location = New System.Drawing.Point(171, subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_132_.Location = New System.Drawing.Point(171, 29)
         Me.CI_132_.Name = "CI_132_"
         Me.CI_132_.Size = New System.Drawing.Size(42, 26)
         Me.CI_132_.TabIndex = 179
@@ -516,7 +516,7 @@ Partial Class Main_Form
         '
         Me.CI_122_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_122_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_122_.Location = New System.Drawing.Point(115, subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_122_.Location = New System.Drawing.Point(115, 29)
         Me.CI_122_.Name = "CI_122_"
         Me.CI_122_.Size = New System.Drawing.Size(42, 26)
         Me.CI_122_.TabIndex = 169
@@ -626,7 +626,7 @@ Partial Class Main_Form
         '
         Me.CI_112_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_112_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_112_.Location = New System.Drawing.Point(60, subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_112_.Location = New System.Drawing.Point(60, 29)
         Me.CI_112_.Name = "CI_112_"
         Me.CI_112_.Size = New System.Drawing.Size(42, 26)
         Me.CI_112_.TabIndex = 159
@@ -736,7 +736,7 @@ Partial Class Main_Form
         '
         Me.CI_102_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_102_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_102_.Location = New System.Drawing.Point(4, subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_102_.Location = New System.Drawing.Point(4, 29)
         Me.CI_102_.Name = "CI_102_"
         Me.CI_102_.Size = New System.Drawing.Size(42, 26)
         Me.CI_102_.TabIndex = 149
@@ -907,7 +907,7 @@ Partial Class Main_Form
         '
         Me.CI_192_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_192_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_192_.Location = New System.Drawing.Point(226, subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_192_.Location = New System.Drawing.Point(226, 29)
         Me.CI_192_.Name = "CI_192_"
         Me.CI_192_.Size = New System.Drawing.Size(42, 26)
         Me.CI_192_.TabIndex = 189
@@ -1017,7 +1017,7 @@ Partial Class Main_Form
         '
         Me.CI_182_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_182_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_182_.Location = New System.Drawing.Point(170, subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_182_.Location = New System.Drawing.Point(170, 29)
         Me.CI_182_.Name = "CI_182_"
         Me.CI_182_.Size = New System.Drawing.Size(42, 26)
         Me.CI_182_.TabIndex = 179

@@ -603,7 +603,7 @@ Partial Public Class Main_Form
         Me.lbChainInd.AutoSize = True
         Me.lbChainInd.BackColor = System.Drawing.SystemColors.Control
         Me.lbChainInd.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.lbChainInd.Location = New System.Drawing.Point(8, typeTextInfDisplay)
+        Me.lbChainInd.Location = New System.Drawing.Point(8, 11)
         Me.lbChainInd.Name = "lbChainInd"
         Me.lbChainInd.Size = New System.Drawing.Size(139, 18)
         Me.lbChainInd.TabIndex = 121
@@ -997,7 +997,7 @@ Partial Public Class Main_Form
         Me.npdDelayOperationCC.Location = New System.Drawing.Point(2, 20)
         Me.npdDelayOperationCC.Maximum = New Decimal(New Integer() {maxNpdOperatingTimeCC, 0, 0, 0})
         Me.npdDelayOperationCC.Name = "npdDelayOperationCC"
-        Me.npdDelayOperationCC.Size = New System.Drawing.Size(103, numGeneralZoneAP220)
+        Me.npdDelayOperationCC.Size = New System.Drawing.Size(103, 21)
         Me.npdDelayOperationCC.TabIndex = 214
         '
         'lbDelayOperationCC
@@ -1005,7 +1005,7 @@ Partial Public Class Main_Form
         Me.lbDelayOperationCC.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.lbDelayOperationCC.AutoSize = True
         Me.lbDelayOperationCC.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.lbDelayOperationCC.Location = New System.Drawing.Point(159, numGeneralZoneAP220)
+        Me.lbDelayOperationCC.Location = New System.Drawing.Point(159, 21)
         Me.lbDelayOperationCC.Name = "lbDelayOperationCC"
         Me.lbDelayOperationCC.Size = New System.Drawing.Size(307, 16)
         Me.lbDelayOperationCC.TabIndex = 217

@@ -46,7 +46,7 @@ Partial Class Main_Form
         '
         Me.CI_42_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_42_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_42_.Location = New System.Drawing.Point(225, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_42_.Location = New System.Drawing.Point(225, 29)
         Me.CI_42_.Name = "CI_42_"
         Me.CI_42_.Size = New System.Drawing.Size(42, 26)
         Me.CI_42_.TabIndex = 139
@@ -156,7 +156,7 @@ Partial Class Main_Form
         '
         Me.CI_32_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_32_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_32_.Location = New System.Drawing.Point(170, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_32_.Location = New System.Drawing.Point(170, 29)
         Me.CI_32_.Name = "CI_32_"
         Me.CI_32_.Size = New System.Drawing.Size(42, 26)
         Me.CI_32_.TabIndex = 129
@@ -266,7 +266,7 @@ Partial Class Main_Form
         '
         Me.CI_22_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_22_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_22_.Location = New System.Drawing.Point(116, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_22_.Location = New System.Drawing.Point(116, 29)
         Me.CI_22_.Name = "CI_22_"
         Me.CI_22_.Size = New System.Drawing.Size(42, 26)
         Me.CI_22_.TabIndex = 119
@@ -376,7 +376,7 @@ Partial Class Main_Form
         '
         Me.CI_12_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_12_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_12_.Location = New System.Drawing.Point(61, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_12_.Location = New System.Drawing.Point(61, 29)
         Me.CI_12_.Name = "CI_12_"
         Me.CI_12_.Size = New System.Drawing.Size(42, 26)
         Me.CI_12_.TabIndex = 109
@@ -486,7 +486,7 @@ Partial Class Main_Form
         '
         Me.CI_2_.ContextMenuStrip = Me.ContextMenuStripForChsComms
         Me.CI_2_.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_2_.Location = New System.Drawing.Point(5, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.CI_2_.Location = New System.Drawing.Point(5, 29)
         Me.CI_2_.Name = "CI_2_"
         Me.CI_2_.Size = New System.Drawing.Size(42, 26)
         Me.CI_2_.TabIndex = 99
@@ -677,7 +677,7 @@ Partial Class Main_Form
         Me.Panel2.Controls.Add(Me.Button307)
         Me.Panel2.Controls.Add(Me.Button308)
         Me.Panel2.Controls.Add(Me.Button309)
-        Me.Panel2.Location = New System.Drawing.Point(555, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.Panel2.Location = New System.Drawing.Point(555, 29)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(273, 264)
         Me.Panel2.TabIndex = 169

@@ -222,7 +222,7 @@ Partial Class Main_Form
         Me.Panel3.Controls.Add(Me.Button358)
         Me.Panel3.Controls.Add(Me.Button359)
         Me.Panel3.Controls.Add(Me.Button360)
-        Me.Panel3.Location = New System.Drawing.Point(828, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.Panel3.Location = New System.Drawing.Point(828, 29)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(273, 264)
         Me.Panel3.TabIndex = 168
@@ -844,7 +844,7 @@ Partial Class Main_Form
         Me.Panel4.Controls.Add(Me.Button409)
         Me.Panel4.Controls.Add(Me.Button410)
         Me.Panel4.Controls.Add(Me.Button411)
-        Me.Panel4.Location = New System.Drawing.Point(280, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.Panel4.Location = New System.Drawing.Point(280, 29)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(275, 264)
         Me.Panel4.TabIndex = 167
@@ -930,7 +930,7 @@ Partial Class Main_Form
         '
         Me.Button369.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
         Me.Button369.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Button369.Location = New System.Drawing.Point(224, Me.typeVctr_120_typ55)
+        Me.Button369.Location = New System.Drawing.Point(224, 55)
         Me.Button369.Name = "Button369"
         Me.Button369.Size = New System.Drawing.Size(42, 24)
         Me.Button369.TabIndex = 190
@@ -941,7 +941,7 @@ Partial Class Main_Form
         '
         Me.Button370.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
         Me.Button370.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Button370.Location = New System.Drawing.Point(224, Me.subTypeVctr_120_typ50MaxSubTyp)
+        Me.Button370.Location = New System.Drawing.Point(224, 29)
         Me.Button370.Name = "Button370"
         Me.Button370.Size = New System.Drawing.Size(42, 24)
         Me.Button370.TabIndex = 189
@@ -1040,7 +1040,7 @@ Partial Class Main_Form
         '
         Me.Button379.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
         Me.Button379.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Button379.Location = New System.Drawing.Point(169, Me.typeVctr_120_typ55)
+        Me.Button379.Location = New System.Drawing.Point(169, 55)
         Me.Button379.Name = "Button379"
         Me.Button379.Size = New System.Drawing.Size(42, 24)
         Me.Button379.TabIndex = 180

@@ -31,8 +31,8 @@ Partial Public Class Main_Form
         ' Where a named constant is the argument, its value decides which channel entry this
         ' button shows. Changing such a constant elsewhere changes what CI11, CI12 and the like
         ' display here.
-        CI11.BackColor = SetColorChInd(CI11, typeTextInfDisplay)
-        CI12.BackColor = SetColorChInd(CI12, typeCommunicGSMOrEthernet)
+        CI11.BackColor = SetColorChInd(CI11, 11)
+        CI12.BackColor = SetColorChInd(CI12, 12)
         CI13.BackColor = SetColorChInd(CI13, 13)
         CI14.BackColor = SetColorChInd(CI14, 14)
         CI15.BackColor = SetColorChInd(CI15, 15)
@@ -42,8 +42,8 @@ Partial Public Class Main_Form
         CI19.BackColor = SetColorChInd(CI19, 19)
         CI20.BackColor = SetColorChInd(CI20, 20)
 
-        CI21.BackColor = SetColorChInd(CI21, numGeneralZoneAP220)
-        CI22.BackColor = SetColorChInd(CI22, numGeneralZoneVector120)
+        CI21.BackColor = SetColorChInd(CI21, 21)
+        CI22.BackColor = SetColorChInd(CI22, 22)
         CI23.BackColor = SetColorChInd(CI23, 23)
 
         CI24.BackColor = SetColorChInd(CI24, 24)
@@ -51,7 +51,7 @@ Partial Public Class Main_Form
         CI26.BackColor = SetColorChInd(CI26, 26)
         CI27.BackColor = SetColorChInd(CI27, 27)
         CI28.BackColor = SetColorChInd(CI28, 28)
-        CI29.BackColor = SetColorChInd(CI29, subTypeVctr_120_typ50MaxSubTyp)
+        CI29.BackColor = SetColorChInd(CI29, 29)
 
         CI30.BackColor = SetColorChInd(CI30, 30)
         CI31.BackColor = SetColorChInd(CI31, 31)
@@ -63,7 +63,7 @@ Partial Public Class Main_Form
         CI37.BackColor = SetColorChInd(CI37, 37)
         CI38.BackColor = SetColorChInd(CI38, 38)
 
-        CI39.BackColor = SetColorChInd(CI39, subTypeVctr_120_typ55MaxSubTyp2)
+        CI39.BackColor = SetColorChInd(CI39, 39)
 
         CI40.BackColor = SetColorChInd(CI40, 40)
         CI41.BackColor = SetColorChInd(CI41, 41)
@@ -75,15 +75,15 @@ Partial Public Class Main_Form
         CI47.BackColor = SetColorChInd(CI47, 47)
         CI48.BackColor = SetColorChInd(CI48, 48)
 
-        CI49.BackColor = SetColorChInd(CI49, typeImitatorPPKP)
+        CI49.BackColor = SetColorChInd(CI49, 49)
         CI50.BackColor = SetColorChInd(CI50, 50)
 
         CI51.BackColor = SetColorChInd(CI51, 51)
         CI52.BackColor = SetColorChInd(CI52, 52)
         CI53.BackColor = SetColorChInd(CI53, 53)
 
-        CI54.BackColor = SetColorChInd(CI54, typeVctr_116)
-        CI55.BackColor = SetColorChInd(CI55, typeVctr_120_typ55)
+        CI54.BackColor = SetColorChInd(CI54, 54)
+        CI55.BackColor = SetColorChInd(CI55, 55)
 
         CI56.BackColor = SetColorChInd(CI56, 56)
         CI57.BackColor = SetColorChInd(CI57, 57)
@@ -262,8 +262,8 @@ Partial Public Class Main_Form
         CI52.BackColor = SetColorChInd(CI52, 52)
         CI53.BackColor = SetColorChInd(CI53, 53)
 
-        CI54.BackColor = SetColorChInd(CI54, typeVctr_116)
-        CI55.BackColor = SetColorChInd(CI55, typeVctr_120_typ55)
+        CI54.BackColor = SetColorChInd(CI54, 54)
+        CI55.BackColor = SetColorChInd(CI55, 55)
 
         CI56.BackColor = SetColorChInd(CI56, 56)
         CI57.BackColor = SetColorChInd(CI57, 57)
