@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 Imports conf_Mitavik_KP
 
-' Тесты описок в Main_Form (issue 5): по одному на описку.
+' Тесты описок в Main_Form: по одному на описку.
 Public Class SlipTests
     <Fact>
     Public Sub CheckReadingConf_PooMask_StaysHex()
