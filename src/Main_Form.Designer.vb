@@ -1,1070 +1,1137 @@
-Partial Class Main_Form
+Option Strict On
+Option Explicit On
+
+Imports System.IO.Ports
+Imports System.Threading
+Imports System.ComponentModel
+Partial Public Class Main_Form
     Inherits System.Windows.Forms.Form
-
-
-    'Примечание: следующая процедура является обязательной для конструктора форм Windows Forms
-    'Для ее изменения используйте конструктор форм Windows Form.  
-    'Не изменяйте ее в редакторе исходного кода.
+#Region " Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Main_Form))
-        Me.Button701 = New System.Windows.Forms.Button
-        Me.Button702 = New System.Windows.Forms.Button
-        Me.Button703 = New System.Windows.Forms.Button
-        Me.Button704 = New System.Windows.Forms.Button
-        Me.Button705 = New System.Windows.Forms.Button
-        Me.Button706 = New System.Windows.Forms.Button
-        Me.Button707 = New System.Windows.Forms.Button
-        Me.Button708 = New System.Windows.Forms.Button
-        Me.Button709 = New System.Windows.Forms.Button
-        Me.Button710 = New System.Windows.Forms.Button
-        Me.Button711 = New System.Windows.Forms.Button
-        Me.Panel11 = New System.Windows.Forms.Panel
-        Me.Button712 = New System.Windows.Forms.Button
-        Me.Button713 = New System.Windows.Forms.Button
-        Me.Button714 = New System.Windows.Forms.Button
-        Me.Button715 = New System.Windows.Forms.Button
-        Me.Button716 = New System.Windows.Forms.Button
-        Me.Button717 = New System.Windows.Forms.Button
-        Me.Button718 = New System.Windows.Forms.Button
-        Me.Button719 = New System.Windows.Forms.Button
-        Me.Button720 = New System.Windows.Forms.Button
-        Me.Button721 = New System.Windows.Forms.Button
-        Me.Button722 = New System.Windows.Forms.Button
-        Me.Button723 = New System.Windows.Forms.Button
-        Me.Button724 = New System.Windows.Forms.Button
-        Me.Button725 = New System.Windows.Forms.Button
-        Me.Button726 = New System.Windows.Forms.Button
-        Me.Button727 = New System.Windows.Forms.Button
-        Me.Button728 = New System.Windows.Forms.Button
-        Me.Button729 = New System.Windows.Forms.Button
-        Me.Button730 = New System.Windows.Forms.Button
-        Me.Button731 = New System.Windows.Forms.Button
-        Me.Button732 = New System.Windows.Forms.Button
-        Me.Button733 = New System.Windows.Forms.Button
-        Me.Button734 = New System.Windows.Forms.Button
-        Me.Button735 = New System.Windows.Forms.Button
-        Me.Button736 = New System.Windows.Forms.Button
-        Me.Button737 = New System.Windows.Forms.Button
-        Me.Button738 = New System.Windows.Forms.Button
-        Me.Button739 = New System.Windows.Forms.Button
-        Me.Button740 = New System.Windows.Forms.Button
-        Me.Button741 = New System.Windows.Forms.Button
-        Me.Button742 = New System.Windows.Forms.Button
-        Me.Button743 = New System.Windows.Forms.Button
-        Me.Button744 = New System.Windows.Forms.Button
-        Me.Button745 = New System.Windows.Forms.Button
-        Me.Button746 = New System.Windows.Forms.Button
-        Me.Button747 = New System.Windows.Forms.Button
-        Me.Button748 = New System.Windows.Forms.Button
-        Me.Button749 = New System.Windows.Forms.Button
-        Me.Button750 = New System.Windows.Forms.Button
-        Me.Button751 = New System.Windows.Forms.Button
-        Me.Button752 = New System.Windows.Forms.Button
-        Me.Button753 = New System.Windows.Forms.Button
-        Me.Button754 = New System.Windows.Forms.Button
-        Me.Button755 = New System.Windows.Forms.Button
-        Me.Button756 = New System.Windows.Forms.Button
-        Me.Button757 = New System.Windows.Forms.Button
-        Me.Button758 = New System.Windows.Forms.Button
-        Me.Button759 = New System.Windows.Forms.Button
-        Me.Button760 = New System.Windows.Forms.Button
-        Me.Button761 = New System.Windows.Forms.Button
-        Me.Panel12 = New System.Windows.Forms.Panel
-        Me.Button762 = New System.Windows.Forms.Button
-        Me.Button763 = New System.Windows.Forms.Button
-        Me.Button764 = New System.Windows.Forms.Button
-        Me.Button765 = New System.Windows.Forms.Button
-        Me.Button766 = New System.Windows.Forms.Button
-        Me.Button767 = New System.Windows.Forms.Button
-        Me.Button768 = New System.Windows.Forms.Button
-        Me.Button769 = New System.Windows.Forms.Button
-        Me.Button770 = New System.Windows.Forms.Button
-        Me.Button771 = New System.Windows.Forms.Button
-        Me.Button772 = New System.Windows.Forms.Button
-        Me.Button773 = New System.Windows.Forms.Button
-        Me.Button774 = New System.Windows.Forms.Button
-        Me.Button775 = New System.Windows.Forms.Button
-        Me.Button776 = New System.Windows.Forms.Button
-        Me.Button777 = New System.Windows.Forms.Button
-        Me.Button778 = New System.Windows.Forms.Button
-        Me.Button779 = New System.Windows.Forms.Button
-        Me.Button780 = New System.Windows.Forms.Button
-        Me.Button781 = New System.Windows.Forms.Button
-        Me.Button782 = New System.Windows.Forms.Button
-        Me.Button783 = New System.Windows.Forms.Button
-        Me.Button784 = New System.Windows.Forms.Button
-        Me.Button785 = New System.Windows.Forms.Button
-        Me.Button786 = New System.Windows.Forms.Button
-        Me.Button787 = New System.Windows.Forms.Button
-        Me.Button788 = New System.Windows.Forms.Button
-        Me.Button789 = New System.Windows.Forms.Button
-        Me.Button790 = New System.Windows.Forms.Button
-        Me.Button791 = New System.Windows.Forms.Button
-        Me.Button792 = New System.Windows.Forms.Button
-        Me.Button793 = New System.Windows.Forms.Button
-        Me.Button794 = New System.Windows.Forms.Button
-        Me.Button795 = New System.Windows.Forms.Button
-        Me.Button796 = New System.Windows.Forms.Button
-        Me.Button797 = New System.Windows.Forms.Button
-        Me.Button798 = New System.Windows.Forms.Button
-        Me.Button799 = New System.Windows.Forms.Button
-        Me.Button800 = New System.Windows.Forms.Button
-        Me.Button801 = New System.Windows.Forms.Button
-        Me.Button802 = New System.Windows.Forms.Button
-        Me.Button803 = New System.Windows.Forms.Button
-        Me.Button804 = New System.Windows.Forms.Button
-        Me.Button805 = New System.Windows.Forms.Button
-        Me.Button806 = New System.Windows.Forms.Button
-        Me.Button807 = New System.Windows.Forms.Button
-        Me.Button808 = New System.Windows.Forms.Button
-        Me.Button809 = New System.Windows.Forms.Button
-        Me.Button810 = New System.Windows.Forms.Button
-        Me.Button811 = New System.Windows.Forms.Button
-        Me.ListBox3 = New System.Windows.Forms.ListBox
-        Me.Panel13 = New System.Windows.Forms.Panel
-        Me.Button812 = New System.Windows.Forms.Button
-        Me.Button813 = New System.Windows.Forms.Button
-        Me.Button814 = New System.Windows.Forms.Button
-        Me.Button815 = New System.Windows.Forms.Button
-        Me.Button816 = New System.Windows.Forms.Button
-        Me.Button817 = New System.Windows.Forms.Button
-        Me.Button818 = New System.Windows.Forms.Button
-        Me.Button819 = New System.Windows.Forms.Button
-        Me.Button820 = New System.Windows.Forms.Button
-        Me.Button821 = New System.Windows.Forms.Button
-        Me.Button822 = New System.Windows.Forms.Button
-        Me.Button823 = New System.Windows.Forms.Button
-        Me.Button824 = New System.Windows.Forms.Button
-        Me.Button825 = New System.Windows.Forms.Button
-        Me.Button826 = New System.Windows.Forms.Button
-        Me.Button827 = New System.Windows.Forms.Button
-        Me.Button828 = New System.Windows.Forms.Button
-        Me.Button829 = New System.Windows.Forms.Button
-        Me.Button830 = New System.Windows.Forms.Button
-        Me.Button831 = New System.Windows.Forms.Button
-        Me.Button832 = New System.Windows.Forms.Button
-        Me.Button833 = New System.Windows.Forms.Button
-        Me.Button834 = New System.Windows.Forms.Button
-        Me.Button835 = New System.Windows.Forms.Button
-        Me.Button836 = New System.Windows.Forms.Button
-        Me.Button837 = New System.Windows.Forms.Button
-        Me.Button838 = New System.Windows.Forms.Button
-        Me.Button839 = New System.Windows.Forms.Button
-        Me.Button840 = New System.Windows.Forms.Button
-        Me.Button841 = New System.Windows.Forms.Button
-        Me.Button842 = New System.Windows.Forms.Button
-        Me.Button843 = New System.Windows.Forms.Button
-        Me.Button844 = New System.Windows.Forms.Button
-        Me.Button845 = New System.Windows.Forms.Button
-        Me.Button846 = New System.Windows.Forms.Button
-        Me.Button847 = New System.Windows.Forms.Button
-        Me.Button848 = New System.Windows.Forms.Button
-        Me.Button849 = New System.Windows.Forms.Button
-        Me.Button850 = New System.Windows.Forms.Button
-        Me.Button851 = New System.Windows.Forms.Button
-        Me.Button852 = New System.Windows.Forms.Button
-        Me.Button853 = New System.Windows.Forms.Button
-        Me.Button854 = New System.Windows.Forms.Button
-        Me.Button855 = New System.Windows.Forms.Button
-        Me.Button856 = New System.Windows.Forms.Button
-        Me.Button857 = New System.Windows.Forms.Button
-        Me.Button858 = New System.Windows.Forms.Button
-        Me.Button859 = New System.Windows.Forms.Button
-        Me.Button860 = New System.Windows.Forms.Button
-        Me.Button861 = New System.Windows.Forms.Button
-        Me.Label10 = New System.Windows.Forms.Label
-        Me.Label13 = New System.Windows.Forms.Label
-        Me.Timer_IsLinkDevice = New System.Windows.Forms.Timer(Me.components)
-        Me.StatusStripMy.SuspendLayout()
-        Me.tlstrMenuTop.SuspendLayout()
-        Me.tabHelp.SuspendLayout()
-        Me.tabCtrlJrnEvnt.SuspendLayout()
-        Me.tabKey.SuspendLayout()
-        Me.AddPanelForKeys2.SuspendLayout()
-        Me.ContextMenuStripForChnIndKeyMy.SuspendLayout()
-        Me.AddPanelForKeys3.SuspendLayout()
-        Me.AddPanelForKeys1.SuspendLayout()
-        Me.MainPanelForKeys.SuspendLayout()
-        Me.ContextMenuStripForKeys.SuspendLayout()
-        Me.tabLinkPOO_Device.SuspendLayout()
-        Me.tabReadWriteConf.SuspendLayout()
-        Me.panelForNLineCryptWait.SuspendLayout()
-        Me.panelWait.SuspendLayout()
-        Me.panelSelNLine.SuspendLayout()
-        Me.tabCtrlConf.SuspendLayout()
-        Me.panelZones.SuspendLayout()
-        Me.Panel1.SuspendLayout()
-        Me.AddPanel2.SuspendLayout()
-        Me.ContextMenuStripChanelIndic.SuspendLayout()
-        Me.AddPanel3.SuspendLayout()
-        Me.AddPanel1.SuspendLayout()
-        Me.ContextMenuStripForDevice.SuspendLayout()
-        Me.mainAddPanel.SuspendLayout()
-        Me.tabCtrl_.SuspendLayout()
-        Me.tabGroupsAlerts.SuspendLayout()
-        Me.tabRele.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
-        CType(Me.npdDelayOperationCC, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.grbWorkCC.SuspendLayout()
-        CType(Me.npdOperatingTimeCC, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.AddPanelForCC2.SuspendLayout()
-        Me.ContextMenuStripForChsComms.SuspendLayout()
-        Me.AddPanelForCC3.SuspendLayout()
-        Me.AddPanelForCC1.SuspendLayout()
-        Me.MainPanelForCC.SuspendLayout()
-        Me.Panel2.SuspendLayout()
-        Me.Panel3.SuspendLayout()
-        Me.Panel4.SuspendLayout()
-        Me.Panel5.SuspendLayout()
-        Me.Panel10.SuspendLayout()
-        Me.Panel11.SuspendLayout()
-        Me.Panel12.SuspendLayout()
-        Me.Panel13.SuspendLayout()
-        Me.SuspendLayout()
-        '
-        'StatusStripMy
-        '
-        Me.StatusStripMy.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.statusBarMy_1})
-        Me.StatusStripMy.Location = New System.Drawing.Point(0, 683)
-        Me.StatusStripMy.Name = "StatusStripMy"
-        Me.StatusStripMy.Padding = New System.Windows.Forms.Padding(2, 0, 21, 0)
-        Me.StatusStripMy.Size = New System.Drawing.Size(1269, 22)
-        Me.StatusStripMy.TabIndex = 120
-        Me.StatusStripMy.Text = "StatusStrip1"
-        '
-        'statusBarMy_1
-        '
-        Me.statusBarMy_1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.statusBarMy_1.Name = "statusBarMy_1"
-        Me.statusBarMy_1.Size = New System.Drawing.Size(361, 17)
-        Me.statusBarMy_1.Text = "Внимание! Здесь будут подсказки по ходу работы программы."
-        '
-        'OpenFileDialog1
-        '
-        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        '
-        'tlstrMenuTop
-        '
-        Me.tlstrMenuTop.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.tlstrMenuTop.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.exitPRO, Me.ToolStripTextBox1, Me.tsBtnReadConf, Me.tsBtnWriteConf, Me.ToolStripTextBox3, Me.ToolStripTextBox5, Me.ToolStripTextBox6, Me.ToolStripTextBox7, Me.ToolStripTextBox8, Me.ToolStripTextBox9, Me.ToolStripTextBox10, Me.ToolStripTextBox11, Me.ToolStripTextBox4, Me.ToolStripTextBox13, Me.ToolStripTextBox14, Me.ToolStripTextBox15, Me.ToolStripTextBox12, Me.ToolStripTextBox16, Me.ToolStripTextBox17, Me.ToolStripTextBox18, Me.ToolStripTextBox19, Me.ToolStripTextBox20, Me.ToolStripTextBox25, Me.ToolStripTextBox24, Me.ToolStripTextBox23, Me.ToolStripTextBox22, Me.ToolStripTextBox21, Me.ToolStripTextBox2, Me.setWindConf, Me.AboutPRO})
-        Me.tlstrMenuTop.Location = New System.Drawing.Point(0, 0)
-        Me.tlstrMenuTop.Name = "tlstrMenuTop"
-        Me.tlstrMenuTop.Padding = New System.Windows.Forms.Padding(0, 0, 2, 0)
-        Me.tlstrMenuTop.Size = New System.Drawing.Size(1269, 43)
-        Me.tlstrMenuTop.TabIndex = 118
-        Me.tlstrMenuTop.Text = "ToolStrip1"
-        '
-        'exitPRO
-        '
-        Me.exitPRO.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.exitPRO.Image = CType(resources.GetObject("exitPRO.Image"), System.Drawing.Image)
-        Me.exitPRO.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.exitPRO.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.exitPRO.Name = "exitPRO"
-        Me.exitPRO.Size = New System.Drawing.Size(36, 40)
-        Me.exitPRO.Text = "ToolStripButton1"
-        Me.exitPRO.ToolTipText = "Выход"
-        '
-        'ToolStripTextBox1
-        '
-        Me.ToolStripTextBox1.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox1.Enabled = False
-        Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(40, 43)
-        '
-        'tsBtnReadConf
-        '
-        Me.tsBtnReadConf.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsBtnReadConf.Image = CType(resources.GetObject("tsBtnReadConf.Image"), System.Drawing.Image)
-        Me.tsBtnReadConf.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.tsBtnReadConf.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsBtnReadConf.Name = "tsBtnReadConf"
-        Me.tsBtnReadConf.Size = New System.Drawing.Size(36, 40)
-        Me.tsBtnReadConf.Text = "Чтение конфигурации"
-        '
-        'tsBtnWriteConf
-        '
-        Me.tsBtnWriteConf.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsBtnWriteConf.Enabled = False
-        Me.tsBtnWriteConf.Image = CType(resources.GetObject("tsBtnWriteConf.Image"), System.Drawing.Image)
-        Me.tsBtnWriteConf.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.tsBtnWriteConf.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsBtnWriteConf.Name = "tsBtnWriteConf"
-        Me.tsBtnWriteConf.Size = New System.Drawing.Size(36, 40)
-        Me.tsBtnWriteConf.Text = "Запись конфигурации"
-        '
-        'ToolStripTextBox3
-        '
-        Me.ToolStripTextBox3.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox3.Enabled = False
-        Me.ToolStripTextBox3.Name = "ToolStripTextBox3"
-        Me.ToolStripTextBox3.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox5
-        '
-        Me.ToolStripTextBox5.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox5.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox5.Enabled = False
-        Me.ToolStripTextBox5.Name = "ToolStripTextBox5"
-        Me.ToolStripTextBox5.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox6
-        '
-        Me.ToolStripTextBox6.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox6.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox6.Enabled = False
-        Me.ToolStripTextBox6.Name = "ToolStripTextBox6"
-        Me.ToolStripTextBox6.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox7
-        '
-        Me.ToolStripTextBox7.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox7.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox7.Enabled = False
-        Me.ToolStripTextBox7.Name = "ToolStripTextBox7"
-        Me.ToolStripTextBox7.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox8
-        '
-        Me.ToolStripTextBox8.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox8.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox8.Enabled = False
-        Me.ToolStripTextBox8.Name = "ToolStripTextBox8"
-        Me.ToolStripTextBox8.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox9
-        '
-        Me.ToolStripTextBox9.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox9.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox9.Enabled = False
-        Me.ToolStripTextBox9.Name = "ToolStripTextBox9"
-        Me.ToolStripTextBox9.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox10
-        '
-        Me.ToolStripTextBox10.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox10.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox10.Enabled = False
-        Me.ToolStripTextBox10.Name = "ToolStripTextBox10"
-        Me.ToolStripTextBox10.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox11
-        '
-        Me.ToolStripTextBox11.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox11.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox11.Enabled = False
-        Me.ToolStripTextBox11.Name = "ToolStripTextBox11"
-        Me.ToolStripTextBox11.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox4
-        '
-        Me.ToolStripTextBox4.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox4.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox4.Enabled = False
-        Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
-        Me.ToolStripTextBox4.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox13
-        '
-        Me.ToolStripTextBox13.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox13.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox13.Enabled = False
-        Me.ToolStripTextBox13.Name = "ToolStripTextBox13"
-        Me.ToolStripTextBox13.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox14
-        '
-        Me.ToolStripTextBox14.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox14.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox14.Enabled = False
-        Me.ToolStripTextBox14.Name = "ToolStripTextBox14"
-        Me.ToolStripTextBox14.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox15
-        '
-        Me.ToolStripTextBox15.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox15.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox15.Enabled = False
-        Me.ToolStripTextBox15.Name = "ToolStripTextBox15"
-        Me.ToolStripTextBox15.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox12
-        '
-        Me.ToolStripTextBox12.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox12.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox12.Enabled = False
-        Me.ToolStripTextBox12.Name = "ToolStripTextBox12"
-        Me.ToolStripTextBox12.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox16
-        '
-        Me.ToolStripTextBox16.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox16.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox16.Enabled = False
-        Me.ToolStripTextBox16.Name = "ToolStripTextBox16"
-        Me.ToolStripTextBox16.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox17
-        '
-        Me.ToolStripTextBox17.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox17.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox17.Enabled = False
-        Me.ToolStripTextBox17.Name = "ToolStripTextBox17"
-        Me.ToolStripTextBox17.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox18
-        '
-        Me.ToolStripTextBox18.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox18.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox18.Enabled = False
-        Me.ToolStripTextBox18.Name = "ToolStripTextBox18"
-        Me.ToolStripTextBox18.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox19
-        '
-        Me.ToolStripTextBox19.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox19.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox19.Enabled = False
-        Me.ToolStripTextBox19.Name = "ToolStripTextBox19"
-        Me.ToolStripTextBox19.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox20
-        '
-        Me.ToolStripTextBox20.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox20.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox20.Enabled = False
-        Me.ToolStripTextBox20.Name = "ToolStripTextBox20"
-        Me.ToolStripTextBox20.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox25
-        '
-        Me.ToolStripTextBox25.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox25.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox25.Enabled = False
-        Me.ToolStripTextBox25.Name = "ToolStripTextBox25"
-        Me.ToolStripTextBox25.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox24
-        '
-        Me.ToolStripTextBox24.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox24.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox24.Enabled = False
-        Me.ToolStripTextBox24.Name = "ToolStripTextBox24"
-        Me.ToolStripTextBox24.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox23
-        '
-        Me.ToolStripTextBox23.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox23.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox23.Enabled = False
-        Me.ToolStripTextBox23.Name = "ToolStripTextBox23"
-        Me.ToolStripTextBox23.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox22
-        '
-        Me.ToolStripTextBox22.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox22.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox22.Enabled = False
-        Me.ToolStripTextBox22.Name = "ToolStripTextBox22"
-        Me.ToolStripTextBox22.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox21
-        '
-        Me.ToolStripTextBox21.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox21.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox21.Enabled = False
-        Me.ToolStripTextBox21.Name = "ToolStripTextBox21"
-        Me.ToolStripTextBox21.Size = New System.Drawing.Size(40, 43)
-        '
-        'ToolStripTextBox2
-        '
-        Me.ToolStripTextBox2.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.ToolStripTextBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripTextBox2.Enabled = False
-        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
-        Me.ToolStripTextBox2.Size = New System.Drawing.Size(40, 43)
-        '
-        'setWindConf
-        '
-        Me.setWindConf.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.setWindConf.Image = CType(resources.GetObject("setWindConf.Image"), System.Drawing.Image)
-        Me.setWindConf.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.setWindConf.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.setWindConf.Name = "setWindConf"
-        Me.setWindConf.Size = New System.Drawing.Size(40, 40)
-        Me.setWindConf.Text = "setWindConf"
-        '
-        'AboutPRO
-        '
-        Me.AboutPRO.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.AboutPRO.Image = CType(resources.GetObject("AboutPRO.Image"), System.Drawing.Image)
-        Me.AboutPRO.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.AboutPRO.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.AboutPRO.Name = "AboutPRO"
-        Me.AboutPRO.Size = New System.Drawing.Size(36, 40)
-        Me.AboutPRO.Text = "ToolStripButton4"
-        Me.AboutPRO.ToolTipText = "О программе"
-        '
-        'showLinkDevZoneWithChInd
-        '
-        Me.showLinkDevZoneWithChInd.Enabled = False
-        Me.showLinkDevZoneWithChInd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.showLinkDevZoneWithChInd.ForeColor = System.Drawing.Color.Black
-        Me.showLinkDevZoneWithChInd.Image = CType(resources.GetObject("showLinkDevZoneWithChInd.Image"), System.Drawing.Image)
-        Me.showLinkDevZoneWithChInd.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.showLinkDevZoneWithChInd.Location = New System.Drawing.Point(962, 334)
-        Me.showLinkDevZoneWithChInd.Name = "showLinkDevZoneWithChInd"
-        Me.showLinkDevZoneWithChInd.Size = New System.Drawing.Size(145, 43)
-        Me.showLinkDevZoneWithChInd.TabIndex = 180
-        Me.showLinkDevZoneWithChInd.TextAlign = System.Drawing.ContentAlignment.TopLeft
-        Me.ToolTipMy.SetToolTip(Me.showLinkDevZoneWithChInd, "Связь зоны прибора с каналом индикации")
-        Me.showLinkDevZoneWithChInd.UseVisualStyleBackColor = True
-        '
-        'showLinkChIndWithDevZone
-        '
-        Me.showLinkChIndWithDevZone.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.showLinkChIndWithDevZone.Enabled = False
-        Me.showLinkChIndWithDevZone.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.showLinkChIndWithDevZone.ForeColor = System.Drawing.Color.Black
-        Me.showLinkChIndWithDevZone.Image = CType(resources.GetObject("showLinkChIndWithDevZone.Image"), System.Drawing.Image)
-        Me.showLinkChIndWithDevZone.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.showLinkChIndWithDevZone.Location = New System.Drawing.Point(958, 1)
-        Me.showLinkChIndWithDevZone.Name = "showLinkChIndWithDevZone"
-        Me.showLinkChIndWithDevZone.Size = New System.Drawing.Size(149, 43)
-        Me.showLinkChIndWithDevZone.TabIndex = 179
-        Me.showLinkChIndWithDevZone.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ToolTipMy.SetToolTip(Me.showLinkChIndWithDevZone, "Связь канала индикации с зоной прибора")
-        Me.showLinkChIndWithDevZone.UseVisualStyleBackColor = False
-        '
-        'tabHelp
-        '
-        Me.tabHelp.BackColor = System.Drawing.Color.YellowGreen
-        Me.tabHelp.Controls.Add(Me.help)
-        Me.tabHelp.Location = New System.Drawing.Point(4, 27)
-        Me.tabHelp.Name = "tabHelp"
-        Me.tabHelp.Padding = New System.Windows.Forms.Padding(3)
-        Me.tabHelp.Size = New System.Drawing.Size(1258, 592)
-        Me.tabHelp.TabIndex = 6
-        Me.tabHelp.Text = "Помощь"
-        Me.tabHelp.UseVisualStyleBackColor = True
-        '
-        'help
-        '
-        Me.help.BackColor = System.Drawing.SystemColors.Window
-        Me.help.Location = New System.Drawing.Point(0, 0)
-        Me.help.Name = "help"
-        Me.help.ReadOnly = True
-        Me.help.Size = New System.Drawing.Size(1258, 587)
-        Me.help.TabIndex = 0
-        Me.help.Text = resources.GetString("help.Text")
-        '
-        'tabCtrlJrnEvnt
-        '
-        Me.tabCtrlJrnEvnt.BackColor = System.Drawing.Color.Transparent
-        Me.tabCtrlJrnEvnt.Controls.Add(Me.btnSaveJrnEvnt)
-        Me.tabCtrlJrnEvnt.Controls.Add(Me.btnRefreshJrnEvnt)
-        Me.tabCtrlJrnEvnt.Controls.Add(Me.rtbJrnEvnt)
-        Me.tabCtrlJrnEvnt.Location = New System.Drawing.Point(4, 27)
-        Me.tabCtrlJrnEvnt.Name = "tabCtrlJrnEvnt"
-        Me.tabCtrlJrnEvnt.Padding = New System.Windows.Forms.Padding(3)
-        Me.tabCtrlJrnEvnt.Size = New System.Drawing.Size(1258, 592)
-        Me.tabCtrlJrnEvnt.TabIndex = 2
-        Me.tabCtrlJrnEvnt.Text = "Журнал событий"
-        Me.tabCtrlJrnEvnt.UseVisualStyleBackColor = True
-        '
-        'btnSaveJrnEvnt
-        '
-        Me.btnSaveJrnEvnt.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSaveJrnEvnt.Enabled = False
-        Me.btnSaveJrnEvnt.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.btnSaveJrnEvnt.Location = New System.Drawing.Point(1099, 123)
-        Me.btnSaveJrnEvnt.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.btnSaveJrnEvnt.Name = "btnSaveJrnEvnt"
-        Me.btnSaveJrnEvnt.Size = New System.Drawing.Size(155, 44)
-        Me.btnSaveJrnEvnt.TabIndex = 15
-        Me.btnSaveJrnEvnt.Text = "Записать в файл"
-        Me.btnSaveJrnEvnt.UseVisualStyleBackColor = True
-        '
-        'btnRefreshJrnEvnt
-        '
-        Me.btnRefreshJrnEvnt.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnRefreshJrnEvnt.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.btnRefreshJrnEvnt.Location = New System.Drawing.Point(1099, 32)
-        Me.btnRefreshJrnEvnt.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.btnRefreshJrnEvnt.Name = "btnRefreshJrnEvnt"
-        Me.btnRefreshJrnEvnt.Size = New System.Drawing.Size(155, 44)
-        Me.btnRefreshJrnEvnt.TabIndex = 14
-        Me.btnRefreshJrnEvnt.Text = "Обновить"
-        Me.btnRefreshJrnEvnt.UseVisualStyleBackColor = True
-        '
-        'rtbJrnEvnt
-        '
-        Me.rtbJrnEvnt.BackColor = System.Drawing.SystemColors.Window
-        Me.rtbJrnEvnt.Location = New System.Drawing.Point(0, 3)
-        Me.rtbJrnEvnt.Name = "rtbJrnEvnt"
-        Me.rtbJrnEvnt.ReadOnly = True
-        Me.rtbJrnEvnt.Size = New System.Drawing.Size(1092, 584)
-        Me.rtbJrnEvnt.TabIndex = 0
-        Me.rtbJrnEvnt.Text = ""
-        '
-        'tabKey
-        '
-        Me.tabKey.BackColor = System.Drawing.Color.Transparent
-        Me.tabKey.Controls.Add(Me.btnDelAllKeys)
-        Me.tabKey.Controls.Add(Me.TextBox1)
-        Me.tabKey.Controls.Add(Me.Button256)
-        Me.tabKey.Controls.Add(Me.btnAddKeys)
-        Me.tabKey.Controls.Add(Me.Button253)
-        Me.tabKey.Controls.Add(Me.listKeyOfChnInd)
-        Me.tabKey.Controls.Add(Me.Button250)
-        Me.tabKey.Controls.Add(Me.Label5)
-        Me.tabKey.Controls.Add(Me.Label2)
-        Me.tabKey.Controls.Add(Me.btnLinkKeyGraf)
-        Me.tabKey.Controls.Add(Me.btnUnlinkKeyGraf)
-        Me.tabKey.Controls.Add(Me.AddPanelForKeys2)
-        Me.tabKey.Controls.Add(Me.btnDelKey)
-        Me.tabKey.Controls.Add(Me.AddPanelForKeys3)
-        Me.tabKey.Controls.Add(Me.btnCodePortal)
-        Me.tabKey.Controls.Add(Me.AddPanelForKeys1)
-        Me.tabKey.Controls.Add(Me.MainPanelForKeys)
-        Me.tabKey.Controls.Add(Me.Label3)
-        Me.tabKey.Controls.Add(Me.lbKey)
-        Me.tabKey.Controls.Add(Me.listKey)
-        Me.tabKey.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.tabKey.Location = New System.Drawing.Point(4, 27)
-        Me.tabKey.Name = "tabKey"
-        Me.tabKey.Padding = New System.Windows.Forms.Padding(3)
-        Me.tabKey.Size = New System.Drawing.Size(1258, 592)
-        Me.tabKey.TabIndex = 7
-        Me.tabKey.Text = "     Ключи     "
-        Me.tabKey.UseVisualStyleBackColor = True
-        '
-        'btnDelAllKeys
-        '
-        Me.btnDelAllKeys.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnDelAllKeys.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.btnDelAllKeys.Location = New System.Drawing.Point(587, 528)
-        Me.btnDelAllKeys.Name = "btnDelAllKeys"
-        Me.btnDelAllKeys.Size = New System.Drawing.Size(155, 44)
-        Me.btnDelAllKeys.TabIndex = 198
-        Me.btnDelAllKeys.Text = "Удалить все ключи"
-        Me.btnDelAllKeys.UseVisualStyleBackColor = True
-        '
-        'TextBox1
-        '
-        Me.TextBox1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.TextBox1.Location = New System.Drawing.Point(587, 344)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(155, 25)
-        Me.TextBox1.TabIndex = 197
-        Me.TextBox1.Visible = False
-        '
-        'Button256
-        '
-        Me.Button256.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Button256.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Button256.Location = New System.Drawing.Point(587, 464)
-        Me.Button256.Name = "Button256"
-        Me.Button256.Size = New System.Drawing.Size(155, 44)
-        Me.Button256.TabIndex = 196
-        Me.Button256.Text = "Отменить"
-        Me.Button256.UseVisualStyleBackColor = True
-        Me.Button256.Visible = False
-        '
-        'btnAddKeys
-        '
-        Me.btnAddKeys.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnAddKeys.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.btnAddKeys.Location = New System.Drawing.Point(587, 401)
-        Me.btnAddKeys.Name = "btnAddKeys"
-        Me.btnAddKeys.Size = New System.Drawing.Size(155, 44)
-        Me.btnAddKeys.TabIndex = 195
-        Me.btnAddKeys.Text = "Добавить ключ"
-        Me.btnAddKeys.UseVisualStyleBackColor = True
-        '
-        'Button253
-        '
-        Me.Button253.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Button253.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Button253.Location = New System.Drawing.Point(421, 337)
-        Me.Button253.Name = "Button253"
-        Me.Button253.Size = New System.Drawing.Size(155, 44)
-        Me.Button253.TabIndex = 193
-        Me.Button253.Text = "Ввести ключ"
-        Me.Button253.UseVisualStyleBackColor = True
-        Me.Button253.Visible = False
-        '
-        'listKeyOfChnInd
-        '
-        Me.listKeyOfChnInd.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.listKeyOfChnInd.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.listKeyOfChnInd.FormattingEnabled = True
-        Me.listKeyOfChnInd.HorizontalScrollbar = True
-        Me.listKeyOfChnInd.ItemHeight = 17
-        Me.listKeyOfChnInd.Location = New System.Drawing.Point(881, 364)
-        Me.listKeyOfChnInd.Name = "listKeyOfChnInd"
-        Me.listKeyOfChnInd.Size = New System.Drawing.Size(223, 140)
-        Me.listKeyOfChnInd.TabIndex = 113
-        '
-        'Button250
-        '
-        Me.Button250.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Button250.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Button250.Location = New System.Drawing.Point(742, 435)
-        Me.Button250.Name = "Button250"
-        Me.Button250.Size = New System.Drawing.Size(116, 44)
-        Me.Button250.TabIndex = 192
-        Me.Button250.Text = "Считать ключ"
-        Me.Button250.UseVisualStyleBackColor = True
-        Me.Button250.Visible = False
-        '
-        'Label5
-        '
-        Me.Label5.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Label5.AutoSize = True
-        Me.Label5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label5.Location = New System.Drawing.Point(876, 340)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(233, 16)
-        Me.Label5.TabIndex = 112
-        Me.Label5.Text = "Ключи выбранного канала индикации"
-        '
-        'Label2
-        '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(7, 598)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(0, 17)
-        Me.Label2.TabIndex = 171
-        Me.Label2.Visible = False
-        '
-        'btnLinkKeyGraf
-        '
-        Me.btnLinkKeyGraf.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnLinkKeyGraf.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.btnLinkKeyGraf.Location = New System.Drawing.Point(742, 481)
-        Me.btnLinkKeyGraf.Name = "btnLinkKeyGraf"
-        Me.btnLinkKeyGraf.Size = New System.Drawing.Size(115, 44)
-        Me.btnLinkKeyGraf.TabIndex = 191
-        Me.btnLinkKeyGraf.Text = "Привязать"
-        Me.btnLinkKeyGraf.UseVisualStyleBackColor = True
-        Me.btnLinkKeyGraf.Visible = False
-        '
-        'btnUnlinkKeyGraf
-        '
-        Me.btnUnlinkKeyGraf.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnUnlinkKeyGraf.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.btnUnlinkKeyGraf.Location = New System.Drawing.Point(742, 529)
-        Me.btnUnlinkKeyGraf.Name = "btnUnlinkKeyGraf"
-        Me.btnUnlinkKeyGraf.Size = New System.Drawing.Size(115, 44)
-        Me.btnUnlinkKeyGraf.TabIndex = 190
-        Me.btnUnlinkKeyGraf.Text = "Отвязать"
-        Me.btnUnlinkKeyGraf.UseVisualStyleBackColor = True
-        Me.btnUnlinkKeyGraf.Visible = False
-        '
-        'AddPanelForKeys2
-        '
-        Me.AddPanelForKeys2.BackColor = System.Drawing.SystemColors.Window
-        Me.AddPanelForKeys2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AddPanelForKeys2.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_150)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_149)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_148)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_147)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_146)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_145)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_144)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_143)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_142)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_141)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_140)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_139)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_138)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_137)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_136)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_135)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_134)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_133)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_132)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_131)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_130)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_129)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_128)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_127)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_126)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_125)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_124)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_123)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_122)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_121)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_120)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_119)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_118)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_117)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_116)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_115)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_114)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_113)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_112)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_111)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_110)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_109)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_108)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_107)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_106)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_105)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_104)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_103)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_102)
-        Me.AddPanelForKeys2.Controls.Add(Me.CI_101)
-        Me.AddPanelForKeys2.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.AddPanelForKeys2.Location = New System.Drawing.Point(555, 31)
-        Me.AddPanelForKeys2.Name = "AddPanelForKeys2"
-        Me.AddPanelForKeys2.Size = New System.Drawing.Size(273, 284)
-        Me.AddPanelForKeys2.TabIndex = 169
-        '
-        'ContextMenuStripForChnIndKeyMy
-        '
-        Me.ContextMenuStripForChnIndKeyMy.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.fixChanIndWithKeys, Me.undockChanIndWithKeys, Me.showAllKeysChnInd, Me.delAllKeysChnInd})
-        Me.ContextMenuStripForChnIndKeyMy.Name = "ContextMenuStripForRichEditMy"
-        Me.ContextMenuStripForChnIndKeyMy.Size = New System.Drawing.Size(288, 92)
-        '
-        'fixChanIndWithKeys
-        '
-        Me.fixChanIndWithKeys.Name = "fixChanIndWithKeys"
-        Me.fixChanIndWithKeys.Size = New System.Drawing.Size(287, 22)
-        Me.fixChanIndWithKeys.Text = "Привязать"
-        '
-        'undockChanIndWithKeys
-        '
-        Me.undockChanIndWithKeys.Name = "undockChanIndWithKeys"
-        Me.undockChanIndWithKeys.Size = New System.Drawing.Size(287, 22)
-        Me.undockChanIndWithKeys.Text = "Отвязать"
-        '
-        'showAllKeysChnInd
-        '
-        Me.showAllKeysChnInd.Name = "showAllKeysChnInd"
-        Me.showAllKeysChnInd.Size = New System.Drawing.Size(287, 22)
-        Me.showAllKeysChnInd.Text = "Все ключи канала индикации"
-        Me.showAllKeysChnInd.Visible = False
-        '
-        'delAllKeysChnInd
-        '
-        Me.delAllKeysChnInd.Name = "delAllKeysChnInd"
-        Me.delAllKeysChnInd.Size = New System.Drawing.Size(287, 22)
-        Me.delAllKeysChnInd.Text = "Отвязать все ключи канала индикации"
-        '
-        'CI_150
-        '
-        Me.CI_150.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_150.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_150.Location = New System.Drawing.Point(226, 251)
-        Me.CI_150.Name = "CI_150"
-        Me.CI_150.Size = New System.Drawing.Size(42, 26)
-        Me.CI_150.TabIndex = 197
-        Me.CI_150.Text = "150"
-        Me.CI_150.UseVisualStyleBackColor = True
-        '
-        'CI_149
-        '
-        Me.CI_149.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_149.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_149.Location = New System.Drawing.Point(226, 224)
-        Me.CI_149.Name = "CI_149"
-        Me.CI_149.Size = New System.Drawing.Size(42, 26)
-        Me.CI_149.TabIndex = 196
-        Me.CI_149.Text = "149"
-        Me.CI_149.UseVisualStyleBackColor = True
-        '
-        'CI_148
-        '
-        Me.CI_148.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_148.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_148.Location = New System.Drawing.Point(226, 197)
-        Me.CI_148.Name = "CI_148"
-        Me.CI_148.Size = New System.Drawing.Size(42, 26)
-        Me.CI_148.TabIndex = 195
-        Me.CI_148.Text = "148"
-        Me.CI_148.UseVisualStyleBackColor = True
-        '
-        'CI_147
-        '
-        Me.CI_147.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_147.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_147.Location = New System.Drawing.Point(226, 169)
-        Me.CI_147.Name = "CI_147"
-        Me.CI_147.Size = New System.Drawing.Size(42, 26)
-        Me.CI_147.TabIndex = 194
-        Me.CI_147.Text = "147"
-        Me.CI_147.UseVisualStyleBackColor = True
-        '
-        'CI_146
-        '
-        Me.CI_146.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_146.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_146.Location = New System.Drawing.Point(226, 142)
-        Me.CI_146.Name = "CI_146"
-        Me.CI_146.Size = New System.Drawing.Size(42, 26)
-        Me.CI_146.TabIndex = 193
-        Me.CI_146.Text = "146"
-        Me.CI_146.UseVisualStyleBackColor = True
-        '
-        'CI_145
-        '
-        Me.CI_145.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_145.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_145.Location = New System.Drawing.Point(226, 113)
-        Me.CI_145.Name = "CI_145"
-        Me.CI_145.Size = New System.Drawing.Size(42, 26)
-        Me.CI_145.TabIndex = 192
-        Me.CI_145.Text = "145"
-        Me.CI_145.UseVisualStyleBackColor = True
-        '
-        'CI_144
-        '
-        Me.CI_144.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_144.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_144.Location = New System.Drawing.Point(226, 85)
-        Me.CI_144.Name = "CI_144"
-        Me.CI_144.Size = New System.Drawing.Size(42, 26)
-        Me.CI_144.TabIndex = 191
-        Me.CI_144.Text = "144"
-        Me.CI_144.UseVisualStyleBackColor = True
-        '
-        'CI_143
-        '
-        Me.CI_143.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_143.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_143.Location = New System.Drawing.Point(226, 58)
-        Me.CI_143.Name = "CI_143"
-        Me.CI_143.Size = New System.Drawing.Size(42, 26)
-        Me.CI_143.TabIndex = 190
-        Me.CI_143.Text = "143"
-        Me.CI_143.UseVisualStyleBackColor = True
-        '
-        'CI_142
-        '
-        Me.CI_142.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_142.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_142.Location = New System.Drawing.Point(226, 31)
-        Me.CI_142.Name = "CI_142"
-        Me.CI_142.Size = New System.Drawing.Size(42, 26)
-        Me.CI_142.TabIndex = 189
-        Me.CI_142.Text = "142"
-        Me.CI_142.UseVisualStyleBackColor = True
-        '
-        'CI_141
-        '
-        Me.CI_141.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_141.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_141.Location = New System.Drawing.Point(226, 3)
-        Me.CI_141.Name = "CI_141"
-        Me.CI_141.Size = New System.Drawing.Size(42, 26)
-        Me.CI_141.TabIndex = 188
-        Me.CI_141.Text = "141"
-        Me.CI_141.UseVisualStyleBackColor = True
-        '
-        'CI_140
-        '
-        Me.CI_140.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_140.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_140.Location = New System.Drawing.Point(170, 251)
-        Me.CI_140.Name = "CI_140"
-        Me.CI_140.Size = New System.Drawing.Size(42, 26)
-        Me.CI_140.TabIndex = 187
-        Me.CI_140.Text = "140"
-        Me.CI_140.UseVisualStyleBackColor = True
-        '
-        'CI_139
-        '
-        Me.CI_139.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_139.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_139.Location = New System.Drawing.Point(170, 224)
-        Me.CI_139.Name = "CI_139"
-        Me.CI_139.Size = New System.Drawing.Size(42, 26)
-        Me.CI_139.TabIndex = 186
-        Me.CI_139.Text = "139"
-        Me.CI_139.UseVisualStyleBackColor = True
-        '
-        'CI_138
-        '
-        Me.CI_138.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_138.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_138.Location = New System.Drawing.Point(170, 197)
-        Me.CI_138.Name = "CI_138"
-        Me.CI_138.Size = New System.Drawing.Size(42, 26)
-        Me.CI_138.TabIndex = 185
-        Me.CI_138.Text = "138"
-        Me.CI_138.UseVisualStyleBackColor = True
-        '
-        'CI_137
-        '
-        Me.CI_137.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_137.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_137.Location = New System.Drawing.Point(170, 169)
-        Me.CI_137.Name = "CI_137"
-        Me.CI_137.Size = New System.Drawing.Size(42, 26)
-        Me.CI_137.TabIndex = 184
-        Me.CI_137.Text = "137"
-        Me.CI_137.UseVisualStyleBackColor = True
-        '
-        'CI_136
-        '
-        Me.CI_136.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_136.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_136.Location = New System.Drawing.Point(170, 142)
-        Me.CI_136.Name = "CI_136"
-        Me.CI_136.Size = New System.Drawing.Size(42, 26)
-        Me.CI_136.TabIndex = 183
-        Me.CI_136.Text = "136"
-        Me.CI_136.UseVisualStyleBackColor = True
-        '
-        'CI_135
-        '
-        Me.CI_135.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_135.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_135.Location = New System.Drawing.Point(170, 113)
-        Me.CI_135.Name = "CI_135"
-        Me.CI_135.Size = New System.Drawing.Size(42, 26)
-        Me.CI_135.TabIndex = 182
-        Me.CI_135.Text = "135"
-        Me.CI_135.UseVisualStyleBackColor = True
-        '
-        'CI_134
-        '
-        Me.CI_134.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_134.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_134.Location = New System.Drawing.Point(170, 85)
-        Me.CI_134.Name = "CI_134"
-        Me.CI_134.Size = New System.Drawing.Size(42, 26)
-        Me.CI_134.TabIndex = 181
-        Me.CI_134.Text = "134"
-        Me.CI_134.UseVisualStyleBackColor = True
-        '
-        'CI_133
-        '
-        Me.CI_133.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_133.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_133.Location = New System.Drawing.Point(170, 58)
-        Me.CI_133.Name = "CI_133"
-        Me.CI_133.Size = New System.Drawing.Size(42, 26)
-        Me.CI_133.TabIndex = 180
-        Me.CI_133.Text = "133"
-        Me.CI_133.UseVisualStyleBackColor = True
-        '
-        'CI_132
-        '
-        Me.CI_132.ContextMenuStrip = Me.ContextMenuStripForChnIndKeyMy
-        Me.CI_132.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.CI_132.Location = New System.Drawing.Point(170, 31)
-        Me.CI_132.Name = "CI_132"
-        Me.CI_132.Size = New System.Drawing.Size(42, 26)
-        Me.CI_132.TabIndex = 179
-        Me.CI_132.Text = "132"
-        Me.CI_132.UseVisualStyleBackColor = True
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.StatusStripMy = New System.Windows.Forms.StatusStrip
+        Me.statusBarMy_1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
+        Me.tlstrMenuTop = New System.Windows.Forms.ToolStrip
+        Me.exitPRO = New System.Windows.Forms.ToolStripButton
+
+        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripTextBox
+        Me.tsBtnReadConf = New System.Windows.Forms.ToolStripButton
+        Me.tsBtnWriteConf = New System.Windows.Forms.ToolStripButton
+
+        Me.ToolStripTextBox3 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox5 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox6 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox7 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox8 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox9 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox10 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox11 = New System.Windows.Forms.ToolStripTextBox
+
+        Me.ToolStripTextBox4 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox13 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox14 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox15 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox12 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox16 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox17 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox18 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox19 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox20 = New System.Windows.Forms.ToolStripTextBox
+
+        Me.ToolStripTextBox25 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox24 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox23 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox22 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox21 = New System.Windows.Forms.ToolStripTextBox
+
+
+        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripTextBox
+        Me.setWindConf = New System.Windows.Forms.ToolStripButton
+        Me.AboutPRO = New System.Windows.Forms.ToolStripButton
+        Me.ToolTipMy = New System.Windows.Forms.ToolTip(Me.components)
+        Me.showLinkDevZoneWithChInd = New System.Windows.Forms.Button
+        Me.showLinkChIndWithDevZone = New System.Windows.Forms.Button
+        Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
+        Me.tabHelp = New System.Windows.Forms.TabPage
+        Me.help = New System.Windows.Forms.RichTextBox
+        Me.tabCtrlJrnEvnt = New System.Windows.Forms.TabPage
+        Me.btnSaveJrnEvnt = New System.Windows.Forms.Button
+        Me.btnRefreshJrnEvnt = New System.Windows.Forms.Button
+        Me.rtbJrnEvnt = New System.Windows.Forms.RichTextBox
+        Me.tabKey = New System.Windows.Forms.TabPage
+        Me.btnDelAllKeys = New System.Windows.Forms.Button
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.Button256 = New System.Windows.Forms.Button
+        Me.btnAddKeys = New System.Windows.Forms.Button
+        Me.Button253 = New System.Windows.Forms.Button
+        Me.listKeyOfChnInd = New System.Windows.Forms.ListBox
+        Me.Button250 = New System.Windows.Forms.Button
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.btnLinkKeyGraf = New System.Windows.Forms.Button
+        Me.btnUnlinkKeyGraf = New System.Windows.Forms.Button
+        Me.AddPanelForKeys2 = New System.Windows.Forms.Panel
+        Me.ContextMenuStripForChnIndKeyMy = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.fixChanIndWithKeys = New System.Windows.Forms.ToolStripMenuItem
+        Me.undockChanIndWithKeys = New System.Windows.Forms.ToolStripMenuItem
+        Me.showAllKeysChnInd = New System.Windows.Forms.ToolStripMenuItem
+        Me.delAllKeysChnInd = New System.Windows.Forms.ToolStripMenuItem
+        Me.CI_150 = New System.Windows.Forms.Button
+        Me.CI_149 = New System.Windows.Forms.Button
+        Me.CI_148 = New System.Windows.Forms.Button
+        Me.CI_147 = New System.Windows.Forms.Button
+        Me.CI_146 = New System.Windows.Forms.Button
+        Me.CI_145 = New System.Windows.Forms.Button
+        Me.CI_144 = New System.Windows.Forms.Button
+        Me.CI_143 = New System.Windows.Forms.Button
+        Me.CI_142 = New System.Windows.Forms.Button
+        Me.CI_141 = New System.Windows.Forms.Button
+        Me.CI_140 = New System.Windows.Forms.Button
+        Me.CI_139 = New System.Windows.Forms.Button
+        Me.CI_138 = New System.Windows.Forms.Button
+        Me.CI_137 = New System.Windows.Forms.Button
+        Me.CI_136 = New System.Windows.Forms.Button
+        Me.CI_135 = New System.Windows.Forms.Button
+        Me.CI_134 = New System.Windows.Forms.Button
+        Me.CI_133 = New System.Windows.Forms.Button
+        Me.CI_132 = New System.Windows.Forms.Button
+        Me.CI_131 = New System.Windows.Forms.Button
+        Me.CI_130 = New System.Windows.Forms.Button
+        Me.CI_129 = New System.Windows.Forms.Button
+        Me.CI_128 = New System.Windows.Forms.Button
+        Me.CI_127 = New System.Windows.Forms.Button
+        Me.CI_126 = New System.Windows.Forms.Button
+        Me.CI_125 = New System.Windows.Forms.Button
+        Me.CI_124 = New System.Windows.Forms.Button
+        Me.CI_123 = New System.Windows.Forms.Button
+        Me.CI_122 = New System.Windows.Forms.Button
+        Me.CI_121 = New System.Windows.Forms.Button
+        Me.CI_120 = New System.Windows.Forms.Button
+        Me.CI_119 = New System.Windows.Forms.Button
+        Me.CI_118 = New System.Windows.Forms.Button
+        Me.CI_117 = New System.Windows.Forms.Button
+        Me.CI_116 = New System.Windows.Forms.Button
+        Me.CI_115 = New System.Windows.Forms.Button
+        Me.CI_114 = New System.Windows.Forms.Button
+        Me.CI_113 = New System.Windows.Forms.Button
+        Me.CI_112 = New System.Windows.Forms.Button
+        Me.CI_111 = New System.Windows.Forms.Button
+        Me.CI_110 = New System.Windows.Forms.Button
+        Me.CI_109 = New System.Windows.Forms.Button
+        Me.CI_108 = New System.Windows.Forms.Button
+        Me.CI_107 = New System.Windows.Forms.Button
+        Me.CI_106 = New System.Windows.Forms.Button
+        Me.CI_105 = New System.Windows.Forms.Button
+        Me.CI_104 = New System.Windows.Forms.Button
+        Me.CI_103 = New System.Windows.Forms.Button
+        Me.CI_102 = New System.Windows.Forms.Button
+        Me.CI_101 = New System.Windows.Forms.Button
+        Me.btnDelKey = New System.Windows.Forms.Button
+        Me.AddPanelForKeys3 = New System.Windows.Forms.Panel
+        Me.CI_200 = New System.Windows.Forms.Button
+        Me.CI_199 = New System.Windows.Forms.Button
+        Me.CI_198 = New System.Windows.Forms.Button
+        Me.CI_197 = New System.Windows.Forms.Button
+        Me.CI_196 = New System.Windows.Forms.Button
+        Me.CI_195 = New System.Windows.Forms.Button
+        Me.CI_194 = New System.Windows.Forms.Button
+        Me.CI_193 = New System.Windows.Forms.Button
+        Me.CI_192 = New System.Windows.Forms.Button
+        Me.CI_191 = New System.Windows.Forms.Button
+        Me.CI_190 = New System.Windows.Forms.Button
+        Me.CI_189 = New System.Windows.Forms.Button
+        Me.CI_188 = New System.Windows.Forms.Button
+        Me.CI_187 = New System.Windows.Forms.Button
+        Me.CI_186 = New System.Windows.Forms.Button
+        Me.CI_185 = New System.Windows.Forms.Button
+        Me.CI_184 = New System.Windows.Forms.Button
+        Me.CI_183 = New System.Windows.Forms.Button
+        Me.CI_182 = New System.Windows.Forms.Button
+        Me.CI_181 = New System.Windows.Forms.Button
+        Me.CI_180 = New System.Windows.Forms.Button
+        Me.CI_179 = New System.Windows.Forms.Button
+        Me.CI_178 = New System.Windows.Forms.Button
+        Me.CI_177 = New System.Windows.Forms.Button
+        Me.CI_176 = New System.Windows.Forms.Button
+        Me.CI_175 = New System.Windows.Forms.Button
+        Me.CI_174 = New System.Windows.Forms.Button
+        Me.CI_173 = New System.Windows.Forms.Button
+        Me.CI_172 = New System.Windows.Forms.Button
+        Me.CI_171 = New System.Windows.Forms.Button
+        Me.CI_170 = New System.Windows.Forms.Button
+        Me.CI_169 = New System.Windows.Forms.Button
+        Me.CI_168 = New System.Windows.Forms.Button
+        Me.CI_167 = New System.Windows.Forms.Button
+        Me.CI_166 = New System.Windows.Forms.Button
+        Me.CI_165 = New System.Windows.Forms.Button
+        Me.CI_164 = New System.Windows.Forms.Button
+        Me.CI_163 = New System.Windows.Forms.Button
+        Me.CI_162 = New System.Windows.Forms.Button
+        Me.CI_161 = New System.Windows.Forms.Button
+        Me.CI_160 = New System.Windows.Forms.Button
+        Me.CI_159 = New System.Windows.Forms.Button
+        Me.CI_158 = New System.Windows.Forms.Button
+        Me.CI_157 = New System.Windows.Forms.Button
+        Me.CI_156 = New System.Windows.Forms.Button
+        Me.CI_155 = New System.Windows.Forms.Button
+        Me.CI_154 = New System.Windows.Forms.Button
+        Me.CI_153 = New System.Windows.Forms.Button
+        Me.CI_152 = New System.Windows.Forms.Button
+        Me.CI_151 = New System.Windows.Forms.Button
+        Me.btnCodePortal = New System.Windows.Forms.Button
+        Me.AddPanelForKeys1 = New System.Windows.Forms.Panel
+        Me.CI_100 = New System.Windows.Forms.Button
+        Me.CI_99 = New System.Windows.Forms.Button
+        Me.CI_98 = New System.Windows.Forms.Button
+        Me.CI_97 = New System.Windows.Forms.Button
+        Me.CI_96 = New System.Windows.Forms.Button
+        Me.CI_95 = New System.Windows.Forms.Button
+        Me.CI_94 = New System.Windows.Forms.Button
+        Me.CI_93 = New System.Windows.Forms.Button
+        Me.CI_92 = New System.Windows.Forms.Button
+        Me.CI_91 = New System.Windows.Forms.Button
+        Me.CI_90 = New System.Windows.Forms.Button
+        Me.CI_89 = New System.Windows.Forms.Button
+        Me.CI_88 = New System.Windows.Forms.Button
+        Me.CI_87 = New System.Windows.Forms.Button
+        Me.CI_86 = New System.Windows.Forms.Button
+        Me.CI_85 = New System.Windows.Forms.Button
+        Me.CI_84 = New System.Windows.Forms.Button
+        Me.CI_83 = New System.Windows.Forms.Button
+        Me.CI_82 = New System.Windows.Forms.Button
+        Me.CI_81 = New System.Windows.Forms.Button
+        Me.CI_80 = New System.Windows.Forms.Button
+        Me.CI_79 = New System.Windows.Forms.Button
+        Me.CI_78 = New System.Windows.Forms.Button
+        Me.CI_77 = New System.Windows.Forms.Button
+        Me.CI_76 = New System.Windows.Forms.Button
+        Me.CI_75 = New System.Windows.Forms.Button
+        Me.CI_74 = New System.Windows.Forms.Button
+        Me.CI_73 = New System.Windows.Forms.Button
+        Me.CI_72 = New System.Windows.Forms.Button
+        Me.CI_71 = New System.Windows.Forms.Button
+        Me.CI_70 = New System.Windows.Forms.Button
+        Me.CI_69 = New System.Windows.Forms.Button
+        Me.CI_68 = New System.Windows.Forms.Button
+        Me.CI_67 = New System.Windows.Forms.Button
+        Me.CI_66 = New System.Windows.Forms.Button
+        Me.CI_65 = New System.Windows.Forms.Button
+        Me.CI_64 = New System.Windows.Forms.Button
+        Me.CI_63 = New System.Windows.Forms.Button
+        Me.CI_62 = New System.Windows.Forms.Button
+        Me.CI_61 = New System.Windows.Forms.Button
+        Me.CI_60 = New System.Windows.Forms.Button
+        Me.CI_59 = New System.Windows.Forms.Button
+        Me.CI_58 = New System.Windows.Forms.Button
+        Me.CI_57 = New System.Windows.Forms.Button
+        Me.CI_56 = New System.Windows.Forms.Button
+        Me.CI_55 = New System.Windows.Forms.Button
+        Me.CI_54 = New System.Windows.Forms.Button
+        Me.CI_53 = New System.Windows.Forms.Button
+        Me.CI_52 = New System.Windows.Forms.Button
+        Me.CI_51 = New System.Windows.Forms.Button
+        Me.MainPanelForKeys = New System.Windows.Forms.Panel
+        Me.CI_50 = New System.Windows.Forms.Button
+        Me.CI_49 = New System.Windows.Forms.Button
+        Me.CI_48 = New System.Windows.Forms.Button
+        Me.CI_47 = New System.Windows.Forms.Button
+        Me.CI_46 = New System.Windows.Forms.Button
+        Me.CI_45 = New System.Windows.Forms.Button
+        Me.CI_44 = New System.Windows.Forms.Button
+        Me.CI_43 = New System.Windows.Forms.Button
+        Me.CI_42 = New System.Windows.Forms.Button
+        Me.CI_41 = New System.Windows.Forms.Button
+        Me.CI_40 = New System.Windows.Forms.Button
+        Me.CI_39 = New System.Windows.Forms.Button
+        Me.CI_38 = New System.Windows.Forms.Button
+        Me.CI_37 = New System.Windows.Forms.Button
+        Me.CI_36 = New System.Windows.Forms.Button
+        Me.CI_35 = New System.Windows.Forms.Button
+        Me.CI_34 = New System.Windows.Forms.Button
+        Me.CI_33 = New System.Windows.Forms.Button
+        Me.CI_32 = New System.Windows.Forms.Button
+        Me.CI_31 = New System.Windows.Forms.Button
+        Me.CI_30 = New System.Windows.Forms.Button
+        Me.CI_29 = New System.Windows.Forms.Button
+        Me.CI_28 = New System.Windows.Forms.Button
+        Me.CI_27 = New System.Windows.Forms.Button
+        Me.CI_26 = New System.Windows.Forms.Button
+        Me.CI_25 = New System.Windows.Forms.Button
+        Me.CI_24 = New System.Windows.Forms.Button
+        Me.CI_23 = New System.Windows.Forms.Button
+        Me.CI_22 = New System.Windows.Forms.Button
+        Me.CI_21 = New System.Windows.Forms.Button
+        Me.CI_20 = New System.Windows.Forms.Button
+        Me.CI_19 = New System.Windows.Forms.Button
+        Me.CI_18 = New System.Windows.Forms.Button
+        Me.CI_17 = New System.Windows.Forms.Button
+        Me.CI_16 = New System.Windows.Forms.Button
+        Me.CI_15 = New System.Windows.Forms.Button
+        Me.CI_14 = New System.Windows.Forms.Button
+        Me.CI_13 = New System.Windows.Forms.Button
+        Me.CI_12 = New System.Windows.Forms.Button
+        Me.CI_11 = New System.Windows.Forms.Button
+        Me.CI_10 = New System.Windows.Forms.Button
+        Me.CI_9 = New System.Windows.Forms.Button
+        Me.CI_8 = New System.Windows.Forms.Button
+        Me.CI_7 = New System.Windows.Forms.Button
+        Me.CI_6 = New System.Windows.Forms.Button
+        Me.CI_5 = New System.Windows.Forms.Button
+        Me.CI_4 = New System.Windows.Forms.Button
+        Me.CI_3 = New System.Windows.Forms.Button
+        Me.CI_2 = New System.Windows.Forms.Button
+        Me.CI_1 = New System.Windows.Forms.Button
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.lbKey = New System.Windows.Forms.Label
+        Me.listKey = New System.Windows.Forms.ListBox
+        Me.ContextMenuStripForKeys = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ToolStripMenuItemDelKey = New System.Windows.Forms.ToolStripMenuItem
+        Me.ДобавитьКлючToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ЗадатьНаименованиеToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.tabLinkPOO_Device = New System.Windows.Forms.TabPage
+        Me.btnUnlinkPOO = New System.Windows.Forms.Button
+        Me.btnLinkPOO = New System.Windows.Forms.Button
+        Me.lbDevNotLinkPOO = New System.Windows.Forms.Label
+        Me.listAddrDevUnlink = New System.Windows.Forms.ListBox
+        Me.lbDevLinkPOO = New System.Windows.Forms.Label
+        Me.listAddrDevLink = New System.Windows.Forms.ListBox
+        Me.typeVectorAlertsLincks = New System.Windows.Forms.Button
+        Me.typeVector2015Lincks = New System.Windows.Forms.Button
+        Me.listAddrPOOFLink = New System.Windows.Forms.ListBox
+        Me.lbPOO = New System.Windows.Forms.Label
+        Me.typePOOLincks = New System.Windows.Forms.Button
+        Me.tabReadWriteConf = New System.Windows.Forms.TabPage
+        Me.cbCheckConf = New System.Windows.Forms.CheckBox
+        Me.panelForNLineCryptWait = New System.Windows.Forms.Panel
+        Me.panelWait = New System.Windows.Forms.Panel
+        Me.rbWait200ms = New System.Windows.Forms.RadioButton
+        Me.rbWait50ms = New System.Windows.Forms.RadioButton
+        Me.panelSelNLine = New System.Windows.Forms.Panel
+        Me.rbNlineIs2 = New System.Windows.Forms.RadioButton
+        Me.rbNlineIs1 = New System.Windows.Forms.RadioButton
+        Me.cbIsCrypt = New System.Windows.Forms.CheckBox
+        Me.lbSetLineCryptWait = New System.Windows.Forms.Label
+        Me.btnWriteNLineCryptWait = New System.Windows.Forms.Button
+        Me.lblbCurrentTime = New System.Windows.Forms.Label
+        Me.lbTimeDevice = New System.Windows.Forms.Label
+        Me.lbCurDateTime = New System.Windows.Forms.Label
+        Me.btnRecording = New System.Windows.Forms.Button
+        Me.lbCurrentTime = New System.Windows.Forms.Label
+        Me.btnReading = New System.Windows.Forms.Button
+        Me.setTimeDevice = New System.Windows.Forms.Button
+        Me.tabCtrlConf = New System.Windows.Forms.TabPage
+        Me.numZoneSelectLast = New System.Windows.Forms.Label
+        Me.curNumZone = New System.Windows.Forms.Label
+        Me.curAdrDev = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.panelZones = New System.Windows.Forms.Panel
+        Me.zn51Vc2015_ = New System.Windows.Forms.Button
+        Me.zn50Vc2015_ = New System.Windows.Forms.Button
+        Me.zn48Vc2015_ = New System.Windows.Forms.Button
+        Me.zn44Vc2015_ = New System.Windows.Forms.Button
+        Me.zn47Vc2015_ = New System.Windows.Forms.Button
+        Me.zn43Vc2015_ = New System.Windows.Forms.Button
+        Me.zn46Vc2015_ = New System.Windows.Forms.Button
+        Me.zn42Vc2015_ = New System.Windows.Forms.Button
+        Me.zn49Vc2015_ = New System.Windows.Forms.Button
+        Me.zn45Vc2015_ = New System.Windows.Forms.Button
+        Me.zn41Vc2015_ = New System.Windows.Forms.Button
+        Me.zn40Vc2015_ = New System.Windows.Forms.Button
+        Me.zn38Vc2015_ = New System.Windows.Forms.Button
+        Me.zn34Vc2015_ = New System.Windows.Forms.Button
+        Me.zn37Vc2015_ = New System.Windows.Forms.Button
+        Me.zn33Vc2015_ = New System.Windows.Forms.Button
+        Me.zn36Vc2015_ = New System.Windows.Forms.Button
+        Me.zn32Vc2015_ = New System.Windows.Forms.Button
+        Me.zn39Vc2015_ = New System.Windows.Forms.Button
+        Me.zn35Vc2015_ = New System.Windows.Forms.Button
+        Me.zn31Vc2015_ = New System.Windows.Forms.Button
+        Me.zn30Vc2015_ = New System.Windows.Forms.Button
+        Me.zn28Vc2015_ = New System.Windows.Forms.Button
+        Me.zn24Vc2015_ = New System.Windows.Forms.Button
+        Me.zn27Vc2015_ = New System.Windows.Forms.Button
+        Me.zn23Vc2015_ = New System.Windows.Forms.Button
+        Me.zn26Vc2015_ = New System.Windows.Forms.Button
+        Me.zn22Vc2015_ = New System.Windows.Forms.Button
+        Me.zn29Vc2015_ = New System.Windows.Forms.Button
+        Me.zn25Vc2015_ = New System.Windows.Forms.Button
+        Me.zn21Vc2015_ = New System.Windows.Forms.Button
+        Me.zn20Vc2015_ = New System.Windows.Forms.Button
+        Me.zn19Vc2015_ = New System.Windows.Forms.Button
+        Me.zn18Vc2015_ = New System.Windows.Forms.Button
+        Me.zn16Vc2015_ = New System.Windows.Forms.Button
+        Me.zn12Vc2015_ = New System.Windows.Forms.Button
+        Me.zn8Vc2015_ = New System.Windows.Forms.Button
+        Me.zn4Vc2015_ = New System.Windows.Forms.Button
+        Me.zn15Vc2015_ = New System.Windows.Forms.Button
+        Me.zn11Vc2015_ = New System.Windows.Forms.Button
+        Me.zn7Vc2015_ = New System.Windows.Forms.Button
+        Me.zn3Vc2015_ = New System.Windows.Forms.Button
+        Me.zn14Vc2015_ = New System.Windows.Forms.Button
+        Me.zn10Vc2015_ = New System.Windows.Forms.Button
+        Me.zn6Vc2015_ = New System.Windows.Forms.Button
+        Me.zn2Vc2015_ = New System.Windows.Forms.Button
+        Me.zn17Vc2015_ = New System.Windows.Forms.Button
+        Me.zn13Vc2015_ = New System.Windows.Forms.Button
+        Me.zn9Vc2015_ = New System.Windows.Forms.Button
+        Me.zn5Vc2015_ = New System.Windows.Forms.Button
+        Me.zn1Vc2015_ = New System.Windows.Forms.Button
+        Me.zn0Vc2015_ = New System.Windows.Forms.Button
+        Me.labAddrDevice = New System.Windows.Forms.Label
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton
+        Me.selTypPOO = New System.Windows.Forms.RadioButton
+        Me.selTypMosk = New System.Windows.Forms.RadioButton
+        Me.selTypVectAlerts = New System.Windows.Forms.RadioButton
+        Me.selTypVectAR = New System.Windows.Forms.RadioButton
+        Me.btnUnpinAllZones = New System.Windows.Forms.Button
+        Me.totalForChInd = New System.Windows.Forms.Label
+        Me.labZonaVectorAR = New System.Windows.Forms.Label
+        Me.AddPanel2 = New System.Windows.Forms.Panel
+        Me.CI150 = New System.Windows.Forms.Button
+        Me.ContextMenuStripChanelIndic = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ToolStripMenuItemUndock = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripMenuItemFix = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripMenuItemUndockAllZones = New System.Windows.Forms.ToolStripMenuItem
+        Me.CI149 = New System.Windows.Forms.Button
+        Me.CI148 = New System.Windows.Forms.Button
+        Me.CI147 = New System.Windows.Forms.Button
+        Me.CI146 = New System.Windows.Forms.Button
+        Me.CI145 = New System.Windows.Forms.Button
+        Me.CI144 = New System.Windows.Forms.Button
+        Me.CI143 = New System.Windows.Forms.Button
+        Me.CI142 = New System.Windows.Forms.Button
+        Me.CI141 = New System.Windows.Forms.Button
+        Me.CI140 = New System.Windows.Forms.Button
+        Me.CI139 = New System.Windows.Forms.Button
+        Me.CI138 = New System.Windows.Forms.Button
+        Me.CI137 = New System.Windows.Forms.Button
+        Me.CI136 = New System.Windows.Forms.Button
+        Me.CI135 = New System.Windows.Forms.Button
+        Me.CI134 = New System.Windows.Forms.Button
+        Me.CI133 = New System.Windows.Forms.Button
+        Me.CI132 = New System.Windows.Forms.Button
+        Me.CI131 = New System.Windows.Forms.Button
+        Me.CI130 = New System.Windows.Forms.Button
+        Me.CI129 = New System.Windows.Forms.Button
+        Me.CI128 = New System.Windows.Forms.Button
+        Me.CI127 = New System.Windows.Forms.Button
+        Me.CI126 = New System.Windows.Forms.Button
+        Me.CI125 = New System.Windows.Forms.Button
+        Me.CI124 = New System.Windows.Forms.Button
+        Me.CI123 = New System.Windows.Forms.Button
+        Me.CI122 = New System.Windows.Forms.Button
+        Me.CI121 = New System.Windows.Forms.Button
+        Me.CI120 = New System.Windows.Forms.Button
+        Me.CI119 = New System.Windows.Forms.Button
+        Me.CI118 = New System.Windows.Forms.Button
+        Me.CI117 = New System.Windows.Forms.Button
+        Me.CI116 = New System.Windows.Forms.Button
+        Me.CI115 = New System.Windows.Forms.Button
+        Me.CI114 = New System.Windows.Forms.Button
+        Me.CI113 = New System.Windows.Forms.Button
+        Me.CI112 = New System.Windows.Forms.Button
+        Me.CI111 = New System.Windows.Forms.Button
+        Me.CI110 = New System.Windows.Forms.Button
+        Me.CI109 = New System.Windows.Forms.Button
+        Me.CI108 = New System.Windows.Forms.Button
+        Me.CI107 = New System.Windows.Forms.Button
+        Me.CI106 = New System.Windows.Forms.Button
+        Me.CI105 = New System.Windows.Forms.Button
+        Me.CI104 = New System.Windows.Forms.Button
+        Me.CI103 = New System.Windows.Forms.Button
+        Me.CI102 = New System.Windows.Forms.Button
+        Me.CI101 = New System.Windows.Forms.Button
+        Me.AddPanel3 = New System.Windows.Forms.Panel
+        Me.CI200 = New System.Windows.Forms.Button
+        Me.CI199 = New System.Windows.Forms.Button
+        Me.CI198 = New System.Windows.Forms.Button
+        Me.CI197 = New System.Windows.Forms.Button
+        Me.CI196 = New System.Windows.Forms.Button
+        Me.CI195 = New System.Windows.Forms.Button
+        Me.CI194 = New System.Windows.Forms.Button
+        Me.CI193 = New System.Windows.Forms.Button
+        Me.CI192 = New System.Windows.Forms.Button
+        Me.CI191 = New System.Windows.Forms.Button
+        Me.CI190 = New System.Windows.Forms.Button
+        Me.CI189 = New System.Windows.Forms.Button
+        Me.CI188 = New System.Windows.Forms.Button
+        Me.CI187 = New System.Windows.Forms.Button
+        Me.CI186 = New System.Windows.Forms.Button
+        Me.CI185 = New System.Windows.Forms.Button
+        Me.CI184 = New System.Windows.Forms.Button
+        Me.CI183 = New System.Windows.Forms.Button
+        Me.CI182 = New System.Windows.Forms.Button
+        Me.CI181 = New System.Windows.Forms.Button
+        Me.CI180 = New System.Windows.Forms.Button
+        Me.CI179 = New System.Windows.Forms.Button
+        Me.CI178 = New System.Windows.Forms.Button
+        Me.CI177 = New System.Windows.Forms.Button
+        Me.CI176 = New System.Windows.Forms.Button
+        Me.CI175 = New System.Windows.Forms.Button
+        Me.CI174 = New System.Windows.Forms.Button
+        Me.CI173 = New System.Windows.Forms.Button
+        Me.CI172 = New System.Windows.Forms.Button
+        Me.CI171 = New System.Windows.Forms.Button
+        Me.CI170 = New System.Windows.Forms.Button
+        Me.CI169 = New System.Windows.Forms.Button
+        Me.CI168 = New System.Windows.Forms.Button
+        Me.CI167 = New System.Windows.Forms.Button
+        Me.CI166 = New System.Windows.Forms.Button
+        Me.CI165 = New System.Windows.Forms.Button
+        Me.CI164 = New System.Windows.Forms.Button
+        Me.CI163 = New System.Windows.Forms.Button
+        Me.CI162 = New System.Windows.Forms.Button
+        Me.CI161 = New System.Windows.Forms.Button
+        Me.CI160 = New System.Windows.Forms.Button
+        Me.CI159 = New System.Windows.Forms.Button
+        Me.CI158 = New System.Windows.Forms.Button
+        Me.CI157 = New System.Windows.Forms.Button
+        Me.CI156 = New System.Windows.Forms.Button
+        Me.CI155 = New System.Windows.Forms.Button
+        Me.CI154 = New System.Windows.Forms.Button
+        Me.CI153 = New System.Windows.Forms.Button
+        Me.CI152 = New System.Windows.Forms.Button
+        Me.CI151 = New System.Windows.Forms.Button
+        Me.lbDevices = New System.Windows.Forms.Label
+        Me.totalForDev = New System.Windows.Forms.Label
+        Me.AddPanel1 = New System.Windows.Forms.Panel
+        Me.CI100 = New System.Windows.Forms.Button
+        Me.CI99 = New System.Windows.Forms.Button
+        Me.CI98 = New System.Windows.Forms.Button
+        Me.CI97 = New System.Windows.Forms.Button
+        Me.CI96 = New System.Windows.Forms.Button
+        Me.CI95 = New System.Windows.Forms.Button
+        Me.CI94 = New System.Windows.Forms.Button
+        Me.CI93 = New System.Windows.Forms.Button
+        Me.CI92 = New System.Windows.Forms.Button
+        Me.CI91 = New System.Windows.Forms.Button
+        Me.CI90 = New System.Windows.Forms.Button
+        Me.CI89 = New System.Windows.Forms.Button
+        Me.CI88 = New System.Windows.Forms.Button
+        Me.CI87 = New System.Windows.Forms.Button
+        Me.CI86 = New System.Windows.Forms.Button
+        Me.CI85 = New System.Windows.Forms.Button
+        Me.CI84 = New System.Windows.Forms.Button
+        Me.CI83 = New System.Windows.Forms.Button
+        Me.CI82 = New System.Windows.Forms.Button
+        Me.CI81 = New System.Windows.Forms.Button
+        Me.CI80 = New System.Windows.Forms.Button
+        Me.CI79 = New System.Windows.Forms.Button
+        Me.CI78 = New System.Windows.Forms.Button
+        Me.CI77 = New System.Windows.Forms.Button
+        Me.CI76 = New System.Windows.Forms.Button
+        Me.CI75 = New System.Windows.Forms.Button
+        Me.CI74 = New System.Windows.Forms.Button
+        Me.CI73 = New System.Windows.Forms.Button
+        Me.CI72 = New System.Windows.Forms.Button
+        Me.CI71 = New System.Windows.Forms.Button
+        Me.CI70 = New System.Windows.Forms.Button
+        Me.CI69 = New System.Windows.Forms.Button
+        Me.CI68 = New System.Windows.Forms.Button
+        Me.CI67 = New System.Windows.Forms.Button
+        Me.CI66 = New System.Windows.Forms.Button
+        Me.CI65 = New System.Windows.Forms.Button
+        Me.CI64 = New System.Windows.Forms.Button
+        Me.CI63 = New System.Windows.Forms.Button
+        Me.CI62 = New System.Windows.Forms.Button
+        Me.CI61 = New System.Windows.Forms.Button
+        Me.CI60 = New System.Windows.Forms.Button
+        Me.CI59 = New System.Windows.Forms.Button
+        Me.CI58 = New System.Windows.Forms.Button
+        Me.CI57 = New System.Windows.Forms.Button
+        Me.CI56 = New System.Windows.Forms.Button
+        Me.CI55 = New System.Windows.Forms.Button
+        Me.CI54 = New System.Windows.Forms.Button
+        Me.CI53 = New System.Windows.Forms.Button
+        Me.CI52 = New System.Windows.Forms.Button
+        Me.CI51 = New System.Windows.Forms.Button
+        Me.listAdrTypDevMask = New System.Windows.Forms.ListBox
+        Me.ContextMenuStripForDevice = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ToolStripMenuItemDel = New System.Windows.Forms.ToolStripMenuItem
+        Me.ОткрепитьВсеЗоныПрибораToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripMenuInputNameDevice = New System.Windows.Forms.ToolStripMenuItem
+        Me.mainAddPanel = New System.Windows.Forms.Panel
+        Me.CI50 = New System.Windows.Forms.Button
+        Me.CI49 = New System.Windows.Forms.Button
+        Me.CI48 = New System.Windows.Forms.Button
+        Me.CI47 = New System.Windows.Forms.Button
+        Me.CI46 = New System.Windows.Forms.Button
+        Me.CI45 = New System.Windows.Forms.Button
+        Me.CI44 = New System.Windows.Forms.Button
+        Me.CI43 = New System.Windows.Forms.Button
+        Me.CI42 = New System.Windows.Forms.Button
+        Me.CI41 = New System.Windows.Forms.Button
+        Me.CI40 = New System.Windows.Forms.Button
+        Me.CI39 = New System.Windows.Forms.Button
+        Me.CI38 = New System.Windows.Forms.Button
+        Me.CI37 = New System.Windows.Forms.Button
+        Me.CI36 = New System.Windows.Forms.Button
+        Me.CI35 = New System.Windows.Forms.Button
+        Me.CI34 = New System.Windows.Forms.Button
+        Me.CI33 = New System.Windows.Forms.Button
+        Me.CI32 = New System.Windows.Forms.Button
+        Me.CI31 = New System.Windows.Forms.Button
+        Me.CI30 = New System.Windows.Forms.Button
+        Me.CI29 = New System.Windows.Forms.Button
+        Me.CI28 = New System.Windows.Forms.Button
+        Me.CI27 = New System.Windows.Forms.Button
+        Me.CI26 = New System.Windows.Forms.Button
+        Me.CI25 = New System.Windows.Forms.Button
+        Me.CI24 = New System.Windows.Forms.Button
+        Me.CI23 = New System.Windows.Forms.Button
+        Me.CI22 = New System.Windows.Forms.Button
+        Me.CI21 = New System.Windows.Forms.Button
+        Me.CI20 = New System.Windows.Forms.Button
+        Me.CI19 = New System.Windows.Forms.Button
+        Me.CI18 = New System.Windows.Forms.Button
+        Me.CI17 = New System.Windows.Forms.Button
+        Me.CI16 = New System.Windows.Forms.Button
+        Me.CI15 = New System.Windows.Forms.Button
+        Me.CI14 = New System.Windows.Forms.Button
+        Me.CI13 = New System.Windows.Forms.Button
+        Me.CI12 = New System.Windows.Forms.Button
+        Me.CI11 = New System.Windows.Forms.Button
+        Me.CI10 = New System.Windows.Forms.Button
+        Me.CI9 = New System.Windows.Forms.Button
+        Me.CI8 = New System.Windows.Forms.Button
+        Me.CI7 = New System.Windows.Forms.Button
+        Me.CI6 = New System.Windows.Forms.Button
+        Me.CI5 = New System.Windows.Forms.Button
+        Me.CI4 = New System.Windows.Forms.Button
+        Me.CI3 = New System.Windows.Forms.Button
+        Me.CI2 = New System.Windows.Forms.Button
+        Me.CI1 = New System.Windows.Forms.Button
+        Me.lbChainInd = New System.Windows.Forms.Label
+        Me.tabCtrl_ = New System.Windows.Forms.TabControl
+        Me.tabGroupsAlerts = New System.Windows.Forms.TabPage
+        Me.lbGroupsAlerts7 = New System.Windows.Forms.Label
+        Me.lboxGroupsAlerts7 = New System.Windows.Forms.ListBox
+        Me.pnlGroupsAlerts7 = New System.Windows.Forms.Button
+        Me.lbGroupsAlerts6 = New System.Windows.Forms.Label
+        Me.lboxGroupsAlerts6 = New System.Windows.Forms.ListBox
+        Me.lbGroupsAlerts5 = New System.Windows.Forms.Label
+        Me.lboxGroupsAlerts5 = New System.Windows.Forms.ListBox
+        Me.pnlGroupsAlerts6 = New System.Windows.Forms.Button
+        Me.pnlGroupsAlerts5 = New System.Windows.Forms.Button
+        Me.lboxGroupsAlerts4 = New System.Windows.Forms.ListBox
+        Me.lbGroupsAlerts4 = New System.Windows.Forms.Label
+        Me.pnlGroupsAlerts4 = New System.Windows.Forms.Button
+        Me.lbGroupsAlerts3 = New System.Windows.Forms.Label
+        Me.lboxGroupsAlerts3 = New System.Windows.Forms.ListBox
+        Me.pnlGroupsAlerts3 = New System.Windows.Forms.Button
+        Me.lbGroupsAlerts2 = New System.Windows.Forms.Label
+        Me.lboxGroupsAlerts2 = New System.Windows.Forms.ListBox
+        Me.lbGroupsAlerts1 = New System.Windows.Forms.Label
+        Me.lboxGroupsAlerts1 = New System.Windows.Forms.ListBox
+        Me.pnlGroupsAlerts2 = New System.Windows.Forms.Button
+        Me.pnlGroupsAlerts1 = New System.Windows.Forms.Button
+        Me.lboxGroupsAlerts0 = New System.Windows.Forms.ListBox
+        Me.lbGroupsAlerts0 = New System.Windows.Forms.Label
+        Me.pnlGroupsAlerts0 = New System.Windows.Forms.Button
+        Me.tabRele = New System.Windows.Forms.TabPage
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.npdDelayOperationCC = New System.Windows.Forms.NumericUpDown
+        Me.lbDelayOperationCC = New System.Windows.Forms.Label
+        Me.grbWorkCC = New System.Windows.Forms.GroupBox
+        Me.npdOperatingTimeCC = New System.Windows.Forms.NumericUpDown
+        Me.chbConstWorkCC = New System.Windows.Forms.CheckBox
+        Me.lbOperatingTimeCC = New System.Windows.Forms.Label
+        Me.Label22 = New System.Windows.Forms.Label
+        Me.listChComLinkChnInd = New System.Windows.Forms.ListBox
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.listboxTypeCC = New System.Windows.Forms.ListBox
+        Me.lbTypeCC = New System.Windows.Forms.Label
+        Me.listboxFreeCC = New System.Windows.Forms.ListBox
+        Me.lbAnchoredCC = New System.Windows.Forms.Label
+        Me.lbFreeCC = New System.Windows.Forms.Label
+        Me.AddPanelForCC2 = New System.Windows.Forms.Panel
+        Me.ContextMenuStripForChsComms = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.fixChanCommWithRele = New System.Windows.Forms.ToolStripMenuItem
+        Me.undockChanCommWithRele = New System.Windows.Forms.ToolStripMenuItem
+        Me.CI_150_ = New System.Windows.Forms.Button
+        Me.CI_149_ = New System.Windows.Forms.Button
+        Me.CI_148_ = New System.Windows.Forms.Button
+        Me.CI_147_ = New System.Windows.Forms.Button
+        Me.CI_146_ = New System.Windows.Forms.Button
+        Me.CI_145_ = New System.Windows.Forms.Button
+        Me.CI_144_ = New System.Windows.Forms.Button
+        Me.CI_143_ = New System.Windows.Forms.Button
+        Me.CI_142_ = New System.Windows.Forms.Button
+        Me.CI_141_ = New System.Windows.Forms.Button
+        Me.CI_140_ = New System.Windows.Forms.Button
+        Me.CI_139_ = New System.Windows.Forms.Button
+        Me.CI_138_ = New System.Windows.Forms.Button
+        Me.CI_137_ = New System.Windows.Forms.Button
+        Me.CI_136_ = New System.Windows.Forms.Button
+        Me.CI_135_ = New System.Windows.Forms.Button
+        Me.CI_134_ = New System.Windows.Forms.Button
+        Me.CI_133_ = New System.Windows.Forms.Button
+        Me.CI_132_ = New System.Windows.Forms.Button
+        Me.CI_131_ = New System.Windows.Forms.Button
+        Me.CI_130_ = New System.Windows.Forms.Button
+        Me.CI_129_ = New System.Windows.Forms.Button
+        Me.CI_128_ = New System.Windows.Forms.Button
+        Me.CI_127_ = New System.Windows.Forms.Button
+        Me.CI_126_ = New System.Windows.Forms.Button
+        Me.CI_125_ = New System.Windows.Forms.Button
+        Me.CI_124_ = New System.Windows.Forms.Button
+        Me.CI_123_ = New System.Windows.Forms.Button
+        Me.CI_122_ = New System.Windows.Forms.Button
+        Me.CI_121_ = New System.Windows.Forms.Button
+        Me.CI_120_ = New System.Windows.Forms.Button
+        Me.CI_119_ = New System.Windows.Forms.Button
+        Me.CI_118_ = New System.Windows.Forms.Button
+        Me.CI_117_ = New System.Windows.Forms.Button
+        Me.CI_116_ = New System.Windows.Forms.Button
+        Me.CI_115_ = New System.Windows.Forms.Button
+        Me.CI_114_ = New System.Windows.Forms.Button
+        Me.CI_113_ = New System.Windows.Forms.Button
+        Me.CI_112_ = New System.Windows.Forms.Button
+        Me.CI_111_ = New System.Windows.Forms.Button
+        Me.CI_110_ = New System.Windows.Forms.Button
+        Me.CI_109_ = New System.Windows.Forms.Button
+        Me.CI_108_ = New System.Windows.Forms.Button
+        Me.CI_107_ = New System.Windows.Forms.Button
+        Me.CI_106_ = New System.Windows.Forms.Button
+        Me.CI_105_ = New System.Windows.Forms.Button
+        Me.CI_104_ = New System.Windows.Forms.Button
+        Me.CI_103_ = New System.Windows.Forms.Button
+        Me.CI_102_ = New System.Windows.Forms.Button
+        Me.CI_101_ = New System.Windows.Forms.Button
+        Me.AddPanelForCC3 = New System.Windows.Forms.Panel
+        Me.CI_200_ = New System.Windows.Forms.Button
+        Me.CI_199_ = New System.Windows.Forms.Button
+        Me.CI_198_ = New System.Windows.Forms.Button
+        Me.CI_197_ = New System.Windows.Forms.Button
+        Me.CI_196_ = New System.Windows.Forms.Button
+        Me.CI_195_ = New System.Windows.Forms.Button
+        Me.CI_194_ = New System.Windows.Forms.Button
+        Me.CI_193_ = New System.Windows.Forms.Button
+        Me.CI_192_ = New System.Windows.Forms.Button
+        Me.CI_191_ = New System.Windows.Forms.Button
+        Me.CI_190_ = New System.Windows.Forms.Button
+        Me.CI_189_ = New System.Windows.Forms.Button
+        Me.CI_188_ = New System.Windows.Forms.Button
+        Me.CI_187_ = New System.Windows.Forms.Button
+        Me.CI_186_ = New System.Windows.Forms.Button
+        Me.CI_185_ = New System.Windows.Forms.Button
+        Me.CI_184_ = New System.Windows.Forms.Button
+        Me.CI_183_ = New System.Windows.Forms.Button
+        Me.CI_182_ = New System.Windows.Forms.Button
+        Me.CI_181_ = New System.Windows.Forms.Button
+        Me.CI_180_ = New System.Windows.Forms.Button
+        Me.CI_179_ = New System.Windows.Forms.Button
+        Me.CI_178_ = New System.Windows.Forms.Button
+        Me.CI_177_ = New System.Windows.Forms.Button
+        Me.CI_176_ = New System.Windows.Forms.Button
+        Me.CI_175_ = New System.Windows.Forms.Button
+        Me.CI_174_ = New System.Windows.Forms.Button
+        Me.CI_173_ = New System.Windows.Forms.Button
+        Me.CI_172_ = New System.Windows.Forms.Button
+        Me.CI_171_ = New System.Windows.Forms.Button
+        Me.CI_170_ = New System.Windows.Forms.Button
+        Me.CI_169_ = New System.Windows.Forms.Button
+        Me.CI_168_ = New System.Windows.Forms.Button
+        Me.CI_167_ = New System.Windows.Forms.Button
+        Me.CI_166_ = New System.Windows.Forms.Button
+        Me.CI_165_ = New System.Windows.Forms.Button
+        Me.CI_164_ = New System.Windows.Forms.Button
+        Me.CI_163_ = New System.Windows.Forms.Button
+        Me.CI_162_ = New System.Windows.Forms.Button
+        Me.CI_161_ = New System.Windows.Forms.Button
+        Me.CI_160_ = New System.Windows.Forms.Button
+        Me.CI_159_ = New System.Windows.Forms.Button
+        Me.CI_158_ = New System.Windows.Forms.Button
+        Me.CI_157_ = New System.Windows.Forms.Button
+        Me.CI_156_ = New System.Windows.Forms.Button
+        Me.CI_155_ = New System.Windows.Forms.Button
+        Me.CI_154_ = New System.Windows.Forms.Button
+        Me.CI_153_ = New System.Windows.Forms.Button
+        Me.CI_152_ = New System.Windows.Forms.Button
+        Me.CI_151_ = New System.Windows.Forms.Button
+        Me.AddPanelForCC1 = New System.Windows.Forms.Panel
+        Me.CI_100_ = New System.Windows.Forms.Button
+        Me.CI_99_ = New System.Windows.Forms.Button
+        Me.CI_98_ = New System.Windows.Forms.Button
+        Me.CI_97_ = New System.Windows.Forms.Button
+        Me.CI_96_ = New System.Windows.Forms.Button
+        Me.CI_95_ = New System.Windows.Forms.Button
+        Me.CI_94_ = New System.Windows.Forms.Button
+        Me.CI_93_ = New System.Windows.Forms.Button
+        Me.CI_92_ = New System.Windows.Forms.Button
+        Me.CI_91_ = New System.Windows.Forms.Button
+        Me.CI_90_ = New System.Windows.Forms.Button
+        Me.CI_89_ = New System.Windows.Forms.Button
+        Me.CI_88_ = New System.Windows.Forms.Button
+        Me.CI_87_ = New System.Windows.Forms.Button
+        Me.CI_86_ = New System.Windows.Forms.Button
+        Me.CI_85_ = New System.Windows.Forms.Button
+        Me.CI_84_ = New System.Windows.Forms.Button
+        Me.CI_83_ = New System.Windows.Forms.Button
+        Me.CI_82_ = New System.Windows.Forms.Button
+        Me.CI_81_ = New System.Windows.Forms.Button
+        Me.CI_80_ = New System.Windows.Forms.Button
+        Me.CI_79_ = New System.Windows.Forms.Button
+        Me.CI_78_ = New System.Windows.Forms.Button
+        Me.CI_77_ = New System.Windows.Forms.Button
+        Me.CI_76_ = New System.Windows.Forms.Button
+        Me.CI_75_ = New System.Windows.Forms.Button
+        Me.CI_74_ = New System.Windows.Forms.Button
+        Me.CI_73_ = New System.Windows.Forms.Button
+        Me.CI_72_ = New System.Windows.Forms.Button
+        Me.CI_71_ = New System.Windows.Forms.Button
+        Me.CI_70_ = New System.Windows.Forms.Button
+        Me.CI_69_ = New System.Windows.Forms.Button
+        Me.CI_68_ = New System.Windows.Forms.Button
+        Me.CI_67_ = New System.Windows.Forms.Button
+        Me.CI_66_ = New System.Windows.Forms.Button
+        Me.CI_65_ = New System.Windows.Forms.Button
+        Me.CI_64_ = New System.Windows.Forms.Button
+        Me.CI_63_ = New System.Windows.Forms.Button
+        Me.CI_62_ = New System.Windows.Forms.Button
+        Me.CI_61_ = New System.Windows.Forms.Button
+        Me.CI_60_ = New System.Windows.Forms.Button
+        Me.CI_59_ = New System.Windows.Forms.Button
+        Me.CI_58_ = New System.Windows.Forms.Button
+        Me.CI_57_ = New System.Windows.Forms.Button
+        Me.CI_56_ = New System.Windows.Forms.Button
+        Me.CI_55_ = New System.Windows.Forms.Button
+        Me.CI_54_ = New System.Windows.Forms.Button
+        Me.CI_53_ = New System.Windows.Forms.Button
+        Me.CI_52_ = New System.Windows.Forms.Button
+        Me.CI_51_ = New System.Windows.Forms.Button
+        Me.listboxFixedCC = New System.Windows.Forms.ListBox
+        Me.MainPanelForCC = New System.Windows.Forms.Panel
+        Me.CI_50_ = New System.Windows.Forms.Button
+        Me.CI_49_ = New System.Windows.Forms.Button
+        Me.CI_48_ = New System.Windows.Forms.Button
+        Me.CI_47_ = New System.Windows.Forms.Button
+        Me.CI_46_ = New System.Windows.Forms.Button
+        Me.CI_45_ = New System.Windows.Forms.Button
+        Me.CI_44_ = New System.Windows.Forms.Button
+        Me.CI_43_ = New System.Windows.Forms.Button
+        Me.CI_42_ = New System.Windows.Forms.Button
+        Me.CI_41_ = New System.Windows.Forms.Button
+        Me.CI_40_ = New System.Windows.Forms.Button
+        Me.CI_39_ = New System.Windows.Forms.Button
+        Me.CI_38_ = New System.Windows.Forms.Button
+        Me.CI_37_ = New System.Windows.Forms.Button
+        Me.CI_36_ = New System.Windows.Forms.Button
+        Me.CI_35_ = New System.Windows.Forms.Button
+        Me.CI_34_ = New System.Windows.Forms.Button
+        Me.CI_33_ = New System.Windows.Forms.Button
+        Me.CI_32_ = New System.Windows.Forms.Button
+        Me.CI_31_ = New System.Windows.Forms.Button
+        Me.CI_30_ = New System.Windows.Forms.Button
+        Me.CI_29_ = New System.Windows.Forms.Button
+        Me.CI_28_ = New System.Windows.Forms.Button
+        Me.CI_27_ = New System.Windows.Forms.Button
+        Me.CI_26_ = New System.Windows.Forms.Button
+        Me.CI_25_ = New System.Windows.Forms.Button
+        Me.CI_24_ = New System.Windows.Forms.Button
+        Me.CI_23_ = New System.Windows.Forms.Button
+        Me.CI_22_ = New System.Windows.Forms.Button
+        Me.CI_21_ = New System.Windows.Forms.Button
+        Me.CI_20_ = New System.Windows.Forms.Button
+        Me.CI_19_ = New System.Windows.Forms.Button
+        Me.CI_18_ = New System.Windows.Forms.Button
+        Me.CI_17_ = New System.Windows.Forms.Button
+        Me.CI_16_ = New System.Windows.Forms.Button
+        Me.CI_15_ = New System.Windows.Forms.Button
+        Me.CI_14_ = New System.Windows.Forms.Button
+        Me.CI_13_ = New System.Windows.Forms.Button
+        Me.CI_12_ = New System.Windows.Forms.Button
+        Me.CI_11_ = New System.Windows.Forms.Button
+        Me.CI_10_ = New System.Windows.Forms.Button
+        Me.CI_9_ = New System.Windows.Forms.Button
+        Me.CI_8_ = New System.Windows.Forms.Button
+        Me.CI_7_ = New System.Windows.Forms.Button
+        Me.CI_6_ = New System.Windows.Forms.Button
+        Me.CI_5_ = New System.Windows.Forms.Button
+        Me.CI_4_ = New System.Windows.Forms.Button
+        Me.CI_3_ = New System.Windows.Forms.Button
+        Me.CI_2_ = New System.Windows.Forms.Button
+        Me.CI_1_ = New System.Windows.Forms.Button
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.TextBox2 = New System.Windows.Forms.TextBox
+        Me.Button251 = New System.Windows.Forms.Button
+        Me.Button252 = New System.Windows.Forms.Button
+        Me.Button254 = New System.Windows.Forms.Button
+        Me.ListBox1 = New System.Windows.Forms.ListBox
+        Me.Button257 = New System.Windows.Forms.Button
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Button258 = New System.Windows.Forms.Button
+        Me.Button259 = New System.Windows.Forms.Button
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.Button260 = New System.Windows.Forms.Button
+        Me.Button261 = New System.Windows.Forms.Button
+        Me.Button262 = New System.Windows.Forms.Button
+        Me.Button263 = New System.Windows.Forms.Button
+        Me.Button264 = New System.Windows.Forms.Button
+        Me.Button265 = New System.Windows.Forms.Button
+        Me.Button266 = New System.Windows.Forms.Button
+        Me.Button267 = New System.Windows.Forms.Button
+        Me.Button268 = New System.Windows.Forms.Button
+        Me.Button269 = New System.Windows.Forms.Button
+        Me.Button270 = New System.Windows.Forms.Button
+        Me.Button271 = New System.Windows.Forms.Button
+        Me.Button272 = New System.Windows.Forms.Button
+        Me.Button273 = New System.Windows.Forms.Button
+        Me.Button274 = New System.Windows.Forms.Button
+        Me.Button275 = New System.Windows.Forms.Button
+        Me.Button276 = New System.Windows.Forms.Button
+        Me.Button277 = New System.Windows.Forms.Button
+        Me.Button278 = New System.Windows.Forms.Button
+        Me.Button279 = New System.Windows.Forms.Button
+        Me.Button280 = New System.Windows.Forms.Button
+        Me.Button281 = New System.Windows.Forms.Button
+        Me.Button282 = New System.Windows.Forms.Button
+        Me.Button283 = New System.Windows.Forms.Button
+        Me.Button284 = New System.Windows.Forms.Button
+        Me.Button285 = New System.Windows.Forms.Button
+        Me.Button286 = New System.Windows.Forms.Button
+        Me.Button287 = New System.Windows.Forms.Button
+        Me.Button288 = New System.Windows.Forms.Button
+        Me.Button289 = New System.Windows.Forms.Button
+        Me.Button290 = New System.Windows.Forms.Button
+        Me.Button291 = New System.Windows.Forms.Button
+        Me.Button292 = New System.Windows.Forms.Button
+        Me.Button293 = New System.Windows.Forms.Button
+        Me.Button294 = New System.Windows.Forms.Button
+        Me.Button295 = New System.Windows.Forms.Button
+        Me.Button296 = New System.Windows.Forms.Button
+        Me.Button297 = New System.Windows.Forms.Button
+        Me.Button298 = New System.Windows.Forms.Button
+        Me.Button299 = New System.Windows.Forms.Button
+        Me.Button300 = New System.Windows.Forms.Button
+        Me.Button301 = New System.Windows.Forms.Button
+        Me.Button302 = New System.Windows.Forms.Button
+        Me.Button303 = New System.Windows.Forms.Button
+        Me.Button304 = New System.Windows.Forms.Button
+        Me.Button305 = New System.Windows.Forms.Button
+        Me.Button306 = New System.Windows.Forms.Button
+        Me.Button307 = New System.Windows.Forms.Button
+        Me.Button308 = New System.Windows.Forms.Button
+        Me.Button309 = New System.Windows.Forms.Button
+        Me.Button310 = New System.Windows.Forms.Button
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.Button311 = New System.Windows.Forms.Button
+        Me.Button312 = New System.Windows.Forms.Button
+        Me.Button313 = New System.Windows.Forms.Button
+        Me.Button314 = New System.Windows.Forms.Button
+        Me.Button315 = New System.Windows.Forms.Button
+        Me.Button316 = New System.Windows.Forms.Button
+        Me.Button317 = New System.Windows.Forms.Button
+        Me.Button318 = New System.Windows.Forms.Button
+        Me.Button319 = New System.Windows.Forms.Button
+        Me.Button320 = New System.Windows.Forms.Button
+        Me.Button321 = New System.Windows.Forms.Button
+        Me.Button322 = New System.Windows.Forms.Button
+        Me.Button323 = New System.Windows.Forms.Button
+        Me.Button324 = New System.Windows.Forms.Button
+        Me.Button325 = New System.Windows.Forms.Button
+        Me.Button326 = New System.Windows.Forms.Button
+        Me.Button327 = New System.Windows.Forms.Button
+        Me.Button328 = New System.Windows.Forms.Button
+        Me.Button329 = New System.Windows.Forms.Button
+        Me.Button330 = New System.Windows.Forms.Button
+        Me.Button331 = New System.Windows.Forms.Button
+        Me.Button332 = New System.Windows.Forms.Button
+        Me.Button333 = New System.Windows.Forms.Button
+        Me.Button334 = New System.Windows.Forms.Button
+        Me.Button335 = New System.Windows.Forms.Button
+        Me.Button336 = New System.Windows.Forms.Button
+        Me.Button337 = New System.Windows.Forms.Button
+        Me.Button338 = New System.Windows.Forms.Button
+        Me.Button339 = New System.Windows.Forms.Button
+        Me.Button340 = New System.Windows.Forms.Button
+        Me.Button341 = New System.Windows.Forms.Button
+        Me.Button342 = New System.Windows.Forms.Button
+        Me.Button343 = New System.Windows.Forms.Button
+        Me.Button344 = New System.Windows.Forms.Button
+        Me.Button345 = New System.Windows.Forms.Button
+        Me.Button346 = New System.Windows.Forms.Button
+        Me.Button347 = New System.Windows.Forms.Button
+        Me.Button348 = New System.Windows.Forms.Button
+        Me.Button349 = New System.Windows.Forms.Button
+        Me.Button350 = New System.Windows.Forms.Button
+        Me.Button351 = New System.Windows.Forms.Button
+        Me.Button352 = New System.Windows.Forms.Button
+        Me.Button353 = New System.Windows.Forms.Button
+        Me.Button354 = New System.Windows.Forms.Button
+        Me.Button355 = New System.Windows.Forms.Button
+        Me.Button356 = New System.Windows.Forms.Button
+        Me.Button357 = New System.Windows.Forms.Button
+        Me.Button358 = New System.Windows.Forms.Button
+        Me.Button359 = New System.Windows.Forms.Button
+        Me.Button360 = New System.Windows.Forms.Button
+        Me.Button361 = New System.Windows.Forms.Button
+        Me.Panel4 = New System.Windows.Forms.Panel
+        Me.Button362 = New System.Windows.Forms.Button
+        Me.Button363 = New System.Windows.Forms.Button
+        Me.Button364 = New System.Windows.Forms.Button
+        Me.Button365 = New System.Windows.Forms.Button
+        Me.Button366 = New System.Windows.Forms.Button
+        Me.Button367 = New System.Windows.Forms.Button
+        Me.Button368 = New System.Windows.Forms.Button
+        Me.Button369 = New System.Windows.Forms.Button
+        Me.Button370 = New System.Windows.Forms.Button
+        Me.Button371 = New System.Windows.Forms.Button
+        Me.Button372 = New System.Windows.Forms.Button
+        Me.Button373 = New System.Windows.Forms.Button
+        Me.Button374 = New System.Windows.Forms.Button
+        Me.Button375 = New System.Windows.Forms.Button
+        Me.Button376 = New System.Windows.Forms.Button
+        Me.Button377 = New System.Windows.Forms.Button
+        Me.Button378 = New System.Windows.Forms.Button
+        Me.Button379 = New System.Windows.Forms.Button
+        Me.Button380 = New System.Windows.Forms.Button
+        Me.Button381 = New System.Windows.Forms.Button
+        Me.Button382 = New System.Windows.Forms.Button
+        Me.Button383 = New System.Windows.Forms.Button
+        Me.Button384 = New System.Windows.Forms.Button
+        Me.Button385 = New System.Windows.Forms.Button
+        Me.Button386 = New System.Windows.Forms.Button
+        Me.Button387 = New System.Windows.Forms.Button
+        Me.Button388 = New System.Windows.Forms.Button
+        Me.Button389 = New System.Windows.Forms.Button
+        Me.Button390 = New System.Windows.Forms.Button
+        Me.Button391 = New System.Windows.Forms.Button
+        Me.Button392 = New System.Windows.Forms.Button
+        Me.Button393 = New System.Windows.Forms.Button
+        Me.Button394 = New System.Windows.Forms.Button
+        Me.Button395 = New System.Windows.Forms.Button
+        Me.Button396 = New System.Windows.Forms.Button
+        Me.Button397 = New System.Windows.Forms.Button
+        Me.Button398 = New System.Windows.Forms.Button
+        Me.Button399 = New System.Windows.Forms.Button
+        Me.Button400 = New System.Windows.Forms.Button
+        Me.Button401 = New System.Windows.Forms.Button
+        Me.Button402 = New System.Windows.Forms.Button
+        Me.Button403 = New System.Windows.Forms.Button
+        Me.Button404 = New System.Windows.Forms.Button
+        Me.Button405 = New System.Windows.Forms.Button
+        Me.Button406 = New System.Windows.Forms.Button
+        Me.Button407 = New System.Windows.Forms.Button
+        Me.Button408 = New System.Windows.Forms.Button
+        Me.Button409 = New System.Windows.Forms.Button
+        Me.Button410 = New System.Windows.Forms.Button
+        Me.Button411 = New System.Windows.Forms.Button
+        Me.ListBox2 = New System.Windows.Forms.ListBox
+        Me.Panel5 = New System.Windows.Forms.Panel
+        Me.Button412 = New System.Windows.Forms.Button
+        Me.Button413 = New System.Windows.Forms.Button
+        Me.Button414 = New System.Windows.Forms.Button
+        Me.Button415 = New System.Windows.Forms.Button
+        Me.Button416 = New System.Windows.Forms.Button
+        Me.Button417 = New System.Windows.Forms.Button
+        Me.Button418 = New System.Windows.Forms.Button
+        Me.Button419 = New System.Windows.Forms.Button
+        Me.Button420 = New System.Windows.Forms.Button
+        Me.Button421 = New System.Windows.Forms.Button
+        Me.Button422 = New System.Windows.Forms.Button
+        Me.Button423 = New System.Windows.Forms.Button
+        Me.Button424 = New System.Windows.Forms.Button
+        Me.Button425 = New System.Windows.Forms.Button
+        Me.Button426 = New System.Windows.Forms.Button
+        Me.Button427 = New System.Windows.Forms.Button
+        Me.Button428 = New System.Windows.Forms.Button
+        Me.Button429 = New System.Windows.Forms.Button
+        Me.Button430 = New System.Windows.Forms.Button
+        Me.Button431 = New System.Windows.Forms.Button
+        Me.Button432 = New System.Windows.Forms.Button
+        Me.Button433 = New System.Windows.Forms.Button
+        Me.Button434 = New System.Windows.Forms.Button
+        Me.Button435 = New System.Windows.Forms.Button
+        Me.Button436 = New System.Windows.Forms.Button
+        Me.Button437 = New System.Windows.Forms.Button
+        Me.Button438 = New System.Windows.Forms.Button
+        Me.Button439 = New System.Windows.Forms.Button
+        Me.Button440 = New System.Windows.Forms.Button
+        Me.Button441 = New System.Windows.Forms.Button
+        Me.Button442 = New System.Windows.Forms.Button
+        Me.Button443 = New System.Windows.Forms.Button
+        Me.Button444 = New System.Windows.Forms.Button
+        Me.Button445 = New System.Windows.Forms.Button
+        Me.Button446 = New System.Windows.Forms.Button
+        Me.Button447 = New System.Windows.Forms.Button
+        Me.Button448 = New System.Windows.Forms.Button
+        Me.Button449 = New System.Windows.Forms.Button
+        Me.Button450 = New System.Windows.Forms.Button
+        Me.Button451 = New System.Windows.Forms.Button
+        Me.Button452 = New System.Windows.Forms.Button
+        Me.Button453 = New System.Windows.Forms.Button
+        Me.Button454 = New System.Windows.Forms.Button
+        Me.Button455 = New System.Windows.Forms.Button
+        Me.Button456 = New System.Windows.Forms.Button
+        Me.Button457 = New System.Windows.Forms.Button
+        Me.Button458 = New System.Windows.Forms.Button
+        Me.Button459 = New System.Windows.Forms.Button
+        Me.Button460 = New System.Windows.Forms.Button
+        Me.Button461 = New System.Windows.Forms.Button
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Panel10 = New System.Windows.Forms.Panel
+        Me.Button462 = New System.Windows.Forms.Button
+        Me.Button463 = New System.Windows.Forms.Button
+        Me.Button514 = New System.Windows.Forms.Button
+        Me.Button565 = New System.Windows.Forms.Button
+        Me.Button666 = New System.Windows.Forms.Button
+        Me.Button667 = New System.Windows.Forms.Button
+        Me.Button668 = New System.Windows.Forms.Button
+        Me.Button669 = New System.Windows.Forms.Button
+        Me.Button670 = New System.Windows.Forms.Button
+        Me.Button671 = New System.Windows.Forms.Button
+        Me.Button672 = New System.Windows.Forms.Button
+        Me.Button673 = New System.Windows.Forms.Button
+        Me.Button674 = New System.Windows.Forms.Button
+        Me.Button675 = New System.Windows.Forms.Button
+        Me.Button676 = New System.Windows.Forms.Button
+        Me.Button677 = New System.Windows.Forms.Button
+        Me.Button678 = New System.Windows.Forms.Button
+        Me.Button679 = New System.Windows.Forms.Button
+        Me.Button680 = New System.Windows.Forms.Button
+        Me.Button681 = New System.Windows.Forms.Button
+        Me.Button682 = New System.Windows.Forms.Button
+        Me.Button683 = New System.Windows.Forms.Button
+        Me.Button684 = New System.Windows.Forms.Button
+        Me.Button685 = New System.Windows.Forms.Button
+        Me.Button686 = New System.Windows.Forms.Button
+        Me.Button687 = New System.Windows.Forms.Button
+        Me.Button688 = New System.Windows.Forms.Button
+        Me.Button689 = New System.Windows.Forms.Button
+        Me.Button690 = New System.Windows.Forms.Button
+        Me.Button691 = New System.Windows.Forms.Button
+        Me.Button692 = New System.Windows.Forms.Button
+        Me.Button693 = New System.Windows.Forms.Button
+        Me.Button694 = New System.Windows.Forms.Button
+        Me.Button695 = New System.Windows.Forms.Button
+        Me.Button696 = New System.Windows.Forms.Button
+        Me.Button697 = New System.Windows.Forms.Button
+        Me.Button698 = New System.Windows.Forms.Button
+        Me.Button699 = New System.Windows.Forms.Button
+        Me.Button700 = New System.Windows.Forms.Button
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
+        Me.InitializeComponentPart8()
+        Me.InitializeComponentPart9()
+        Me.InitializeComponentPart10()
+        Me.InitializeComponentPart11()
+        Me.InitializeComponentPart12()
+        Me.InitializeComponentPart13()
+        Me.InitializeComponentPart14()
+        Me.InitializeComponentPart15()
+        Me.InitializeComponentPart16()
     End Sub
+#End Region
 
 End Class
