@@ -30,7 +30,6 @@ Partial Public Class Main_Form
     Private Function ReadAllInfoDevicesFileDev(ByVal pathToFConf As String) As Boolean
         Dim numStr As Int32 = 0
         Dim curStr As String, nameDev As String, fullStr As String = ""
-        Dim ReadAllInfoDevicesFileDevlReturn As Boolean = False
         Dim findHead As Boolean = False
         Dim pathToWrLogFile As String = ""
         Dim pathToFile As String = ""

@@ -604,19 +604,19 @@ Partial Public Class Main_Form
                 ' MP and MR devices also go into the POO list with their mask appended, giving the
                 ' "address, type, mask" form that GetMaskaPOO_OfIndex splits on commas.
                 If (configDateDevice.sectionConctDevice(k).typeDev = typeVectorMP) Then
-                    listAdrTypDevMask.Items.Add(CStr(st_Adr & ", ВЕТТА-МП (в режиме ПОО)"))
-                    listAddrPOOFLink.Items.Add(CStr(st_Adr & ", ВЕТТА-МП (в режиме ПОО), " & configDateDevice.sectionConctDevice(k).maskForPOO))
+                    listAdrTypDevMask.Items.Add(st_Adr & ", ВЕТТА-МП (в режиме ПОО)")
+                    listAddrPOOFLink.Items.Add(st_Adr & ", ВЕТТА-МП (в режиме ПОО), " & configDateDevice.sectionConctDevice(k).maskForPOO)
                 ElseIf (configDateDevice.sectionConctDevice(k).typeDev = typeVectorMR) Then
-                    listAdrTypDevMask.Items.Add(CStr(st_Adr & ", ВЕТТА-МР (в режиме ПОО)"))
-                    listAddrPOOFLink.Items.Add(CStr(st_Adr & ", ВЕТТА-МР (в режиме ПОО), " & configDateDevice.sectionConctDevice(k).maskForPOO))
+                    listAdrTypDevMask.Items.Add(st_Adr & ", ВЕТТА-МР (в режиме ПОО)")
+                    listAddrPOOFLink.Items.Add(st_Adr & ", ВЕТТА-МР (в режиме ПОО), " & configDateDevice.sectionConctDevice(k).maskForPOO)
                 Else
-                    listAdrTypDevMask.Items.Add(CStr(st_Adr & ", " & st_Name))
+                    listAdrTypDevMask.Items.Add(st_Adr & ", " & st_Name)
                 End If
 
                 ' Alert groups are loaded only for type codes from typeImitatorPPKP to
                 ' typeVctr_116, leaving out excludingNumTypeDevice.
                 If (configDateDevice.sectionConctDevice(k).typeDev >= typeImitatorPPKP) And (configDateDevice.sectionConctDevice(k).typeDev <= typeVctr_116) And (configDateDevice.sectionConctDevice(k).typeDev <> excludingNumTypeDevice) Then
-                    LoadGroupAlertToScreen(CStr(st_Adr & ", " & st_Name), configDateDevice.sectionConctDevice(k).groupNumNotific)
+                    LoadGroupAlertToScreen(st_Adr & ", " & st_Name, configDateDevice.sectionConctDevice(k).groupNumNotific)
                 End If
 
                 ' Appends the device name to the item added in this same iteration. Every branch
@@ -685,9 +685,9 @@ Partial Public Class Main_Form
                 If (configDateDevice.sectionConctDevice(k).typeDev <> typeVectorMP) And (configDateDevice.sectionConctDevice(k).typeDev <> typeVectorMR) Then
                     ' k is the 0-based slot, one less than the address shown in st_Adr.
                     If IsDevLinckPoo(k, Trim(mask)) = True Then                            'процедура проверяет связан ли Адр прибора "k" к ПОО
-                        listAddrDevLink.Items.Add(CStr(st_Adr & ", " & st_Type))
+                        listAddrDevLink.Items.Add(st_Adr & ", " & st_Type)
                     Else
-                        listAddrDevUnlink.Items.Add(CStr(st_Adr & ", " & st_Type))
+                        listAddrDevUnlink.Items.Add(st_Adr & ", " & st_Type)
                     End If
                 End If
             End If

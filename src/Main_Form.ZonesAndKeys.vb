@@ -113,10 +113,6 @@ Partial Public Class Main_Form
             numDevice = CInt(Mid(Trim(PrjConstants.configDateDevice.sectionChInd(indChInd).adrDev), 2))   'вычл. номер прибора 
         End If
 
-        Dim typeDevChar As String               'строчное тип прибора
-        typeDevChar = ""
-        typeDevChar = typeDev
-
         'присвоение  зон в зависимости от типа прибора
         Select Case Trim(PrjConstants.configDateDevice.sectionConctDevice(numDevice - 1).typeDev)
             ' Exit Function here returns 0, the default value, since the result is not yet
