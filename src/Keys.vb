@@ -376,6 +376,10 @@ Public Class Keys
             Exit Sub
         End If
         isPressNewKey = False
+        ' An earlier portal input must not carry over: the edit takes hex letters and is not
+        ' converted as a portal code.
+        isPressBtnCodePortal = False
+        isPressBtnInput = True
         changeKey.Enabled = False
         btnDelKey.Enabled = False
         newKey.Enabled = False
@@ -562,7 +566,7 @@ Public Class Keys
         ' together with the column's MaxInputLength of 12 it makes such codes exactly 12
         ' characters.
         If ((attribPressInputOrCodePortal = pressInput) Or
-        ((attribPressInputOrCodePortal = pressChange) And (keysZone.Item(6, keysZone.CurrentRow.Index).Value = "0"))) AndAlso
+        ((attribPressInputOrCodePortal = pressChange) And (keysZone.Item(6, keysZone.CurrentRow.Index).Value = "0" Or keysZone.Item(6, keysZone.CurrentRow.Index).Value = ""))) AndAlso
         (keysZone.Item(5, keysZone.CurrentRow.Index).Value.Length < 12) Then
             MsgBox("ВНИМАНИЕ!  Длина ключа должна быть ровно 12 символов.", vbQuestion, "Длина ключа слишком мала!")
             Exit Sub
@@ -656,8 +660,8 @@ Public Class Keys
         OrdNumKeyWariant = 0
         numkey = 0
         ' Every row from the batch start to the end is processed; for manual or portal input that
-        ' is the current row through the last.
-        For OrdNumKeyInDevice = numKeyInTable To keysZone.RowCount - 1
+        ' is the current row through the last. A change processes the current row alone.
+        For OrdNumKeyInDevice = numKeyInTable To If(isPressNewKey, keysZone.RowCount - 1, numKeyInTable)
 
             numkey = numkey + 1
 
@@ -942,8 +946,9 @@ Public Class Keys
 
     ''' <summary>
     ''' Returns 0 after creating an empty fileName in the device folder, and 111 when no device is
-    ''' found or the file was already present, in which case it is deleted. The names are appended
-    ''' to the folder with no separator, so the folder string must end in a backslash.
+    ''' found, the file was already present (it is then deleted) or the device could not be read.
+    ''' The names are appended to the folder with no separator, so the folder string must end in a
+    ''' backslash.
     ''' </summary>
     Public Function WriteNewFile(ByRef pathAndNameFile As String, fileName As String, TitleMenu As String) As Integer
         SaveFileDialog_START_TM.FileName = fileName
@@ -975,6 +980,7 @@ Public Class Keys
             End If
         Catch ex As Exception
             MsgBox(" Внимание! Прибор был не готов! Пытались проверить наличие служебного файла START_TM .")
+            Return 111
         End Try
     End Function
 

@@ -226,9 +226,11 @@ Partial Public Class Main
             Dim maskaForFixedCC As String = ""
             Dim numModulRele As Integer = 0
             Dim numReleInModul As Integer = 0
+            Dim fixCCType As String = ""
 
-            If listboxFreeCC.Items.Count > 0 Then
+            If listboxFixedCC.Items.Count > 0 Then
 
+                GetMaskaChComm_OfFixedChComm(fixedChComm, maskaForFixedCC, fixCCType)
                 getNumModulRele_NumReleOfListKK(fixedChComm, numModulRele, numReleInModul) ' получаем Номер Блока Реле и Номер Реле, соответствующее выбранному ФИКСИРОВАННОМУ Каналу Управления
 
                 For ibr As Integer = 0 To 6
@@ -434,9 +436,9 @@ Partial Public Class Main
         maskaForFixedCC = ""
         Dim fixCCType As String = ""
 
-        ' With no free channels listed, the indicators are repainted from the current colors
+        ' With no assigned channels listed, the indicators are repainted from the current colors
         ' without reading any mask.
-        If listboxFreeCC.Items.Count <= 0 Then
+        If listboxFixedCC.Items.Count <= 0 Then
             ShowChCommLinkChnInd()
             Exit Sub
         End If

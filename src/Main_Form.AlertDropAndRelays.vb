@@ -363,7 +363,9 @@ met0:
         Dim maskZon200bit As String = ""
         Dim numModulRele As Integer = 0
         Dim numReleInModulRele As Integer = 0
-        If listboxFreeCC.Items.Count > 0 Then
+        Dim typeChComm_ As String = ""
+        If listboxFixedCC.Items.Count > 0 Then
+            GetMaskaChComm_OfFixedChComm(strCurrentCC, maskZon200bit, typeChComm_)
             getNumModulRele_NumReleOfListKK(strCurrentCC, numModulRele, numReleInModulRele)
             For i As Integer = 0 To 6 '6arrRelayModul_SwitchChans0line
                 If arrRelayModul_SwitchChans(i, numReleInModulRele - 1).numRelayModul = numModulRele Then
@@ -530,7 +532,7 @@ met0:
         Dim strСurrentFixedChComm As String = listboxFixedCC.SelectedItem
         Dim maskСurrentFixedChComm As String = "" 'Маска текущей (фиксированной) цепи коммутации
         Dim typeChComm_ As String = ""
-        If listboxFreeCC.Items.Count > 0 Then
+        If listboxFixedCC.Items.Count > 0 Then
             GetMaskaChComm_OfFixedChComm(strСurrentFixedChComm, maskСurrentFixedChComm, typeChComm_)
             ' An empty mask leaves the indicator colours from the previous channel unchanged.
             If maskСurrentFixedChComm <> "" Then ShowChIndLinckNotLinckWithChComm(maskСurrentFixedChComm)

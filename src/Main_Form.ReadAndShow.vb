@@ -81,6 +81,10 @@ Partial Public Class Main_Form
                 ShowDevNZonChInd(showZona, " " + CStr(numChanInd))
             End If
 
+            ' ip counts the device's zones that have a linked channel.
+            For i As Integer = 0 To 51
+                If zoneLinkChnInd(i) <> -1 Then ip = ip + 1
+            Next
             If ip > 1 Then btnUnpinAllZones.Enabled = True Else btnUnpinAllZones.Enabled = False
 
             Dim shToatl As String = ""

@@ -44,6 +44,7 @@ Public Class HandlerTests
             Assert.Equal("2", form.curNumZone.Text)
             Assert.True(form.showLinkDevZoneWithChInd.Enabled)
             Assert.EndsWith("Канал инд. 4", form.totalForDev.Text)
+            Assert.True(form.btnUnpinAllZones.Enabled)
         End Using
     End Sub
 
@@ -130,6 +131,29 @@ Public Class HandlerTests
             Assert.Empty(Messages(Sub() AddTypedKey(keys, "B1B2B3B4B5B6")))
             Assert.Equal("B1B2B3B4B5B6", keys.keysZone.Item(5, keys.keysZone.RowCount - 1).Value)
             Assert.Null(keys.Tag)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KeysDialog_KeyChangedAfterAPortalKey_IsCheckedAsATypedKey()
+        Using form = LoadedForm(), keys As New Keys()
+            keys.Show()
+            AddTypedKey(keys, "00A1B2C3D4E5")
+            Raise(keys.newKey, "OnClick", EventArgs.Empty)
+            Raise(keys.inputCodePortal, "OnClick", EventArgs.Empty)
+            keys.keysZone.EditingControl.Text = "123456"
+            keys.keysZone.EndEdit()
+            PressMouse(keys.okEditKey)
+            Dim change = Function(code As String) Messages(Sub()
+                                                               keys.keysZone.CurrentCell = keys.keysZone.Item(5, 0)
+                                                               Raise(keys.changeKey, "OnClick", EventArgs.Empty)
+                                                               keys.keysZone.EditingControl.Text = code
+                                                               keys.keysZone.EndEdit()
+                                                               PressMouse(keys.okEditKey)
+                                                           End Sub)
+            Assert.Empty(change("00A1B2C3D4E6"))
+            Assert.Equal("214365ffff01", keys.keysZone.Item(6, 1).Value)
+            Assert.Contains("Длина ключа слишком мала!", change("12345"))
         End Using
     End Sub
 
